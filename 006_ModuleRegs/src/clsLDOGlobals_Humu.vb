@@ -1,0 +1,14 @@
+Imports PMICGUI_Common_Library
+
+Public Class clsLDOGlobals_Humu
+    Public Shared gblnAutoGenStarted As Boolean = False
+    Public Shared strModuleName As String = "LDO"
+    ''' <summary>
+    ''' No As clause, so this shared field is typed Object, holding boxed 17.
+    ''' </summary>
+    Public Shared LDO_Count = 17
+    Public Shared ModuleBaseAddress As Integer = &HC100
+    Public Shared gblnIsModuleFormLoaded As Boolean
+    Public Shared gblnIsModuleReadyForPollingStartStop As Boolean
+
+End Class
