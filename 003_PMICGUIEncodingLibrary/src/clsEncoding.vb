@@ -7,7 +7,7 @@ Public Class clsEncoding
     ''' </summary>
     Private Shared BadgerEncoding As clsEncoding
     ''' <summary>
-    ''' Members take the implicit values 0 through 9 in declaration order, so inserting one shifts
+    ''' Members take the implicit values 0 through 10 in declaration order, so inserting one shifts
     ''' every member after it.
     ''' </summary>
     Public Enum EncodingType
@@ -21,6 +21,7 @@ Public Class clsEncoding
         mygenericsigned2
         mygenericInverse
         Vtemp
+        FLOAT
     End Enum
     Private Sub New()
         ' Singleton class
@@ -170,9 +171,9 @@ Public Class clsEncoding
             Case EncodingType.IADC
                 Return New IADC_Calculation()
             Case EncodingType.mygeneric2
-                Return New myGeneric(intParam1, intParam2, intParam4)
+                Return New myGeneric2(intParam1, intParam2, intParam4)
             Case EncodingType.mygenericsigned2
-                Return New myGenericSigned(intParam1, intParam2, intParam4)
+                Return New myGenericSigned2(intParam1, intParam2, intParam4)
             Case EncodingType.mygenericInverse
                 Return New myGenericInverse(intParam1, intParam2, intParam4)
             Case EncodingType.Vtemp
@@ -523,7 +524,7 @@ Public Class clsEncoding
             If dblValue < 0 Then
                 dblIndex = ((System.Math.Abs(dblValue) - _offset) / _multiplier)
                 Dim intbitpos As Int64 = (2 ^ _bitCount)
-                dblIndex = dblIndex Or intbitpos
+                dblIndex = intbitpos - dblIndex
             Else
                 dblIndex = ((dblValue - _offset) / _multiplier)
                 ' Only the low _bitCount bits are kept, so a positive value past MaxValue wraps to
@@ -745,7 +746,7 @@ Public Class clsEncoding
             If dblValue < 0 Then
                 dblIndex = ((System.Math.Abs(dblValue) - _offset) / _multiplier)
                 Dim intbitpos As Int64 = (2 ^ _bitCount)
-                dblIndex = dblIndex Or intbitpos
+                dblIndex = intbitpos - dblIndex
             Else
                 dblIndex = ((dblValue - _offset) / _multiplier)
                 dblIndex = dblIndex And ((2 ^ _bitCount) - 1)

@@ -178,11 +178,11 @@ Public Class BadgerTextBox
         MyBase.OnKeyPress(e)
         Dim s As String
         e.KeyChar = Char.ToUpper(e.KeyChar)
-        ' Only FLOAT, THERMISTOR_TABLE and IADC accept a minus sign. All other types take digits
+        ' Only FLOAT, THERMISTOR and IADC accept a minus sign. All other types take digits
         ' and a point only.
         Select Case _EncodingType
             Case Is = clsEncoding.EncodingType.FLOAT, _
-                    clsEncoding.EncodingType.THERMISTOR_TABLE, _
+                    clsEncoding.EncodingType.THERMISTOR, _
                     clsEncoding.EncodingType.IADC
                 s = "1234567890.-"
             Case Else
@@ -356,7 +356,7 @@ Public Class BadgerTextBox
         If Me.Unit.Length Then ActualValue = Val(strText.Replace(Me.Unit, ""))
 
         Select Case _EncodingType
-            Case clsEncoding.EncodingType.THERMISTOR_TABLE
+            Case clsEncoding.EncodingType.THERMISTOR
                 Dim ThermistorCal As New clsEncoding.Thermistor_Calculation()
                 Dim DeviceMaxIndex As Long = 65535
                 ' The index is clamped to 16 bits, from above only. The value at the clamped
@@ -366,7 +366,7 @@ Public Class BadgerTextBox
                     RegValue = DeviceMaxIndex
                 End If
                 EncodedValue = ThermistorCal.GetValue(RegValue)(1)
-            Case clsEncoding.EncodingType.NEG_ADC
+            Case clsEncoding.EncodingType.ADC
                 Dim objADCCal As New clsEncoding.ADC_Calculation(_I)
                 Dim DeviceMaxIndex As Long = 65535
                 RegValue = objADCCal.GetIndexValue(ActualValue)
