@@ -48,7 +48,7 @@ Public Class BadgerRegister
     ''' </summary>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Property No_Doc As Boolean
+    Public Property No_Doc As Boolean Implements IBadgerRegister.No_Doc
         Get
             Return _No_Doc
         End Get
@@ -57,7 +57,7 @@ Public Class BadgerRegister
         End Set
     End Property
 
-    Public Property Sec_Lock_Access As Integer 'Lock type from xml:FY16_LC1_ecs_read.xml:: if the register is locked (SecureAccess, BlockWrite, BlockAll)
+    Public Property Sec_Lock_Access As Integer Implements IBadgerRegister.Sec_Lock_Access 'Lock type from xml:FY16_LC1_ecs_read.xml:: if the register is locked (SecureAccess, BlockWrite, BlockAll)
         Get
             Return _Sec_Locked
         End Get
@@ -66,7 +66,7 @@ Public Class BadgerRegister
         End Set
     End Property
 
-    Public Property BitsUsedMask As Integer
+    Public Property BitsUsedMask As Integer Implements IBadgerRegister.BitsUsedMask
         Get
             Return _BitsUsedMask
         End Get

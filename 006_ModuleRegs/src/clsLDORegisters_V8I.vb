@@ -404,7 +404,7 @@ Public Class clsLDORegisters_V8I
             .ReadMask = &H0
             .WriteMask = &H2
             .FullAddress = &HC114
-            .ReadWriteAttribute = AccessType.W
+            .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.B
         End With
         RetList.Add(R)
@@ -1326,7 +1326,7 @@ Public Class clsLDORegisters_V8I
             ' position that TRIM_CAL_STATUS reads at offset &H0C.
             .WriteMask = &H80
             .FullAddress = &HC1EF
-            .ReadWriteAttribute = AccessType.W
+            .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.F
         End With
         RetList.Add(R)
@@ -1774,7 +1774,7 @@ Public Class clsLDORegisters_V8I
             .ReadMask = &H0
             .WriteMask = &H2
             .FullAddress = &HC214
-            .ReadWriteAttribute = AccessType.W
+            .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.B
         End With
         RetList.Add(R)
@@ -2650,7 +2650,7 @@ Public Class clsLDORegisters_V8I
             .ReadMask = &H0
             .WriteMask = &H80
             .FullAddress = &HC2EF
-            .ReadWriteAttribute = AccessType.W
+            .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.F
         End With
         RetList.Add(R)
@@ -3091,7 +3091,7 @@ Public Class clsLDORegisters_V8I
             .ReadMask = &H0
             .WriteMask = &H2
             .FullAddress = &HC314
-            .ReadWriteAttribute = AccessType.W
+            .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.B
         End With
         RetList.Add(R)
@@ -3965,7 +3965,7 @@ Public Class clsLDORegisters_V8I
             .ReadMask = &H0
             .WriteMask = &H80
             .FullAddress = &HC3EF
-            .ReadWriteAttribute = AccessType.W
+            .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.F
         End With
         RetList.Add(R)
