@@ -24,6 +24,8 @@ Partial Public Class clsI2CWrapper_TF_4P0
     ''' </summary>
     Private Shared _objTF4P0_RegAccess As ProjectLibraries.Interfaces.Common.IRegisterAccess
     Private SRAM_WORD_SIZE As Integer = 2           '2 bytes per word
+    Private _Read_Error As Boolean
+    Private _Write_Error As Boolean
 #End Region
 #Region "UseSPMII2CSyncLock (Fab3)"
     ''' <summary>
@@ -80,6 +82,21 @@ Partial Public Class clsI2CWrapper_TF_4P0
     End Function
 #End Region
 #Region "TF Bus Functions"
+    ''' <summary>
+    ''' The register access reports no error status, so these stay False.
+    ''' </summary>
+    Public ReadOnly Property ReadError As Boolean Implements CommunicationProtocol.ReadError
+        Get
+            Return _Read_Error
+        End Get
+    End Property
+
+    Public ReadOnly Property WriteError As Boolean Implements CommunicationProtocol.WriteError
+        Get
+            Return _Write_Error
+        End Get
+    End Property
+
     ''' <summary>
     ''' The Integer 1 converts to True, so this adapter always reports a connected dongle.
     ''' </summary>
@@ -146,6 +163,20 @@ Partial Public Class clsI2CWrapper_TF_4P0
             End Try
         End If
         Return intValuesRead
+    End Function
+
+    ''' <summary>
+    ''' intBus is not used. This overload always goes through ReadPage2.
+    ''' </summary>
+    Public Function ReadPage(SID_Mask As Integer, lngFullAddress As Long, intCount As Integer, intBus As Integer) As Byte() Implements CommunicationProtocol.ReadPage
+        Return ReadPage2(SID_Mask, lngFullAddress, intCount)
+    End Function
+
+    ''' <summary>
+    ''' The register access reaches one bus, so the second-bus page calls go to that bus.
+    ''' </summary>
+    Public Function ReadPage2(SID_Mask As Integer, lngFullAddress As Long, intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage2
+        Return ReadPage(SID_Mask, lngFullAddress, intCount)
     End Function
 
     ''' <summary>
@@ -248,6 +279,17 @@ Partial Public Class clsI2CWrapper_TF_4P0
     End Sub
 
     ''' <summary>
+    ''' intBus is not used. This overload always goes through WritePage2.
+    ''' </summary>
+    Public Sub WritePage(SID_Mask As Integer, lngFullAddress As Long, intDataArray() As Integer, intBus As Integer) Implements CommunicationProtocol.WritePage
+        WritePage2(SID_Mask, lngFullAddress, intDataArray)
+    End Sub
+
+    Public Sub WritePage2(SID_Mask As Integer, lngFullAddress As Long, intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        WritePage(SID_Mask, lngFullAddress, intDataArray)
+    End Sub
+
+    ''' <summary>
     ''' Writes each element to consecutive registers in ascending order. intDataArray must not be
     ''' Nothing, since Length is read before any check. More than 31 elements writes nothing.
     ''' </summary>
@@ -319,6 +361,16 @@ Partial Public Class clsI2CWrapper_TF_4P0
     Public Sub WritePage(lngFullAddress As Long, intDataArray() As Integer) Implements CommunicationProtocol.WritePage
         Dim ui_Sid As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
         WritePage(ui_Sid, lngFullAddress, intDataArray)
+    End Sub
+
+    Public Function ReadPage2(lngFullAddress As Long, intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage2
+        Dim ui_Sid As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        Return ReadPage2(ui_Sid, lngFullAddress, intCount)
+    End Function
+
+    Public Sub WritePage2(lngFullAddress As Long, intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        Dim ui_Sid As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        WritePage2(ui_Sid, lngFullAddress, intDataArray)
     End Sub
 
     ''' <summary>

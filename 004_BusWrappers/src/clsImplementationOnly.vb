@@ -70,12 +70,12 @@ Partial Public Class clsImplementationOnly
     ''' <summary>
     ''' ReadSPMI_Routine2 sets the backing flag to True.
     ''' </summary>
-    Public ReadOnly Property ReadError() As Boolean
+    Public ReadOnly Property ReadError() As Boolean Implements CommunicationProtocol.ReadError
         Get
             Return _Read_Error
         End Get
     End Property
-    Public ReadOnly Property WriteError() As Boolean
+    Public ReadOnly Property WriteError() As Boolean Implements CommunicationProtocol.WriteError
         Get
             Return _Write_Error
         End Get
@@ -146,6 +146,12 @@ Partial Public Class clsImplementationOnly
             intValuesRead(i) = 0
         Next
         Return intValuesRead
+    End Function
+    ''' <summary>
+    ''' intBus is not used. This overload always goes through ReadPage2.
+    ''' </summary>
+    Public Function ReadPage(SID_Mask As Integer, lngFullAddress As Long, intCount As Integer, intBus As Integer) As Byte() Implements CommunicationProtocol.ReadPage
+        Return ReadPage2(SID_Mask, lngFullAddress, intCount)
     End Function
     Private Function ReadSPMI_Routine3(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte()
 
@@ -265,6 +271,19 @@ Partial Public Class clsImplementationOnly
         Next
 
         Return temp
+    End Function
+
+    ''' <summary>
+    ''' -1: no dongle, so no slave is found.
+    ''' </summary>
+    Public Function FindSlaveAddress(blnShowMsg As Boolean, Optional blnFindNext As Boolean = False, Optional intGUISelectedIndex As Integer = 0) As Integer Implements CommunicationProtocol.FindSlaveAddress
+        Return -1
+    End Function
+    Public Function FindNextSlaveAddress(intGUISelectedIndex As Integer) As Integer Implements CommunicationProtocol.FindNextSlaveAddress
+        Return -1
+    End Function
+    Public Function CheckForAck(ByVal intSlaveId As Integer) As Integer Implements CommunicationProtocol.CheckForAck
+        Return 1
     End Function
 
     Public Sub Set_SPMI_VIO_1p2V() Implements CommunicationProtocol.Set_SPMI_VIO_1p2V

@@ -6,6 +6,8 @@ Partial Public Class clsSPMIWrapper
     Dim _SlaveAddress As Integer = 0
     Private Shared objSPMIWrapper As clsSPMIWrapper
     Private objSPMI As SPMIDongle.clsSPMI
+    Private _Read_Error As Boolean
+    Private _Write_Error As Boolean
 
     ''' <summary>
     ''' The flag is Shared, so setting it through any reference changes locking for every caller in
@@ -17,7 +19,7 @@ Partial Public Class clsSPMIWrapper
     ''' Use this lock when SPMI system is called outside QuickReadWrite class
     ''' Do not use this lock if above sub system already used QuickReadWrite Register lock
     ''' </summary>
-    Public Property UseSPMII2CSyncLock As Boolean
+    Public Property UseSPMII2CSyncLock As Boolean Implements CommunicationProtocol.UseSPMII2CSyncLock
         Get
             Return _UseSPMII2CSyncLock
         End Get
@@ -59,7 +61,22 @@ Partial Public Class clsSPMIWrapper
         Return intSID
     End Function
 
-    Public Function DongleConnected() As Boolean
+    ''' <summary>
+    ''' The USB dongle reports no error status, so these stay False.
+    ''' </summary>
+    Public ReadOnly Property ReadError As Boolean Implements CommunicationProtocol.ReadError
+        Get
+            Return _Read_Error
+        End Get
+    End Property
+
+    Public ReadOnly Property WriteError As Boolean Implements CommunicationProtocol.WriteError
+        Get
+            Return _Write_Error
+        End Get
+    End Property
+
+    Public Function DongleConnected() As Boolean Implements CommunicationProtocol.DongleConnected
         Return objSPMI.DongleFound
     End Function
 
@@ -67,7 +84,7 @@ Partial Public Class clsSPMIWrapper
     ''' Returns a two-element array. Element 0 is always 0, and element 1 holds the low 16 bits
     ''' after the 17-bit mask. For example, &amp;H3ABCD gives &amp;HABCD.
     ''' </summary>
-    Public Function GetSlaveAddressFromFullAddress(ByVal lngFullAddress As Long) As Integer()
+    Public Function GetSlaveAddressFromFullAddress(ByVal lngFullAddress As Long) As Integer() Implements CommunicationProtocol.GetSlaveAddressFromFullAddress
         lngFullAddress = lngFullAddress And &H1FFFF ' 17 Bit - {1 bit Extended register address}, {8 bit extended address higher byte}, {8 bit extended address lower byte}
         Dim intSID As Integer = CInt(lngFullAddress >> 16)
         Dim intRegisterAddress As Integer = CInt(lngFullAddress And &HFFFF)
@@ -116,7 +133,7 @@ Partial Public Class clsSPMIWrapper
     ''' <summary>
     ''' intBus is ignored, and the call goes to ReadPage2.
     ''' </summary>
-    Public Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer, ByVal intBus As Integer) As Byte()
+    Public Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer, ByVal intBus As Integer) As Byte() Implements CommunicationProtocol.ReadPage
         Return ReadPage2(SID_Mask, lngFullAddress, intCount)
     End Function
 
@@ -202,7 +219,7 @@ Partial Public Class clsSPMIWrapper
     ''' <summary>
     ''' intBus is ignored, and the call goes to WritePage2.
     ''' </summary>
-    Public Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer, ByVal intBus As Integer)
+    Public Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer, ByVal intBus As Integer) Implements CommunicationProtocol.WritePage
         WritePage2(SID_Mask, lngFullAddress, intDataArray)
     End Sub
 
@@ -231,7 +248,7 @@ Partial Public Class clsSPMIWrapper
     ''' <summary>
     ''' Special case when, write 2bytes as page. It is direct low level route. Even though changes still happen over register map table then SPMI
     ''' </summary>
-    Public Sub Write2Bytes(ByVal SID_Mask As Integer, br As IBadgerRegister, br1 As IBadgerRegister)
+    Public Sub Write2Bytes(ByVal SID_Mask As Integer, br As IBadgerRegister, br1 As IBadgerRegister) Implements CommunicationProtocol.Write2Bytes
         ' lock will allow only one register access at a time across whole system
         If UseSPMII2CSyncLock Then
             ' Both bytes go out as one 2-byte page starting at br's address. Only br1's value is
@@ -308,7 +325,28 @@ Partial Public Class clsSPMIWrapper
         WritePage(SID, lngFullAddress, intDataArray)
     End Sub
 
-    Public Sub SEC_ACCESS_UNLOCK(ByVal SID_Mask As Integer, ByVal intPeripheralId As Integer)
+    ''' <summary>
+    ''' The USB dongle drives one SPMI bus, so the second-bus page calls go to that bus.
+    ''' </summary>
+    Public Function ReadPage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage2
+        Return ReadPage(SID_Mask, lngFullAddress, intCount)
+    End Function
+
+    Public Function ReadPage2(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage2
+        Dim SID As Integer = ExtractSIDFromCompleteAddress(lngFullAddress)
+        Return ReadPage2(SID, lngFullAddress, intCount)
+    End Function
+
+    Public Sub WritePage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        WritePage(SID_Mask, lngFullAddress, intDataArray)
+    End Sub
+
+    Public Sub WritePage2(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        Dim SID As Integer = ExtractSIDFromCompleteAddress(lngFullAddress)
+        WritePage2(SID, lngFullAddress, intDataArray)
+    End Sub
+
+    Public Sub SEC_ACCESS_UNLOCK(ByVal SID_Mask As Integer, ByVal intPeripheralId As Integer) Implements CommunicationProtocol.SEC_ACCESS_UNLOCK
         ' lock will allow only one register access at a time across whole system
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMI
@@ -339,15 +377,15 @@ Partial Public Class clsSPMIWrapper
 
     End Sub
 
-    Public Function FindSlaveAddress(ByVal blnShowMsg As Boolean, Optional blnFindNext As Boolean = False, Optional intGUISelectedIndex As Integer = 0) As Integer
+    Public Function FindSlaveAddress(ByVal blnShowMsg As Boolean, Optional blnFindNext As Boolean = False, Optional intGUISelectedIndex As Integer = 0) As Integer Implements CommunicationProtocol.FindSlaveAddress
         Return -1
     End Function
 
-    Public Function FindNextSlaveAddress(ByVal intGUISelectedIndex As Integer) As Integer
+    Public Function FindNextSlaveAddress(ByVal intGUISelectedIndex As Integer) As Integer Implements CommunicationProtocol.FindNextSlaveAddress
         Return -1
     End Function
 
-    Public Function CheckForAck(ByVal intSlaveId As Integer) As Integer
+    Public Function CheckForAck(ByVal intSlaveId As Integer) As Integer Implements CommunicationProtocol.CheckForAck
         Return 1
     End Function
 
@@ -364,7 +402,7 @@ Partial Public Class clsSPMIWrapper
         If intDeviceNo = 0 And objSequencerIF.InputCode.Count = objSequencerIF.ReturnCode.Count Then
             Dim lstCodeArray As List(Of List(Of Integer)) = objSequencerIF.ReturnCode
             Dim lstCommands As List(Of String) = objSequencerIF.InputCommands
-            For x As Integer = 0 To lstCommands.Count - 1
+            For x As Integer = 0 To objSequencerIF.ResultCommands.Count - 1
                 Dim strCommand() As String = objSequencerIF.ResultCommands(x).Split("=")
                 ' Each result line is "command=fields". It is used only when the text before "="
                 ' matches the input line at the same index. Callers must not assume the returned
@@ -396,7 +434,7 @@ Partial Public Class clsSPMIWrapper
         Return returnList
     End Function
 
-    Public Sub Set_SPMI_VIO_1p2V()
+    Public Sub Set_SPMI_VIO_1p2V() Implements CommunicationProtocol.Set_SPMI_VIO_1p2V
 
     End Sub
 

@@ -1,7 +1,7 @@
 Imports BadgerInterfaces.Interfaces
 
 Partial Public Class clsSPMIWrapper_FPGA
-    Inherits CommunicationProtocol
+    Implements CommunicationProtocol
     Private Shared objSPMIWrapper As clsSPMIWrapper_FPGA
     Private objSPMI As SPMIDongle.clsSPMIFPGA
 
@@ -10,7 +10,7 @@ Partial Public Class clsSPMIWrapper_FPGA
     ''' This is Shared, so switching locking on or off affects every caller of the wrapper at once.
     ''' </summary>
     Private Shared _UseSPMII2CSyncLock As Boolean
-    Property UseSPMII2CSyncLock As Boolean
+    Property UseSPMII2CSyncLock As Boolean Implements CommunicationProtocol.UseSPMII2CSyncLock
         Get
             Return _UseSPMII2CSyncLock
         End Get
@@ -38,11 +38,26 @@ Partial Public Class clsSPMIWrapper_FPGA
         Return objSPMIWrapper
     End Function
 
-    Public Function DongleConnected() As Boolean
+    ''' <summary>
+    ''' The dongle's status of the last access, judged as the uC wrapper judges it.
+    ''' </summary>
+    Public ReadOnly Property ReadError As Boolean Implements CommunicationProtocol.ReadError
+        Get
+            Return objSPMI.ReadError > &H80
+        End Get
+    End Property
+
+    Public ReadOnly Property WriteError As Boolean Implements CommunicationProtocol.WriteError
+        Get
+            Return objSPMI.WriteError > 0
+        End Get
+    End Property
+
+    Public Function DongleConnected() As Boolean Implements CommunicationProtocol.DongleConnected
         Return objSPMI.DongleFound
     End Function
 
-    Function GetSlaveAddressFromFullAddress(lngFullAddress As Long) As Integer()
+    Function GetSlaveAddressFromFullAddress(lngFullAddress As Long) As Integer() Implements CommunicationProtocol.GetSlaveAddressFromFullAddress
         lngFullAddress = &H1FFFF And lngFullAddress
         Dim intperipheral As Integer
         intperipheral = lngFullAddress >> 16
@@ -55,7 +70,7 @@ Partial Public Class clsSPMIWrapper_FPGA
         Return addr
     End Function
 #Region "Rw Address Register"
-    Function ReadByte(ByVal SID_Mask As Integer, ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister) As Byte()
+    Function ReadByte(ByVal SID_Mask As Integer, ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister) As Byte() Implements CommunicationProtocol.ReadByte
         Dim byteDataArray() As Byte = {}
         Dim intDataArray() As Integer = {}
         If UseSPMII2CSyncLock Then
@@ -108,11 +123,11 @@ Partial Public Class clsSPMIWrapper_FPGA
     ''' <summary>
     ''' intBus is not passed on; this overload forwards to ReadPage2.
     ''' </summary>
-    Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer, ByVal intBus As Integer) As Byte()
+    Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer, ByVal intBus As Integer) As Byte() Implements CommunicationProtocol.ReadPage
         Return ReadPage2(SID_Mask, lngFullAddress, intCount)
     End Function
 
-    Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte()
+    Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage
         Dim byteDataArray() As Byte = {}
         Dim intDataArray() As Integer = {}
         If UseSPMII2CSyncLock Then
@@ -157,7 +172,7 @@ Partial Public Class clsSPMIWrapper_FPGA
         Return byteDataArray
     End Function
 
-    Sub WriteByte(ByVal SID_Mask As Integer, ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister)
+    Sub WriteByte(ByVal SID_Mask As Integer, ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister) Implements CommunicationProtocol.WriteByte
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGA
                 Try
@@ -214,11 +229,11 @@ Partial Public Class clsSPMIWrapper_FPGA
     ''' <summary>
     ''' intBus is not passed on; this overload forwards to WritePage2.
     ''' </summary>
-    Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer, ByVal intBus As Integer)
+    Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer, ByVal intBus As Integer) Implements CommunicationProtocol.WritePage
         WritePage2(SID_Mask, lngFullAddress, intDataArray)
     End Sub
 
-    Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer)
+    Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage
         Dim intNumBytes As Integer = intDataArray.Length
         ' An array longer than 8 bytes is dropped without writing anything and without any error.
         If intNumBytes > &H8 Then Exit Sub
@@ -243,7 +258,7 @@ Partial Public Class clsSPMIWrapper_FPGA
     ''' Both values go out as one 2-byte burst starting at br's address. br1's address is never
     ''' read, so br1 must be the register right after br.
     ''' </summary>
-    Sub Write2Bytes(ByVal SID_Mask As Integer, ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister, br1 As BadgerInterfaces.Interfaces.IBadgerRegister)
+    Sub Write2Bytes(ByVal SID_Mask As Integer, ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister, br1 As BadgerInterfaces.Interfaces.IBadgerRegister) Implements CommunicationProtocol.Write2Bytes
         Try
             Dim intDataArray(0) As Integer
             Dim intWriteData(1) As Integer
@@ -282,30 +297,97 @@ Partial Public Class clsSPMIWrapper_FPGA
         End Try
     End Sub
 
-    Function ReadByte(br As IBadgerRegister) As Byte()
+    Function ReadByte(br As IBadgerRegister) As Byte() Implements CommunicationProtocol.ReadByte
         ' The SID mask is taken from the full address and the call goes to the explicit-SID
         ' overload.
         Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(br.FullAddress)
         Return ReadByte(SID_Mask, br)
     End Function
 
-    Function ReadPage(lngFullAddress As Long, intCount As Integer) As Byte()
+    Function ReadPage(lngFullAddress As Long, intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage
         Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
         Return ReadPage(SID_Mask, lngFullAddress, intCount)
     End Function
 
-    Sub WriteByte(br As IBadgerRegister)
+    Sub WriteByte(br As IBadgerRegister) Implements CommunicationProtocol.WriteByte
         Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(br.FullAddress)
         WriteByte(SID_Mask, br)
     End Sub
 
-    Sub WritePage(lngFullAddress As Long, intDataArray() As Integer)
+    Sub WritePage(lngFullAddress As Long, intDataArray() As Integer) Implements CommunicationProtocol.WritePage
         Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
         WritePage(SID_Mask, lngFullAddress, intDataArray)
     End Sub
 
+    ''' <summary>
+    ''' ReadPage on the dongle's second SPMI bus (bus 1).
+    ''' </summary>
+    Function ReadPage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage2
+        Dim byteDataArray() As Byte = {}
+        If UseSPMII2CSyncLock Then
+            SyncLock oRWRegistersLockSPMIFPGA
+                byteDataArray = ReadSPMI_Bus2(SID_Mask, lngFullAddress, intCount)
+            End SyncLock
+        Else
+            byteDataArray = ReadSPMI_Bus2(SID_Mask, lngFullAddress, intCount)
+        End If
+        Return byteDataArray
+    End Function
+
+    Private Function ReadSPMI_Bus2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte()
+        Dim byteDataArray() As Byte = {}
+        Dim intDataArray() As Integer = {}
+        Try
+            If intCount > &H8 Then intCount = &H8
+            Dim intPeripheral, intAddresshigh, intAddresslow As Integer
+            intPeripheral = lngFullAddress >> 16
+            intAddresshigh = (lngFullAddress >> 8) And 255
+            intAddresslow = lngFullAddress And 255
+
+            intDataArray = objSPMI.SpmiSendReadCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intCount, False, 1)
+            ReDim byteDataArray(0 To intDataArray.Length - 1)
+            For Iterator As Integer = 0 To intDataArray.Length - 1
+                byteDataArray(Iterator) = intDataArray(Iterator) And &HFF
+            Next
+        Catch ex As Exception
+
+        End Try
+        Return byteDataArray
+    End Function
+
+    Function ReadPage2(lngFullAddress As Long, intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage2
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        Return ReadPage2(SID_Mask, lngFullAddress, intCount)
+    End Function
+
+    ''' <summary>
+    ''' WritePage on the dongle's second SPMI bus (bus 1).
+    ''' </summary>
+    Sub WritePage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        Dim intNumBytes As Integer = intDataArray.Length
+        If intNumBytes > &H8 Then Exit Sub
+
+        Dim intPeripheral, intAddresshigh, intAddresslow As Integer
+        intPeripheral = lngFullAddress >> 16
+        intAddresshigh = (lngFullAddress >> 8) And &HFF
+        intAddresslow = lngFullAddress And &HFF
+
+        If UseSPMII2CSyncLock Then
+            SyncLock oRWRegistersLockSPMIFPGA
+                objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 1)
+            End SyncLock
+        Else
+            objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 1)
+        End If
+    End Sub
+
+    Sub WritePage2(lngFullAddress As Long, intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        WritePage2(SID_Mask, lngFullAddress, intDataArray)
+    End Sub
+
     ''' <summary>Unlock secure register access to allow writes</summary>
-    Sub SEC_ACCESS_UNLOCK(SID_Mask As Integer, intPeripheralId As Integer)
+    Sub SEC_ACCESS_UNLOCK(SID_Mask As Integer, intPeripheralId As Integer) Implements CommunicationProtocol.SEC_ACCESS_UNLOCK
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGA
                 Try
@@ -333,30 +415,30 @@ Partial Public Class clsSPMIWrapper_FPGA
         End If
     End Sub
 
-    Public Function FindSlaveAddress(ByVal blnShowMsg As Boolean, Optional ByVal blnFindNext As Boolean = False, Optional ByVal intGUISelectedIndex As Integer = 0) As Integer
+    Public Function FindSlaveAddress(ByVal blnShowMsg As Boolean, Optional ByVal blnFindNext As Boolean = False, Optional ByVal intGUISelectedIndex As Integer = 0) As Integer Implements CommunicationProtocol.FindSlaveAddress
         Return -1
     End Function
 
-    Public Function FindNextSlaveAddress(ByVal intGUISelectedIndex As Integer) As Integer
+    Public Function FindNextSlaveAddress(ByVal intGUISelectedIndex As Integer) As Integer Implements CommunicationProtocol.FindNextSlaveAddress
         Return -1
     End Function
 
-    Public Function CheckForAck(ByVal intSlaveId As Integer) As Integer
+    Public Function CheckForAck(ByVal intSlaveId As Integer) As Integer Implements CommunicationProtocol.CheckForAck
         Return 1
     End Function
 
-    Public Function Seq_Run(lstInput As Object) As List(Of Long)
+    Public Function Seq_Run(lstInput As Object) As List(Of Long) Implements CommunicationProtocol.Seq_Run
         Dim SeqIFObj As SeqIF.clsSeqIF = New SeqIF.clsSeqIF()
         Dim lstArch As List(Of Long) = New List(Of Long)
         Dim intErrStatus As Integer = SeqIFObj.GenerateCode_LoadFW(lstInput, 0, 0), iter As Integer
 
-        ' Inputs, input commands and result commands are indexed together, which only holds when
-        ' every input produced exactly one return code.
+        ' One result command per encoded command; each is paired with the input line at the same
+        ' index.
         If intErrStatus = 0 And SeqIFObj.InputCode.Count = SeqIFObj.ReturnCode.Count Then
             Dim lstReturnCode As List(Of List(Of Integer)) = SeqIFObj.ReturnCode
             Dim lstcmd As List(Of String) = SeqIFObj.InputCommands
 
-            For iter = 0 To lstcmd.Count - 1
+            For iter = 0 To SeqIFObj.ResultCommands.Count - 1
 
                 Dim strArchitectureWriteCmd() As String = SeqIFObj.ResultCommands(iter).Split("=")
 
@@ -398,7 +480,7 @@ Partial Public Class clsSPMIWrapper_FPGA
 
     End Function
 
-    Public Sub Set_SPMI_VIO_1p2V()
+    Public Sub Set_SPMI_VIO_1p2V() Implements CommunicationProtocol.Set_SPMI_VIO_1p2V
     End Sub
 #End Region
 End Class

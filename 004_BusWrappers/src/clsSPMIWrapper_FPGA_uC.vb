@@ -21,7 +21,7 @@ Public Class clsSPMIWrapper_FPGA_uC
     ''' </summary>
     Private Shared oRWRegistersLockSPMIFPGAuC As New Object
 
-    Public Property UseSPMII2CSyncLock As Boolean
+    Public Property UseSPMII2CSyncLock As Boolean Implements BadgerInterfaces.Interfaces.CommunicationProtocol.UseSPMII2CSyncLock
         Get
             Return _UseSPMII2CSyncLock
         End Get
@@ -243,7 +243,7 @@ Public Class clsSPMIWrapper_FPGA_uC
     Public Function ReadPage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements BadgerInterfaces.Interfaces.CommunicationProtocol.ReadPage2
         Dim btRead_Data() As Byte = {}
 
-        If Val(clsGlobals.gstrDongleFWVersion < 4.6) Then
+        If Val(PMICGUI_Common_Library.clsGlobals.gstrDongleFWVersion) < 4.6 Then
             Return New Byte(0) {}
         End If
 
@@ -368,7 +368,7 @@ Public Class clsSPMIWrapper_FPGA_uC
         objSPMI.SpmiSendWriteCmdExtLong_uC(SID_MaskOrSlaveId, intPeripheralId, intRegisterOffset, intCount, intDataArray, False, 1)
     End Sub
     Public Sub WritePage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements BadgerInterfaces.Interfaces.CommunicationProtocol.WritePage2
-        If Val(clsGlobals.gstrDongleFWVersion < 4.6) Then
+        If Val(PMICGUI_Common_Library.clsGlobals.gstrDongleFWVersion) < 4.6 Then
             Exit Sub
         End If
 
@@ -522,12 +522,24 @@ Public Class clsSPMIWrapper_FPGA_uC
         End If
     End Sub
 
+    Public Function FindSlaveAddress(ByVal blnShowMsg As Boolean, Optional ByVal blnFindNext As Boolean = False, Optional ByVal intGUISelectedIndex As Integer = 0) As Integer Implements BadgerInterfaces.Interfaces.CommunicationProtocol.FindSlaveAddress
+        Return -1
+    End Function
+
+    Public Function FindNextSlaveAddress(ByVal intGUISelectedIndex As Integer) As Integer Implements BadgerInterfaces.Interfaces.CommunicationProtocol.FindNextSlaveAddress
+        Return -1
+    End Function
+
+    Public Function CheckForAck(ByVal intSlaveId As Integer) As Integer Implements BadgerInterfaces.Interfaces.CommunicationProtocol.CheckForAck
+        Return 1
+    End Function
+
     ''' <summary>
     ''' Returns one value for each &amp;HF0 or &amp;HF2 result line whose name matches the input
     ''' entry at the same index. Lines whose names do not match are skipped silently, so the list
     ''' can be shorter than the input.
     ''' </summary>
-    Public Function Seq_Run(lstInput As Object) As List(Of Long)
+    Public Function Seq_Run(lstInput As Object) As List(Of Long) Implements BadgerInterfaces.Interfaces.CommunicationProtocol.Seq_Run
         Dim seq As New clsSeqIF
         Dim lstReadBack As New List(Of Long)
         Dim errValue As Integer
@@ -537,7 +549,7 @@ Public Class clsSPMIWrapper_FPGA_uC
         If errValue = 0 And seq.InputCode.Count = seq.ReturnCode.Count Then
             Dim lstSPMIData = seq.ReturnCode
             Dim lstCommands = seq.InputCommands
-            For index As Integer = 0 To lstCommands.Count - 1
+            For index As Integer = 0 To seq.ResultCommands.Count - 1
                 ' Each result line has the form "name=f0,f1,...". The fields are decimal text.
                 Dim strCommands() As String = seq.ResultCommands(index).Split("=")
                 If lstInput(index).ToString.Trim = strCommands(0).ToString.Trim Then
@@ -565,7 +577,7 @@ Public Class clsSPMIWrapper_FPGA_uC
         Return lstReadBack
     End Function
 
-    Public Sub Set_SPMI_VIO_1p2V()
+    Public Sub Set_SPMI_VIO_1p2V() Implements BadgerInterfaces.Interfaces.CommunicationProtocol.Set_SPMI_VIO_1p2V
 
         Dim oSpiToAhb_VIO = New SPMIDongle.clsSPI2AHB
         Dim dataOut(3) As Integer

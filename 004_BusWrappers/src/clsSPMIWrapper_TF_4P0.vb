@@ -11,6 +11,8 @@ Partial Public Class clsSPMIWrapper_TF_4P0
     Private Shared objSPMIWrapper As clsSPMIWrapper_TF_4P0
     Private Shared _objTF4P0_RegAccess As IRegisterAccess
     Private SRAM_WORD_SIZE As Integer = 2 'BPM Terrain Fury
+    Private _Read_Error As Boolean
+    Private _Write_Error As Boolean
     Public Property UseSPMII2CSyncLock As Boolean Implements CommunicationProtocol.UseSPMII2CSyncLock
         Get
             Return _UseSPMII2CSyncLock
@@ -55,6 +57,21 @@ Partial Public Class clsSPMIWrapper_TF_4P0
         End If
         Return objSPMIWrapper
     End Function
+
+    ''' <summary>
+    ''' The register access reports no error status, so these stay False.
+    ''' </summary>
+    Public ReadOnly Property ReadError As Boolean Implements CommunicationProtocol.ReadError
+        Get
+            Return _Read_Error
+        End Get
+    End Property
+
+    Public ReadOnly Property WriteError As Boolean Implements CommunicationProtocol.WriteError
+        Get
+            Return _Write_Error
+        End Get
+    End Property
 
     ''' <summary>
     ''' Always True; no hardware check is made.
@@ -130,7 +147,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
 
     End Function
 
-    Public Overloads Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Int64, ByVal intCount As Integer, ByVal intBus As Integer) As Byte()
+    Public Overloads Function ReadPage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Int64, ByVal intCount As Integer, ByVal intBus As Integer) As Byte() Implements CommunicationProtocol.ReadPage
         ReadPage = ReadPage2(SID_Mask, lngFullAddress, intCount)
     End Function
 
@@ -249,7 +266,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
 
     End Sub
 
-    Public Overloads Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Int64, ByVal intDataArray() As Integer, ByVal intBus As Integer)
+    Public Overloads Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Int64, ByVal intDataArray() As Integer, ByVal intBus As Integer) Implements CommunicationProtocol.WritePage
         WritePage2(SID_Mask, lngFullAddress, intDataArray)
     End Sub
 
@@ -299,7 +316,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
     ''' Writes br before br1. WriteByte swallows its own errors, so br1 is still written if br
     ''' fails.
     ''' </summary>
-    Public Sub Write2Bytes(ByVal SID_Mask As Integer, ByVal br As IBadgerRegister, ByVal br1 As IBadgerRegister)
+    Public Sub Write2Bytes(ByVal SID_Mask As Integer, ByVal br As IBadgerRegister, ByVal br1 As IBadgerRegister) Implements CommunicationProtocol.Write2Bytes
         Try
             WriteByte(SID_Mask, br)
             WriteByte(SID_Mask, br1)
@@ -326,6 +343,27 @@ Partial Public Class clsSPMIWrapper_TF_4P0
     Public Overloads Sub WritePage(ByVal lngFullAddress As Int64, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage
         Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
         WritePage(SID_Mask, lngFullAddress, intDataArray)
+    End Sub
+
+    ''' <summary>
+    ''' The register access reaches one SPMI bus, so the second-bus page calls go to that bus.
+    ''' </summary>
+    Public Function ReadPage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Int64, ByVal intCount As Int32) As Byte() Implements CommunicationProtocol.ReadPage2
+        ReadPage2 = ReadPage(SID_Mask, lngFullAddress, intCount)
+    End Function
+
+    Public Function ReadPage2(ByVal lngFullAddress As Int64, ByVal intCount As Int32) As Byte() Implements CommunicationProtocol.ReadPage2
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        ReadPage2 = ReadPage2(SID_Mask, lngFullAddress, intCount)
+    End Function
+
+    Public Sub WritePage2(ByVal SID_Mask As Integer, ByVal lngFullAddress As Int64, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        WritePage(SID_Mask, lngFullAddress, intDataArray)
+    End Sub
+
+    Public Sub WritePage2(ByVal lngFullAddress As Int64, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage2
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        WritePage2(SID_Mask, lngFullAddress, intDataArray)
     End Sub
 
     'INPUT: Permanent peripheral ID in Hex (eg. &H0D)

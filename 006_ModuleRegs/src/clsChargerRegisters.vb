@@ -26,4 +26,10 @@ Partial Public Class clsChargerRegisters
         End Set
     End Property
 
+    Private Function GetRegisters() As List(Of BadgerInterfaces.Interfaces.IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters({"SCPQ_P_CHGR", "SCPQ_P_DCDC", "SCPQ_P_BATIF", "SCPQ_P_USB", "SCPQ_P_WLS", "SCPQ_P_TYPEC", "SCPQ_P_MISC"},
+            {&H2600L, &H2700L, &H2800L, &H2900L, &H2A00L, &H2B00L, &H2C00L})
+    End Function
+
 End Class

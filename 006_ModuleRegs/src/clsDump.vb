@@ -106,7 +106,7 @@ Public Class clsDump
             'so pad it so MrsDolittle (Comes before aardvark!)
             strData = Hex(reg.FullAddress).ToString.PadLeft(5, "0"c) _
                         & "," & Hex(reg.RegisterValue).PadLeft(2, "0"c) _
-                        & "," & reg.ParentPeripheralName.ToString _
+                        & "," & reg.ParentPeripheralName _
                         & "," & reg.Name
             strSB.AppendLine(strData)
             i += 1
@@ -360,10 +360,12 @@ Public Class clsDump
             Dim lstAddDat As New Dictionary(Of Long, Integer)
             For intLine As Integer = 0 To lstFile.Count - 1
                 If lstFile(intLine).ToString.StartsWith(";") Or lstFile(intLine).ToString.StartsWith("#") Then Continue For
-                ' These words match the CSV header and both VI header rows.
-                If lstFile(intLine).ToUpper.Contains("ADDRESS") Or
-                    lstFile(intLine).ToUpper.Contains("PMIC") Or
-                    lstFile(intLine).ToUpper.Contains("STRING") Then Continue For
+                ' These words match the CSV header and both VI header rows. They are looked for ahead
+                ' of the register name (VI column 3), since names such as PMIC_COST_SAVING hold them.
+                Dim strHead As String = String.Join(",", lstFile(intLine).Split(","c).Take(3)).ToUpper
+                If strHead.Contains("ADDRESS") Or
+                    strHead.Contains("PMIC") Or
+                    strHead.Contains("STRING") Then Continue For
 
                 'Some file formats have a row count which I ignore
                 arrData = lstFile(intLine).ToString.Split(","c)
@@ -448,10 +450,12 @@ Public Class clsDump
             For intLine As Integer = 0 To lstFile.Count - 1
                 If lstFile(intLine).ToString.StartsWith(";") Or
                     lstFile(intLine).ToString.StartsWith("#") Then Continue For
-                ' These words match the header written by SaveIPCat.
-                If lstFile(intLine).ToUpper.Contains("REGISTER") Or
-                    lstFile(intLine).ToUpper.Contains("ACCESS") Or
-                    lstFile(intLine).ToUpper.Contains("RESET") Then Continue For
+                ' These words match the header written by SaveIPCat. They are looked for after the
+                ' register name (column 0), since names such as PERPH_RESET_CTL1 hold them.
+                Dim strHead As String = lstFile(intLine).ToUpper
+                If strHead.Contains("REGISTER") Or
+                    strHead.Contains("ACCESS") Or
+                    strHead.Contains("RESET") Then Continue For
 
                 'Some file formats have a row count which I ignore
                 arrData = lstFile(intLine).ToString.Split(","c)

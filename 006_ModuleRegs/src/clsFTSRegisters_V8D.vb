@@ -27,4 +27,9 @@ Partial Public Class clsFTSRegisters_V8D
         End Set
     End Property
 
+    Private Function GetRegisters() As List(Of IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters("FTS", CInt(clsFTSGlobals_V8D.FTS_Count), clsFTSGlobals_V8D.ModuleBaseAddress)
+    End Function
+
 End Class

@@ -28,4 +28,9 @@ Partial Public Class clsFTSRegisters_V8F
             _lstRegisters = value
         End Set
     End Property
+    Private Function GetRegisters() As List(Of IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters("FTS", CInt(clsFTSGlobals_V8F.FTS_Count), clsFTSGlobals_V8F.ModuleBaseAddress)
+    End Function
+
 End Class

@@ -34,4 +34,9 @@ Partial Public Class clsFTSRegisters_V8G
         End Set
     End Property
 
+    Private Function GetRegisters() As List(Of IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters("FTS", CInt(clsFTSGlobals_V8G.FTS_Count), clsFTSGlobals_V8G.ModuleBaseAddress)
+    End Function
+
 End Class

@@ -36,4 +36,9 @@ Partial Public Class clsFTSRegisters_V8I
     End Property
 
 
+    Private Function GetRegisters() As List(Of IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters("FTS", CInt(clsFTSGlobals_V8I.FTS_Count), clsFTSGlobals_V8I.ModuleBaseAddress)
+    End Function
+
 End Class

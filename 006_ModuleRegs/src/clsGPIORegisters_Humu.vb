@@ -32,4 +32,9 @@ Partial Public Class clsGPIORegisters_Humu
         End Set
     End Property
 
+    Private Function GetRegisters() As List(Of BadgerInterfaces.Interfaces.IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters("GPIO", CInt(clsGPIOGlobals_Humu.GPIO_Count), clsGPIOGlobals_Humu.ModuleBaseAddress)
+    End Function
+
 End Class

@@ -39,4 +39,9 @@ Partial Public Class clsHapticsRegisters
     End Property
 
 
+    Private Function GetRegisters() As List(Of IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters({"HAPTICS_CFG", "HAPTICS_PATTERN", "HAPTICS_BOOST"}, {&HF000L, &HF100L, &HF200L})
+    End Function
+
 End Class

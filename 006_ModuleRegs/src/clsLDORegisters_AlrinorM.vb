@@ -34,4 +34,9 @@ Partial Public Class clsLDORegisters_AlrinorM
         End Set
     End Property
 
+    Private Shared Function GetRegisters() As List(Of IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters("LDO", CInt(clsLDOGlobals_AlrinorM.LDO_Count), clsLDOGlobals_AlrinorM.ModuleBaseAddress)
+    End Function
+
 End Class

@@ -27,4 +27,9 @@ Partial Public Class clsLDORegisters_AlrinorN
         End Set
     End Property
 
+    Private Function GetRegisters() As List(Of BadgerInterfaces.Interfaces.IBadgerRegister)
+        ' Placeholder map: the tree holds no register data for this module.
+        Return clsPlaceholderRegisters.GetRegisters("LDO", CInt(clsLDOGlobals_AlrinorN.LDO_Count), clsLDOGlobals_AlrinorN.ModuleBaseAddress)
+    End Function
+
 End Class

@@ -26,4 +26,10 @@ Partial Public Class clsLDORegisters_Humu
         End Set
     End Property
 
+    Private Function GetRegisters() As List(Of Interfaces.IBadgerRegister)
+        Dim x As New clsLDORegisters
+
+        Return x.GetLDORegisters
+    End Function
+
 End Class

@@ -24,4 +24,10 @@ Partial Public Class clsLDORegisters_NaloL
         End Set
     End Property
 
+    Private Function GetRegisters() As List(Of IBadgerRegister)
+        Dim x As New clsLDORegisters
+
+        Return x.GetLDORegisters
+    End Function
+
 End Class

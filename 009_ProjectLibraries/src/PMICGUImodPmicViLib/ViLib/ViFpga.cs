@@ -3,8 +3,8 @@ using System;
 namespace PMICGUImodPmicViLib.ViLib
 {
     /// <summary>
-    /// Same behaviour as PmicViLibBase.ViLib.ViFpga, in another namespace and without the 16-bit
-    /// register address option.
+    /// The calls of PmicViLibBase.ViLib.ViFpga, in another namespace and without the 16-bit
+    /// register address option. Used by nothing: it only logs and returns fixed values.
     /// </summary>
     public class ViFpga
     {
