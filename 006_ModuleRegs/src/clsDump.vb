@@ -212,7 +212,7 @@ Public Class clsDump
         End If
         'Now add the header
         strData = "Register, Address, Access, Reset Value, Read Value"
-        ' The reader skips this header because it contains "REGISTER".
+        ' The reader skips this header because it contains "ACCESS" after its first column.
         strSB.AppendLine(strData)
 
 
@@ -452,7 +452,7 @@ Public Class clsDump
                     lstFile(intLine).ToString.StartsWith("#") Then Continue For
                 ' These words match the header written by SaveIPCat. They are looked for after the
                 ' register name (column 0), since names such as PERPH_RESET_CTL1 hold them.
-                Dim strHead As String = lstFile(intLine).ToUpper
+                Dim strHead As String = lstFile(intLine).Substring(lstFile(intLine).IndexOf(","c) + 1).ToUpper
                 If strHead.Contains("REGISTER") Or
                     strHead.Contains("ACCESS") Or
                     strHead.Contains("RESET") Then Continue For

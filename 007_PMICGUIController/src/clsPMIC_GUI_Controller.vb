@@ -554,6 +554,9 @@ Public Class clsPMIC_GUI_Controller
                 Case "frmBoB2".ToUpper : blnModuleFormLoaded = clsBoBGlobals2.gblnIsModuleFormLoaded
                     objRegUpdates = objRegUpdatesBoB2
 
+                Case "frmUSBPHY".ToUpper : blnModuleFormLoaded = clsUSBPHYGlobals.gblnIsModuleFormLoaded
+                    objRegUpdates = objRegUpdatesUSBPHY
+
                 Case "frmFTS_V8D".ToUpper : blnModuleFormLoaded = clsFTSGlobals_V8D.gblnIsModuleFormLoaded
                     objRegUpdates = objRegUpdatesFTS_V8D
 

@@ -366,6 +366,7 @@ Public Class clsBadgerIF
                 Return _ControlName
             End Get
             Set(ByVal Value As String)
+                _ControlName = Value
             End Set
         End Property
 

@@ -709,6 +709,14 @@ Public Class clsBadgerMain
                 BadgerMainFTS_V8F = Nothing
             Case "frmLDO_V8F".ToUpper
                 BadgerMainLDO_V8F = Nothing
+            Case "frmFTS_V8G".ToUpper
+                BadgerMainFTS_V8G = Nothing
+            Case "frmLDO_V8G".ToUpper
+                BadgerMainLDO_V8G = Nothing
+            Case "frmFTS_V8I".ToUpper
+                BadgerMainFTS_V8I = Nothing
+            Case "frmLDO_V8I".ToUpper
+                BadgerMainLDO_V8I = Nothing
 
             Case "frmLDO_NaloK".ToUpper
                 BadgerMainLDO_NaloK = Nothing
@@ -849,7 +857,7 @@ Public Class clsBadgerMain
         For Each x In lst
             Dim b As Integer = x.StartingBit
             lastBit = b
-            Do While a > 0
+            Do While a >= 0
                 If a <> b Then
                     c = c & a
                     a -= 1
@@ -861,9 +869,10 @@ Public Class clsBadgerMain
                 End If
             Loop
         Next
-        If a = 0 Then
+        Do While a >= 0
             c = c & a
-        End If
+            a -= 1
+        Loop
 
         Return c
     End Function
@@ -1204,7 +1213,7 @@ Public Class clsBadgerMain
                                     Select Case c2.Name
                                         Case "grpStatusNoTab", "grpStatusNoTab1", "grpStatusNoTab2", "grpStatusNoTab3",
                                          "pnlStatus", "pnlStatus2", "pnlStatus3"
-                                            B = Me.GetBadgerStatusControls(ctrl)
+                                            B = Me.GetBadgerStatusControls(c2)
 
 
                                             For Each x In B
@@ -1220,7 +1229,7 @@ Public Class clsBadgerMain
                                     Select Case c2.GetType.Name.ToUpper
 
                                         Case "ctlGPIO".ToUpper, "ctlLDO".ToUpper, "ctlFTS".ToUpper, "ctlHF".ToUpper
-                                            B = Me.GetBadgerStatusControls(ctrl)
+                                            B = Me.GetBadgerStatusControls(c2)
 
                                             For Each x In B
                                                 lst.Add(x)
@@ -1425,6 +1434,11 @@ Public Class clsBadgerMain
 
     Private Function GetChildControlStatus(ctlChild As Control, intReg As Integer, bytSBit As Byte, bytNumBits As Byte) As Control
 
+        Dim ctlCheck As Control = ScanBadgerContainer(ctlChild, intReg, bytSBit, bytNumBits, CType(0, BadgerInterfaces.Interfaces.BadgerRegisterTypes))
+        If ctlCheck IsNot Nothing Then
+            Return ctlCheck
+        End If
+
         'can have mulliple levels of child controls
         If ctlChild.HasChildren Then
             For Each cc1 As Control In ctlChild.Controls
@@ -1534,6 +1548,7 @@ Public Class clsBadgerMain
 
             bitSet.StartingBit = ctrl.GetType.GetProperty("StartingBit").GetValue(ctrl)
             bitSet.PartFamily = ctrl.GetType.GetProperty("PartFamilyList").GetValue(ctrl)
+            bitSet.ControlType = strType
 
             Return bitSet
         Catch ex As Exception
