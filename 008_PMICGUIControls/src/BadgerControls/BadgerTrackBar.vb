@@ -159,7 +159,28 @@ Public Class BadgerTrackBar
     ''' decides what is written.
     ''' </summary>
     Protected Overrides Sub OnValueChanged(e As EventArgs)
+        _blnInOnValueChanged = True
         MyBase.OnValueChanged(e)
+        _blnInOnValueChanged = False
+        Dim PMICController As clsPMIC_GUI_Controller = clsPMIC_GUI_Controller.GetPMICGUIController()
+        PMICController.UIControlChange(FindForm, _lngRegister, _bytStartingBit, _bytNumOfBits, _bytSettingIndex)
+    End Sub
+
+    Private _blnInOnValueChanged As Boolean
+
+    ''' <summary>
+    ''' Mono's TrackBar raises ValueChanged without calling OnValueChanged. This handler is added
+    ''' once the control has a handle, so after the host's handlers, and writes only when the event
+    ''' was raised outside OnValueChanged.
+    ''' </summary>
+    Protected Overrides Sub OnHandleCreated(e As EventArgs)
+        MyBase.OnHandleCreated(e)
+        RemoveHandler ValueChanged, AddressOf ValueChangedWithoutOnValueChanged
+        AddHandler ValueChanged, AddressOf ValueChangedWithoutOnValueChanged
+    End Sub
+
+    Private Sub ValueChangedWithoutOnValueChanged(sender As Object, e As EventArgs)
+        If _blnInOnValueChanged Then Exit Sub
         Dim PMICController As clsPMIC_GUI_Controller = clsPMIC_GUI_Controller.GetPMICGUIController()
         PMICController.UIControlChange(FindForm, _lngRegister, _bytStartingBit, _bytNumOfBits, _bytSettingIndex)
     End Sub
