@@ -27,18 +27,10 @@ Public Class clsPlaceholderRegisters
     ''' </summary>
     Public Shared Function GetRegisters(ByVal strNames() As String, ByVal lngBases() As Long) As List(Of IBadgerRegister)
         Dim lstRegisters As New List(Of IBadgerRegister)
+        Dim objRegisterType As New PMICGUI_Common_Library.BadgerRegisterType
         For intPeripheral As Integer = 0 To strNames.Length - 1
             For intOffset As Integer = &H0 To &HFF
-                Dim brtType As BadgerRegisterTypes
-                Select Case intOffset
-                    Case &H0 To &HF : brtType = BadgerRegisterTypes.Common
-                    Case &H10 To &H1F : brtType = BadgerRegisterTypes.IntRt
-                    Case &H20 To &H3F : brtType = BadgerRegisterTypes.Periph_Rst
-                    Case &H40 To &H4F : brtType = BadgerRegisterTypes.Pmic_Array
-                    Case &H50 To &HDF : brtType = BadgerRegisterTypes.Pmic_Ctrl
-                    Case &HE0 To &HEF : brtType = BadgerRegisterTypes.Pmic_Dbg_Ctrl
-                    Case Else : brtType = BadgerRegisterTypes.Pmic_Trim
-                End Select
+                Dim brtType As BadgerRegisterTypes = objRegisterType.GetRegisterTypeFromAddress(intOffset)
                 lstRegisters.Add(New BadgerRegister With {.ParentPeripheralName = strNames(intPeripheral), .No_Doc = False,
                     .Name = strNames(intPeripheral) & "_" & Hex(intOffset).PadLeft(2, "0"c), .Attributes = "",
                     .BitsUsedMask = &HFF, .ReadMask = &HFF, .WriteMask = &HFF, .FullAddress = lngBases(intPeripheral) + intOffset,
