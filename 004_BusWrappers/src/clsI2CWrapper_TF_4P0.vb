@@ -24,8 +24,6 @@ Partial Public Class clsI2CWrapper_TF_4P0
     ''' </summary>
     Private Shared _objTF4P0_RegAccess As ProjectLibraries.Interfaces.Common.IRegisterAccess
     Private SRAM_WORD_SIZE As Integer = 2           '2 bytes per word
-    Private _Read_Error As Boolean
-    Private _Write_Error As Boolean
 #End Region
 #Region "UseSPMII2CSyncLock (Fab3)"
     ''' <summary>
@@ -83,17 +81,17 @@ Partial Public Class clsI2CWrapper_TF_4P0
 #End Region
 #Region "TF Bus Functions"
     ''' <summary>
-    ''' The register access reports no error status, so these stay False.
+    ''' The register access reports no error status, so these are always False.
     ''' </summary>
     Public ReadOnly Property ReadError As Boolean Implements CommunicationProtocol.ReadError
         Get
-            Return _Read_Error
+            Return False
         End Get
     End Property
 
     Public ReadOnly Property WriteError As Boolean Implements CommunicationProtocol.WriteError
         Get
-            Return _Write_Error
+            Return False
         End Get
     End Property
 

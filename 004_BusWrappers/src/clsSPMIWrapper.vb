@@ -6,8 +6,6 @@ Partial Public Class clsSPMIWrapper
     Dim _SlaveAddress As Integer = 0
     Private Shared objSPMIWrapper As clsSPMIWrapper
     Private objSPMI As SPMIDongle.clsSPMI
-    Private _Read_Error As Boolean
-    Private _Write_Error As Boolean
 
     ''' <summary>
     ''' The flag is Shared, so setting it through any reference changes locking for every caller in
@@ -62,17 +60,17 @@ Partial Public Class clsSPMIWrapper
     End Function
 
     ''' <summary>
-    ''' The USB dongle reports no error status, so these stay False.
+    ''' The USB dongle reports no error status, so these are always False.
     ''' </summary>
     Public ReadOnly Property ReadError As Boolean Implements CommunicationProtocol.ReadError
         Get
-            Return _Read_Error
+            Return False
         End Get
     End Property
 
     Public ReadOnly Property WriteError As Boolean Implements CommunicationProtocol.WriteError
         Get
-            Return _Write_Error
+            Return False
         End Get
     End Property
 

@@ -11,8 +11,6 @@ Partial Public Class clsSPMIWrapper_TF_4P0
     Private Shared objSPMIWrapper As clsSPMIWrapper_TF_4P0
     Private Shared _objTF4P0_RegAccess As IRegisterAccess
     Private SRAM_WORD_SIZE As Integer = 2 'BPM Terrain Fury
-    Private _Read_Error As Boolean
-    Private _Write_Error As Boolean
     Public Property UseSPMII2CSyncLock As Boolean Implements CommunicationProtocol.UseSPMII2CSyncLock
         Get
             Return _UseSPMII2CSyncLock
@@ -59,17 +57,17 @@ Partial Public Class clsSPMIWrapper_TF_4P0
     End Function
 
     ''' <summary>
-    ''' The register access reports no error status, so these stay False.
+    ''' The register access reports no error status, so these are always False.
     ''' </summary>
     Public ReadOnly Property ReadError As Boolean Implements CommunicationProtocol.ReadError
         Get
-            Return _Read_Error
+            Return False
         End Get
     End Property
 
     Public ReadOnly Property WriteError As Boolean Implements CommunicationProtocol.WriteError
         Get
-            Return _Write_Error
+            Return False
         End Get
     End Property
 
