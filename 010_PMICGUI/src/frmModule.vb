@@ -17,6 +17,7 @@ Public Class frmModule
     Implements IPMICGUI_Form, clsBadgerIF.IPMICGUI_Form_Dict
 
     Private _lstRegs As List(Of IBadgerRegister)
+    Private _objUpdates As clsRegisterUpdates
     Private _setLoaded As Action(Of Boolean)
     Private ReadOnly _dictGrid As New Dictionary(Of Long, Integer)
     Private ReadOnly _dictProps As New Dictionary(Of String, clsBadgerIF.IBadgerControlProps)
@@ -57,6 +58,7 @@ Public Class frmModule
         Size = New Size(940, 600)
         _lstRegs = GetModuleRegisters(strFormName, _setLoaded)
         If _lstRegs Is Nothing Then Throw New ArgumentException("Unknown module form: " & strFormName)
+        _objUpdates = New clsRegisterUpdates(_lstRegs)
 
         ' Column 0 holds the bare hex address the controller reads back; DictGrid points each
         ' address at its first row.
@@ -222,8 +224,7 @@ Public Class frmModule
     ''' The field runs down from its starting bit: (7, 2) is bits 7:6.
     ''' </summary>
     Private Function GetField(lngRegister As Long, bytStartingBit As Byte, bytNumOfBits As Byte) As Integer
-        Dim reg As IBadgerRegister = _lstRegs.Find(Function(r) r.FullAddress = lngRegister)
-        Return (reg.RegisterValue >> (bytStartingBit + 1 - bytNumOfBits)) And ((1 << bytNumOfBits) - 1)
+        Return (_objUpdates.GetBadgerRegisterValueFromAddress(lngRegister) >> (bytStartingBit + 1 - bytNumOfBits)) And ((1 << bytNumOfBits) - 1)
     End Function
 
     ''' <summary>
@@ -264,9 +265,8 @@ Public Class frmModule
     ''' </summary>
     Public Sub LoadDump(strFileName As String)
         Dim objDump As New clsDump
-        Dim objUpdates As New clsRegisterUpdates(_lstRegs)
         For Each kv In objDump.LoadFile(strFileName, objDump.FindDumpFileType(strFileName))
-            If kv.Value >= 0 Then objUpdates.UpdateBadgerRegister(kv.Key, kv.Value)
+            If kv.Value >= 0 Then _objUpdates.UpdateBadgerRegister(kv.Key, kv.Value)
         Next
         ShowRegisters()
     End Sub
