@@ -401,10 +401,12 @@ Partial Public Class clsSPMIWrapper
             Dim lstCodeArray As List(Of List(Of Integer)) = objSequencerIF.ReturnCode
             Dim lstCommands As List(Of String) = objSequencerIF.InputCommands
             For x As Integer = 0 To objSequencerIF.ResultCommands.Count - 1
-                Dim strCommand() As String = objSequencerIF.ResultCommands(x).Split("=")
-                ' Each result line is "command=fields". It is used only when the text before "="
-                ' matches the input line at the same index. Callers must not assume the returned
-                ' list has one entry per input.
+                Dim intSplit As Integer = objSequencerIF.ResultCommands(x).LastIndexOf("=")
+                Dim strCommand() As String = {objSequencerIF.ResultCommands(x).Remove(intSplit), objSequencerIF.ResultCommands(x).Substring(intSplit + 1)}
+                ' Each result line is "command=fields"; the command may hold "=" itself, so the
+                ' fields follow the last "=". It is used only when the text before that "=" matches
+                ' the input line at the same index. Callers must not assume the returned list has one
+                ' entry per input.
                 If lstInput(x).ToString.Trim = strCommand(0).ToString.Trim Then
                     Dim lstCommandData() As String = strCommand(1).Split(CChar(","))
                     ' Only command codes 240 and 242 carry read-back data. Every other command

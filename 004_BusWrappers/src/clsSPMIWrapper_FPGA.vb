@@ -440,10 +440,11 @@ Partial Public Class clsSPMIWrapper_FPGA
 
             For iter = 0 To SeqIFObj.ResultCommands.Count - 1
 
-                Dim strArchitectureWriteCmd() As String = SeqIFObj.ResultCommands(iter).Split("=")
+                Dim intSplit As Integer = SeqIFObj.ResultCommands(iter).LastIndexOf("=")
+                Dim strArchitectureWriteCmd() As String = {SeqIFObj.ResultCommands(iter).Remove(intSplit), SeqIFObj.ResultCommands(iter).Substring(intSplit + 1)}
 
-                ' A result is converted only when its key before "=" matches the trimmed input
-                ' line. Unmatched lines add nothing, so lstArch can be shorter than lstInput.
+                ' A result is converted only when its key before the last "=" matches the trimmed
+                ' input line. Unmatched lines add nothing, so lstArch can be shorter than lstInput.
                 If lstInput(iter).ToString().Trim() = strArchitectureWriteCmd(0).ToString().Trim() Then
                     Dim strCmd() As String = strArchitectureWriteCmd(1).Split(",")
 

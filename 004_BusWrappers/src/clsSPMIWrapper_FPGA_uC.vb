@@ -550,8 +550,10 @@ Public Class clsSPMIWrapper_FPGA_uC
             Dim lstSPMIData = seq.ReturnCode
             Dim lstCommands = seq.InputCommands
             For index As Integer = 0 To seq.ResultCommands.Count - 1
-                ' Each result line has the form "name=f0,f1,...". The fields are decimal text.
-                Dim strCommands() As String = seq.ResultCommands(index).Split("=")
+                ' Each result line has the form "name=f0,f1,...", where the name may hold "=" and
+                ' the fields, decimal text, follow the last "=".
+                Dim intSplit As Integer = seq.ResultCommands(index).LastIndexOf("=")
+                Dim strCommands() As String = {seq.ResultCommands(index).Remove(intSplit), seq.ResultCommands(index).Substring(intSplit + 1)}
                 If lstInput(index).ToString.Trim = strCommands(0).ToString.Trim Then
                     Dim strData() As String = strCommands(1).Split(",")
                     Select Case Convert.ToInt16(strData(0), 10)

@@ -275,7 +275,7 @@ Public Class frmModule
     ''' Runs a text file of sequencer commands through the bus and shows the values it read.
     ''' </summary>
     Public Function RunScript(strFileName As String) As List(Of Long)
-        Dim lstValues As List(Of Long) = Bus.Seq_Run(IO.File.ReadAllLines(strFileName).ToList)
+        Dim lstValues As List(Of Long) = If(Bus.Seq_Run(IO.File.ReadAllLines(strFileName).ToList), New List(Of Long))
         lblScript.Text = "Script read: " & String.Join(", ", lstValues.Select(Function(v) Hex(v)))
         Return lstValues
     End Function

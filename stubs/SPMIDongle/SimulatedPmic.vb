@@ -79,13 +79,15 @@ Friend NotInheritable Class SimulatedPmic
             ' The "2" opcodes address the second SPMI bus. Packed commands carry
             ' (read)<<27 | SID<<20 | address<<4 | (count-1) in their bytes 1 to 4.
             Dim bus As Integer = If(c = &HFC OrElse c = &HFD OrElse c = &HE7 OrElse c = &HE9, 1, 0)
-            Dim word As Long = code(pos + 1) Or (CLng(code(pos + 2)) << 8) Or (CLng(code(pos + 3)) << 16) Or (CLng(code(pos + 4)) << 24)
-            Dim sid As Integer = CInt((word >> 20) And &HF)
-            Dim address As Integer = CInt((word >> 4) And &HFFFF)
+            Dim sid As Integer, address As Integer
             Select Case c
                 Case &HF2, &HF3
                     sid = code(pos + 1)
                     address = (code(pos + 2) << 8) Or code(pos + 3)
+                Case &HF0, &HFC, &HF1, &HFD, &HE6 To &HE9
+                    Dim word As Long = code(pos + 1) Or (CLng(code(pos + 2)) << 8) Or (CLng(code(pos + 3)) << 16) Or (CLng(code(pos + 4)) << 24)
+                    sid = CInt((word >> 20) And &HF)
+                    address = CInt((word >> 4) And &HFFFF)
             End Select
 
             Select Case c

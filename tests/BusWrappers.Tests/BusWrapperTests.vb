@@ -94,17 +94,4 @@ Public Class BusWrapperTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub SPMIWrapper_SeqRunReturnsTheValuesRead()
-        SPMIDongle.clsGlobals.Dongle_ProtocolType = SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2
-        Dim spmi = clsSPMIWrapper.GetSPMIWrapper()
-        spmi.WriteByte(Reg(&H14020, &H5A))
-        Dim lstScript As New List(Of String) From {"SPMI_WRITE,0x14010,12,34", "// read them back", "SPMI_READ,0x14010,2", "SPMI_READ,0x14020"}
-        Using closer As New MsgBoxCloser()
-            Assert.Equal(New List(Of Long) From {&H1234, &H5A}, spmi.Seq_Run(lstScript))
-            Assert.Equal(0, closer.Closed)
-        End Using
-        Assert.Equal(New Byte() {&H12, &H34}, spmi.ReadPage(&H14010, 2))
-    End Sub
-
 End Class

@@ -191,18 +191,27 @@ Public Class ModuleFormTests
     <Fact>
     Public Sub RunScript_ReturnsTheValuesTheScriptReads()
         Dim frm = Open("frmRGB")
+        Dim frmTF = Open("frmRGB", "tf_spmi")
         Using tmp As New TempFolder()
             Try
-                Dim strAddress = "0x" & Hex(frm.trkLevel.Register).PadLeft(6, "0"c)
+                Dim lngAddress = frm.trkLevel.Register
+                Dim strAddress = "0x" & Hex(lngAddress).PadLeft(6, "0"c)
                 Dim strPath = IO.Path.Combine(tmp.Path, "script.txt")
-                IO.File.WriteAllLines(strPath, {"SPMI_WRITE," & strAddress & ",3C,4D", "SPMI_READ," & strAddress, "SPMI_READ," & strAddress & ",2"})
+                ' A comment holding "=" on a read and on a line of its own; a last wait.
+                IO.File.WriteAllLines(strPath, {"SPMI_WRITE," & strAddress & ",3C,4D", "SPMI_READ," & strAddress & " // EN_CTL=3C",
+                                                "// EN_CTL=1 enables", "SPMI_READ," & strAddress & ",2", "DELAY_MS,10"})
 
                 Dim lstValues = frm.RunScript(strPath)
 
                 Assert.Equal({&H3CL, &H3C4DL}, lstValues)
                 Assert.Equal("Script read: 3C, 3C4D", frm.lblScript.Text)
+                Assert.Equal(New Byte() {&H3C, &H4D}, frm.Bus.ReadPage(lngAddress, 2))
+                ' The TF board has no sequencer: the script reads nothing.
+                Assert.Empty(frmTF.RunScript(strPath))
+                Assert.Equal("Script read: ", frmTF.lblScript.Text)
             Finally
                 frm.Close()
+                frmTF.Close()
             End Try
         End Using
     End Sub
