@@ -6,9 +6,6 @@ Imports BadgerInterfaces.Interfaces
 ''' </summary>
 Public Class clsFTSRegisters
 
-    Public Sub New()
-    End Sub
-
     Public Function GetRegisters() As List(Of IBadgerRegister)
         ' Placeholder map: the tree holds no register data for this module.
         Return clsPlaceholderRegisters.GetRegisters("FTS", CInt(clsFTSGlobals_V6F.FTS_Count), clsFTSGlobals_V6F.ModuleBaseAddress)

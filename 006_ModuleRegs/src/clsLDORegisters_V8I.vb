@@ -101,7 +101,7 @@ Public Class clsLDORegisters_V8I
             ' offset. For example, LDO02 STATUS1 is &HC100 + &H100 + &H08 = &HC208.
             .FullAddress = &HC100
             ' The access type and the masks go together throughout. R has WriteMask zero. RW has
-            ' WriteMask equal to BitsUsedMask. W has BitsUsedMask and ReadMask zero with only
+            ' WriteMask equal to BitsUsedMask. C has BitsUsedMask and ReadMask zero with only
             ' WriteMask set. Change the attribute and the masks in step.
             .ReadWriteAttribute = AccessType.R
             ' The group letter only advances as the address rises. A covers offsets &H00-&H0C, B

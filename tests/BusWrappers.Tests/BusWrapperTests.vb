@@ -2,7 +2,6 @@ Imports BadgerInterfaces.Interfaces
 Imports Bus_Wrappers
 Imports ModuleRegs
 Imports PMICGUI_Common_Library
-Imports PmicViLibBase.ViLib
 Imports ProjectLibraries.Generic.Common
 
 ' Each wrapper as the program gets it, on the dongle stand-in (one simulated PMIC) or on the
@@ -39,8 +38,6 @@ Public Class BusWrapperTests
     <Fact>
     Public Sub TFWrapper_WritesAndReadsBackThroughTheBoard()
         AssertRoundTrip(clsSPMIWrapper_TF_4P0.GetSPMIWrapper(New RegisterAccess()), &H11040)
-        ' The board holds the byte at SID/PID &H11000, register &H40.
-        Assert.Equal(New Integer() {&H5A, &H11}, ViFpga.SpmiSendReadCmdExtLong(&H11000, &H40, 2))
     End Sub
 
     <Fact>

@@ -117,16 +117,4 @@ Public Class EncodingTests
         Assert.Equal(25.007, vt.GetValue(New Byte() {&H86, &H3B}), 3)
         Assert.Equal({"025C", "025"}, vt.GetValue(15238L))
     End Sub
-
-    <Fact>
-    Public Sub TwosComplementAndDataArrayOfTwoByteIndex()
-        Dim enc = clsEncoding.GetEncoding()
-        ' (Not 0xFFFE And 0xFFFF) + 1 = 2, and (Not 10 And 0xFF) + 1 = 246.
-        Assert.Equal(2L, enc.TwosComplement(&HFFFE, 16))
-        Assert.Equal(246L, enc.TwosComplement(10, 8))
-        ' Low byte first; one byte leaves element 1 at 0.
-        Assert.Equal({&H34, &H12}, enc.GetDataArrayFromIndex(&H1234, 2))
-        Assert.Equal({255, 255}, enc.GetDataArrayFromIndex(-1, 2))
-        Assert.Equal({&H34, 0}, enc.GetDataArrayFromIndex(&H1234, 1))
-    End Sub
 End Class

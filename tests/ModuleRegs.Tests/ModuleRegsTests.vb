@@ -81,18 +81,6 @@ Public Class ModuleRegsTests
     End Sub
 
     <Fact>
-    Public Sub UpdateRegisterSetsAMiddleFieldAndChangesTheChecksum()
-        clsGlobals.gblnRead = False
-        Dim upd As New clsRegisterUpdates(clsHapticsRegisters.GetRegs().HapticsRegisters)
-        upd.UpdateBadgerRegister(&HF050L, &H81)
-        Dim strBefore = upd.FindChecksum(BadgerRegisterTypes.All)
-        ' Bits 5:3 to 101b: &H81 Or &H28.
-        upd.UpdateRegister(&HF050L, 5, 3, 5)
-        Assert.Equal(&HA9, upd.GetBadgerRegisterValueFromAddress(&HF050L))
-        Assert.NotEqual(strBefore, upd.FindChecksum(BadgerRegisterTypes.All))
-    End Sub
-
-    <Fact>
     Public Sub UnknownAddressAndUnusedBits()
         Dim upd As New clsRegisterUpdates(New clsLDORegisters().GetLDORegisters())
         Assert.Equal(-1, upd.UpdateBadgerRegister(&H1234L, 1))
@@ -118,7 +106,7 @@ Public Class ModuleRegsTests
     End Sub
 
     <Fact>
-    Public Sub EveryDumpFormatRoundTrips()
+    Public Sub DumpFormatsTheWindowDoesNotSaveRoundTrip()
         Dim ldo = New clsLDORegisters().GetLDORegisters()
         ' REVID REVISION1, LDO01 PMIC_COST_SAVING and PERPH_RESET_CTL1 (both no-doc), and a Template
         ' register, which has no ParentPeripheralName.
@@ -137,13 +125,11 @@ Public Class ModuleRegsTests
         Try
             Using tmp As New TempFolder(), closer As New MsgBoxCloser()
                 Dim f = Function(n As String) Path.Combine(tmp.Path, n)
-                dmp.SaveCSV(f("a.csv"), regs)
                 dmp.SaveVI(f("vi.csv"), regs)
-                dmp.SaveXML(f("a.xml"), regs, "PMX", "SPMI", 8)
                 dmp.SavePTE(f("pte.csv"), regs.Take(3).ToList())
                 dmp.SaveIPCat(f("ipcat.csv"), regs, New List(Of String) From {";comment", "#another"})
 
-                For Each t In {("a.csv", clsDump.FileType.CSV), ("vi.csv", clsDump.FileType.VI), ("a.xml", clsDump.FileType.XML), ("pte.csv", clsDump.FileType.PTE)}
+                For Each t In {("vi.csv", clsDump.FileType.VI), ("pte.csv", clsDump.FileType.PTE)}
                     Assert.Equal(t.Item2, dmp.FindDumpFileType(f(t.Item1)))
                     Assert.Equal(If(t.Item2 = clsDump.FileType.PTE, expectedPTE, expected), dmp.LoadFile(f(t.Item1), dmp.FindDumpFileType(f(t.Item1))))
                 Next

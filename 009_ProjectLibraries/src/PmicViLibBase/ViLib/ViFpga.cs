@@ -6,12 +6,11 @@ namespace PmicViLibBase.ViLib
     /// <summary>
     /// Stands in for the TF 4.0 board's API. One simulated PMIC serves the whole process: SPMI
     /// registers by full address (lngA, the SID/PID part with a zero low byte, plus the register
-    /// intB) and I2C registers by bus, slave and register. Each holds a byte, 0 until written.
+    /// intB), each a byte, 0 until written.
     /// </summary>
     public class ViFpga
     {
         private static readonly Dictionary<Int64, Int32> dictSpmiRegs = new Dictionary<Int64, Int32>();
-        private static readonly Dictionary<Tuple<Int32, Int32, Int32>, Int32> dictI2CRegs = new Dictionary<Tuple<Int32, Int32, Int32>, Int32>();
         private static readonly object oRegsLock = new object();
 
         private static Int32 ReadSpmi(Int64 lngAddress)
@@ -20,15 +19,6 @@ namespace PmicViLibBase.ViLib
             lock (oRegsLock)
             {
                 return dictSpmiRegs.TryGetValue(lngAddress, out intValue) ? intValue : 0;
-            }
-        }
-
-        private static Int32 ReadI2C(Int32 eBusSel, Int32 iSlaveAddr, Int32 iRegAddr)
-        {
-            Int32 intValue;
-            lock (oRegsLock)
-            {
-                return dictI2CRegs.TryGetValue(Tuple.Create(eBusSel, iSlaveAddr, iRegAddr), out intValue) ? intValue : 0;
             }
         }
 
@@ -68,42 +58,30 @@ namespace PmicViLibBase.ViLib
         public static void I2CExtCtrlWriteByte(Int32 iSlaveAddr, Int32 iRegAddr, Int32 iRegData, Int32 eBusSel, bool bIs16BitRegAddr = false)
         {
             System.Diagnostics.Debug.Write(iSlaveAddr.ToString("X") + ", " + iRegAddr.ToString("X") + ", " + iRegData.ToString("X"));
-            lock (oRegsLock)
-            {
-                dictI2CRegs[Tuple.Create(eBusSel, iSlaveAddr, iRegAddr)] = iRegData & 0xFF;
-            }
         }
 
         /// <summary>
-        /// Returns the byte last written to that slave, register and bus (0 until written), and
-        /// logs nothing.
+        /// Returns 0 for every slave, register and bus, and logs nothing.
         /// </summary>
         public static Int32 I2CExtCtrlReadByte(Int32 iSlaveAddr, Int32 iRegAddr, Int32 eBusSel, bool bIs16BitRegAddr = false)
         {
-            return ReadI2C(eBusSel, iSlaveAddr, iRegAddr);
+            return 0;
         }
 
         public static void I2CExtCtrlWriteArray(Int32 iSlaveAddr, Int32 iRegAddr, Int32[] iRegDataArray, Int32 eBusSel, bool bIs16BitRegAddr = false)
         {
             // Only the array length is logged, not its contents; a null array throws here.
             System.Diagnostics.Debug.Write(iSlaveAddr.ToString("X") + ", " + iRegAddr.ToString("X") + ", " + iRegDataArray.Length.ToString());
-            lock (oRegsLock)
-            {
-                for (Int32 iCount = 0; iCount <= iRegDataArray.Length - 1; iCount++)
-                {
-                    dictI2CRegs[Tuple.Create(eBusSel, iSlaveAddr, iRegAddr + iCount)] = iRegDataArray[iCount] & 0xFF;
-                }
-            }
         }
 
         public static Int32[] I2CExtCtrlReadArray(Int32 iSlaveAddr, Int32 iRegAddrStart, Int32 iLength, Int32 eBusSel, bool bIs16BitRegAddr = false)
         {
-            // Element i holds register iRegAddrStart + i; zero gives an empty array and a
+            // Element i holds i, so iLength 3 gives {0,1,2}; zero gives an empty array and a
             // negative length throws.
             Int32[] iArray = new Int32[iLength];
             for ( Int32 iCount = 0; iCount <= iArray.Length-1; iCount++) 
             {
-                iArray[iCount] = ReadI2C(eBusSel, iSlaveAddr, iRegAddrStart + iCount);
+                iArray[iCount] = iCount;
             }
             return iArray;
         }
