@@ -257,11 +257,12 @@ Public Class clsSeqIF
     ''' </summary>
     Public Function GenerateCode_LoadFW(ByVal lstInput As List(Of String), intDelayScale As Integer, intDelayValue As Integer) As Integer
 
-        ' _lstInput holds the caller's list itself, not a copy. So this Clear empties the list
-        ' passed on the previous call, and later edits to lstInput by the caller change the result
-        ' labels.
+        ' _lstInput holds a copy of the caller's list. So this Clear empties only this object's
+        ' own list, and later edits to lstInput by the caller do not change the result labels.
         _lstInput.Clear()
-        _lstInput = lstInput
+        _lstInput = New List(Of String)(lstInput)
+        _lstResultCode.Clear()
+        _lstResult.Clear()
 
         Dim numPackets As Integer
         Dim py As Integer
@@ -278,9 +279,8 @@ Public Class clsSeqIF
 
         For intBuffer = 0 To BufferCount - 1
             Dim intByteCount As Integer = _lstInputCode(intBuffer).Count
-            ' Integer division plus one: 59 bytes gives 1 packet, 130 gives 3, and an exact 120
-            ' also gives 3.
-            numPackets = (_lstInputCode(intBuffer).Count \ _BytesPerPacket) + 1
+            ' Rounded up: 59 bytes gives 1 packet, 130 gives 3, and an exact 120 gives 2.
+            numPackets = (_lstInputCode(intBuffer).Count + _BytesPerPacket - 1) \ _BytesPerPacket
             py = Seq_Init_Execute_GetReturnData(intBuffer, numPackets, intByteCount, intDelayScale, intDelayValue)
             ' -100 comes only from ExecuteSeq_GetReturnData finding the state machine at 1
             ' (executing). The dongle is reinitialised and this buffer is retried once. A second
@@ -310,7 +310,7 @@ Public Class clsSeqIF
     ''' Loads one code buffer, runs it and checks the echo. Returns 0 on success, -100 if the
     ''' sequencer was still executing, -1 if the run or the returned data did not check out, and -2
     ''' if a data packet failed to send. If the sequencer could not be initialised it returns the
-    ''' buffer index; an empty buffer is never initialised, so it lands there too.
+    ''' buffer index plus one; an empty buffer is never initialised, so it lands there too.
     ''' </summary>
     Private Function Seq_Init_Execute_GetReturnData(ByVal Index As Integer, ByVal intPacketCount As Integer, ByVal intByteCount As Integer, intDelayScale As Integer, intDelayValue As Integer) As Integer
         Dim py As Integer = -100
@@ -341,7 +341,7 @@ Public Class clsSeqIF
             End If
         Else
             'Firmware Load Error
-            intReturn = Index
+            intReturn = Index + 1
         End If
 
         Return intReturn
@@ -352,12 +352,13 @@ Public Class clsSeqIF
 
         Dim intByteCount As Integer = _lstInputCode(intBuffer).Count
         Dim rem1 As Integer = intByteCount Mod _BytesPerPacket
+        If rem1 = 0 And intByteCount > 0 Then rem1 = _BytesPerPacket
         Dim breaking As Integer = intByteCount - rem1
         Dim py As Integer = 0
         ' Example with 130 code bytes: rem1 = 10 and breaking = 120, so i runs 0, 60, 120. Packets
         ' 1 and 2 go out with 60 bytes and type 255, then packet 3 with 10 bytes and type 170.
-        ' With exactly 120 bytes, the last step takes an empty range and sends nothing, so no
-        ' packet is marked 170.
+        ' With exactly 120 bytes, rem1 is taken as 60 and breaking as 60, so packet 2 carries the
+        ' last 60 bytes and is marked 170.
         For i = 0 To breaking Step _BytesPerPacket
 
             Dim dataList As New List(Of Integer)
@@ -641,7 +642,7 @@ Public Class clsSeqIF
                     End If
 
                     'PERFORM ERROR CHECKING ON DATA
-                    If (value1 > &H10) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > _SPMI_MaxByteCount)) Then
+                    If (value1 > &HF) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > _SPMI_MaxByteCount)) Then
                         MsgBox("Invalid data" & vbCrLf & str, MsgBoxStyle.Critical, "Dongle Sequencer Error")
                         Return -2
                     End If
@@ -649,7 +650,7 @@ Public Class clsSeqIF
                     Dim SPMI_ReadCodeArr() As Integer = {}
                     Dim tempReadCodeList As New List(Of Integer)
                     Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
-                        Case SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2
+                        Case SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2, SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA3
                             If (value4 > _SPMI_MaxByteCount) Then value4 = _SPMI_MaxByteCount
 
                             ' Layout: command byte, the four packed bytes from Get_SPMI_Read_Code,
@@ -745,7 +746,7 @@ Public Class clsSeqIF
                     End If
 
                     'PERFORM ERROR CHECKING ON DATA
-                    If (value1 > &H10) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > &H8S)) Then
+                    If (value1 > &HF) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > &H8S)) Then
                         MsgBox("Invalid data" & vbCrLf & str, MsgBoxStyle.Critical, "Dongle Sequencer Error")
                         Return -2
                     End If
@@ -754,7 +755,7 @@ Public Class clsSeqIF
                     Dim SPMI_ReadCodeArr() As Integer = {}
                     Dim tempReadCodeList As New List(Of Integer)
                     Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
-                        Case SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2
+                        Case SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2, SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA3
                             If (value4 > &H8) Then value4 = &H8
 
                             SPMI_ReadCodeArr = Get_SPMI_Read_Code(value1, value2, value3, value4)
@@ -882,7 +883,7 @@ Public Class clsSeqIF
                     End If
 
                     'PERFORM ERROR CHECKING ON DATA
-                    If (value1 > &H10) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > _SPMI_MaxByteCount)) Then
+                    If (value1 > &HF) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > _SPMI_MaxByteCount)) Then
                         MsgBox("Invalid data" & vbCrLf & str, MsgBoxStyle.Critical, "Dongle Sequencer Error")
                         Return -2
                     End If
@@ -1118,7 +1119,7 @@ Public Class clsSeqIF
                     End If
 
                     'PERFORM ERROR CHECKING ON DATA
-                    If (value1 > &H10) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > &H8S)) Then
+                    If (value1 > &HF) Or ((value2 > &HFF)) Or ((value3 > &HFF) Or (value4 > &H8S)) Then
                         MsgBox("Invalid data" & vbCrLf & str, MsgBoxStyle.Critical, "Dongle Sequencer Error")
                         Return -2
                     End If
@@ -1560,8 +1561,8 @@ Public Class clsSeqIF
 
         'Insert at the zeroth position
         _lstInputCode.Insert(0, lstInputHeader)
-        ' Goes to sector _sdSectorId as it stands, which is 0 on a new object. Sectors below 100
-        ' skip the read-back check.
+        ' Goes to sector 0. Sectors below 100 skip the read-back check.
+        _sdSectorId = 0
         Dim ret As Integer = Seq_Init_SD_Load_Data(0, intPacketCount, intByteCount, strCS)
         If ret = 0 Then
             Return 0
@@ -1573,8 +1574,8 @@ Public Class clsSeqIF
 
     ''' <summary>
     ''' Returns 0 when every sector was written and verified, -3 when the script could not be
-    ''' encoded, and -100 when status 2 persisted after a reinit. Otherwise it returns the last code
-    ''' from Seq_Init_SD_Load_Data.
+    ''' encoded, -1 when the header could not be written, and -100 when status 2 persisted after a
+    ''' reinit. Otherwise it returns the last code from Seq_Init_SD_Load_Data.
     ''' </summary>
     Public Function GenerateCode_LoadFW_SD(lstInput As List(Of String), strComments As String) As Integer
 
@@ -1584,7 +1585,7 @@ Public Class clsSeqIF
         Dim intBuffer As Integer
 
         _lstInput.Clear()
-        _lstInput = lstInput
+        _lstInput = New List(Of String)(lstInput)
 
 
         '===========================Step 2: Generate the code================
@@ -1600,7 +1601,7 @@ Public Class clsSeqIF
         Dim ret = Write_SD_Header(intBufferCount, strComments)
         If ret <> 0 Then
             MsgBox("Error writing header data")
-            Exit Function
+            Return ret
         End If
         ' Removing the header puts the code buffers back at indices 0 to intBufferCount - 1. Data
         ' sectors then start at 100.
@@ -1621,7 +1622,7 @@ Public Class clsSeqIF
             ' Padded to four digits. Convert.ToUInt16 later reads it as hex either way.
             strCS = strCS.PadLeft(4, "0"c)
 
-            sectorPacketCount = (_lstInputCode(intBuffer).Count \ _BytesPerPacket) + 1
+            sectorPacketCount = (_lstInputCode(intBuffer).Count + _BytesPerPacket - 1) \ _BytesPerPacket
 
             ' Up to ten attempts per sector. A final -100 then gets one more attempt after a
             ' reinit.
@@ -1658,8 +1659,8 @@ Public Class clsSeqIF
 
     ''' <summary>
     ''' Same flow as Seq_Init_Execute_GetReturnData, but the data is written to the card. Delay
-    ''' arguments are 0. Returns 0, -100, -3, -1, -2, or the buffer index when the sequencer could
-    ''' not be initialised.
+    ''' arguments are 0. Returns 0, -100, -3, -1, -2, or the buffer index plus one when the
+    ''' sequencer could not be initialised.
     ''' </summary>
     Private Function Seq_Init_SD_Load_Data(ByVal Index As Integer, ByVal intPacketCount As Integer, ByVal intByteCount As Integer, ByVal strCS As String) As Integer
         Dim py As Integer = -100
@@ -1700,7 +1701,7 @@ Public Class clsSeqIF
             End If
         Else
             'Firmware Load Error
-            intReturn = Index
+            intReturn = Index + 1
         End If
 
         Return intReturn
@@ -1712,6 +1713,7 @@ Public Class clsSeqIF
 
         Dim intByteCount As Integer = _lstInputCode(intBuffer).Count
         Dim rem1 As Integer = intByteCount Mod _BytesPerPacket
+        If rem1 = 0 And intByteCount > 0 Then rem1 = _BytesPerPacket
         Dim breaking As Integer = intByteCount - rem1
         Dim py As Integer = 0
         ' Same packetisation and headers as Load_Data_In_FW.
