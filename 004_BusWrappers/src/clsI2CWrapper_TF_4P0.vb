@@ -179,7 +179,7 @@ Partial Public Class clsI2CWrapper_TF_4P0
 
     ''' <summary>
     ''' Reads intCount consecutive registers, at most 31. A count of 0 returns an empty array.
-    ''' Exceptions are swallowed without any message.
+    ''' Exceptions are shown in a message box, not rethrown, and an empty array is returned.
     ''' </summary>
     Public Function ReadPage(SID_Mask As Integer, lngFullAddress As Long, intCount As Integer) As Byte() Implements CommunicationProtocol.ReadPage
         Dim intValuesRead(-1) As Byte           'Array of SRAM values to be read
@@ -195,8 +195,8 @@ Partial Public Class clsI2CWrapper_TF_4P0
                     Dim intRegisterOffset As Integer = lngFullAddress And &HFF      'Up to 8 bytes can be read beginning at this address
                     Dim intCompleteAddress As Long = GetSIDPID(SID_Mask, intSID, intPID)
                     If Not IsNothing(_objTF4P0_RegAccess) Then      'Move register values to intValuesRead array
-                        ' Sized before the loop, so a read that throws partway returns the
-                        ' full-length array with the unread entries still 0.
+                        ' Sized before the loop. A read that throws partway empties the array
+                        ' again in the Catch below.
                         ReDim intValuesRead(intCount - 1)
                         For i As Integer = 0 To intCount - 1
                             ' Offset plus i is added, not wrapped at &HFF. Offset &HF0 with 31
@@ -208,6 +208,8 @@ Partial Public Class clsI2CWrapper_TF_4P0
                         MsgBox("TF4P0_RegAccess object empty")
                     End If
                 Catch ex As Exception
+                    ReDim intValuesRead(-1)
+                    MsgBox(ex.Message + ": " + ex.StackTrace)
                 End Try
             End SyncLock
         Else
@@ -229,13 +231,15 @@ Partial Public Class clsI2CWrapper_TF_4P0
                     MsgBox("TF4P0_RegAccess object empty")
                 End If
             Catch ex As Exception
+                ReDim intValuesRead(-1)
+                MsgBox(ex.Message + ": " + ex.StackTrace)
             End Try
         End If
         Return intValuesRead
     End Function
     ''' <summary>
     ''' Writes br.RegisterValue to the composed address. Any exception, including one from the
-    ''' access object, is swallowed with no message.
+    ''' access object, is shown in a message box, not rethrown.
     ''' </summary>
     Public Sub WriteByte(SID_Mask As Integer, ByVal br As IBadgerRegister) Implements CommunicationProtocol.WriteByte
         If UseSPMII2CSyncLock Then
@@ -254,6 +258,7 @@ Partial Public Class clsI2CWrapper_TF_4P0
                         MsgBox("TF4P0_RegAccess object empty")
                     End If
                 Catch ex As Exception
+                    MsgBox(ex.Message + ": " + ex.StackTrace)
                 End Try
             End SyncLock
         Else
@@ -271,6 +276,7 @@ Partial Public Class clsI2CWrapper_TF_4P0
                     MsgBox("TF4P0_RegAccess object empty")
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message + ": " + ex.StackTrace)
             End Try
         End If
 
@@ -326,8 +332,8 @@ Partial Public Class clsI2CWrapper_TF_4P0
         End If
     End Sub
     ''' <summary>
-    ''' br is written before br1. WriteByte swallows its own exceptions, so a failed first write
-    ''' does not stop the second.
+    ''' br is written before br1. WriteByte shows its own exceptions in a message box without
+    ''' rethrowing them, so a failed first write does not stop the second.
     ''' </summary>
     Public Sub Write2Bytes(SID_Mask As Integer, ByVal br As IBadgerRegister, ByVal br1 As IBadgerRegister) Implements CommunicationProtocol.Write2Bytes
         Try
@@ -400,7 +406,7 @@ Partial Public Class clsI2CWrapper_TF_4P0
     End Function
 
     ''' <summary>
-    ''' Masks to 17 bits first, so the result is {0, low 16 bits}. Example: &amp;H12345 gives {0,
+    ''' Masks to 17 bits first, so the result is {SID, low 16 bits}. Example: &amp;H12345 gives {1,
     ''' &amp;H2345}.
     ''' </summary>
     Public Function GetSlaveAddressFromFullAddress(lngFullAddress As Long) As Integer() Implements CommunicationProtocol.GetSlaveAddressFromFullAddress
@@ -409,6 +415,7 @@ Partial Public Class clsI2CWrapper_TF_4P0
         'lower 16 bits are the ePeripheralId
         Dim intPID As Integer = lngFullAddress And &HFFFF
         Dim res = New Integer(1) {}
+        res(0) = intSID
         res(1) = intPID
         Return res
     End Function
