@@ -79,14 +79,15 @@ Partial Public Class clsSPMIWrapper
     End Function
 
     ''' <summary>
-    ''' Returns a two-element array. Element 0 is always 0, and element 1 holds the low 16 bits
-    ''' after the 17-bit mask. For example, &amp;H3ABCD gives &amp;HABCD.
+    ''' Returns a two-element array. Element 0 holds the SID, and element 1 the low 16 bits after
+    ''' the 17-bit mask. For example, &amp;H3ABCD gives {1, &amp;HABCD}.
     ''' </summary>
     Public Function GetSlaveAddressFromFullAddress(ByVal lngFullAddress As Long) As Integer() Implements CommunicationProtocol.GetSlaveAddressFromFullAddress
         lngFullAddress = lngFullAddress And &H1FFFF ' 17 Bit - {1 bit Extended register address}, {8 bit extended address higher byte}, {8 bit extended address lower byte}
         Dim intSID As Integer = CInt(lngFullAddress >> 16)
         Dim intRegisterAddress As Integer = CInt(lngFullAddress And &HFFFF)
         Dim arrIntSlaveAddress(1) As Integer
+        arrIntSlaveAddress(0) = intSID
         arrIntSlaveAddress(1) = intRegisterAddress
         Return arrIntSlaveAddress
     End Function
@@ -191,6 +192,7 @@ Partial Public Class clsSPMIWrapper
                     dataArray(0) = br.RegisterValue
                     objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 1, dataArray)
                 Catch ex As Exception
+                    Throw
                 End Try
             End SyncLock
         Else
@@ -209,6 +211,7 @@ Partial Public Class clsSPMIWrapper
                 dataArray(0) = br.RegisterValue
                 objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 1, dataArray)
             Catch ex As Exception
+                Throw
             End Try
         End If
 
@@ -271,6 +274,7 @@ Partial Public Class clsSPMIWrapper
 
                     objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 2, datapageArray)
                 Catch ex As Exception
+                    Throw
                 End Try
             End SyncLock
         Else
@@ -292,6 +296,7 @@ Partial Public Class clsSPMIWrapper
 
                 objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 2, datapageArray)
             Catch ex As Exception
+                Throw
             End Try
         End If
     End Sub
