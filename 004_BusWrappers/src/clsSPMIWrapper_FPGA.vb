@@ -63,9 +63,10 @@ Partial Public Class clsSPMIWrapper_FPGA
         intperipheral = lngFullAddress >> 16
         Dim intoffset As Integer
         intoffset = lngFullAddress And 65535
-        ' Element 0 is never assigned, so it is always 0. Element 1 holds the low 16 bits, for
-        ' example &H14A2C gives {0, &H4A2C}.
+        ' Element 0 holds the peripheral. Element 1 holds the low 16 bits, for
+        ' example &H14A2C gives {1, &H4A2C}.
         Dim addr(1) As Integer
+        addr(0) = intperipheral
         addr(1) = intoffset
         Return addr
     End Function
@@ -198,7 +199,7 @@ Partial Public Class clsSPMIWrapper_FPGA
 
 
                 Catch ex As Exception
-
+                    Throw
                 End Try
             End SyncLock
         Else
@@ -221,7 +222,7 @@ Partial Public Class clsSPMIWrapper_FPGA
 
 
             Catch ex As Exception
-
+                Throw
             End Try
         End If
     End Sub
@@ -293,7 +294,7 @@ Partial Public Class clsSPMIWrapper_FPGA
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
