@@ -76,6 +76,7 @@ Public Class clsSPMIWrapper_FPGA_uC
         intUSID = lngFullAddress >> 16
         intAddress = lngFullAddress And &HFFFF
 
+        NewSlaveAddress(0) = intUSID
         NewSlaveAddress(1) = intAddress
 
         Return NewSlaveAddress
@@ -122,11 +123,12 @@ Public Class clsSPMIWrapper_FPGA_uC
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGAuC
                 Try
-                    ' An exception from the read, including a CByte overflow, is swallowed here.
-                    ' The caller then gets an empty array, and ReadError keeps its previous value.
+                    ' An exception from the read, including a CByte overflow, is caught here.
+                    ' The caller then gets an empty array, and ReadError is set to True.
                     btRead_Data = ReadSPMI_Routine1(SID_Mask, br)
 
                 Catch ex As Exception
+                    _Read_Error = True
                     'Note: if this doesn't work well in semi-hung situations, try GetInputState
 
                 Finally
@@ -141,6 +143,7 @@ Public Class clsSPMIWrapper_FPGA_uC
                 btRead_Data = ReadSPMI_Routine1(SID_Mask, br)
 
             Catch ex As Exception
+                _Read_Error = True
                 'Note: if this doesn't work well in semi-hung situations, try GetInputState
 
             Finally
@@ -174,13 +177,15 @@ Public Class clsSPMIWrapper_FPGA_uC
             Else
                 _Read_Error = False
             End If
-            ' If a conversion below throws, the exception is caught here. The array has already
-            ' been sized, so the caller gets the bytes converted so far followed by zeros.
+            ' If a conversion below throws, the exception is caught here and ReadError is set. The
+            ' array has already been sized, so the caller gets the bytes converted so far followed
+            ' by zeros.
             ReDim btRead_Data(intRead_Data.Length - 1)
             For intIndex = 0 To intRead_Data.Length - 1
                 btRead_Data(intIndex) = CByte(intRead_Data(intIndex And &HFF)) 'bytes for both, bytes for one
             Next intIndex
         Catch ex As Exception
+            _Read_Error = True
         End Try
 
 
@@ -234,7 +239,7 @@ Public Class clsSPMIWrapper_FPGA_uC
                 btRead_Data(intIndex) = CByte(intRead_Data(intIndex And &HFF)) 'bytes for both, bytes for one
             Next intIndex
         Catch ex As Exception
-
+            _Read_Error = True
         End Try
 
         Return btRead_Data
@@ -301,13 +306,13 @@ Public Class clsSPMIWrapper_FPGA_uC
             End If
 
         Catch ex As Exception
+            _Write_Error = True
 
         End Try
     End Sub
 
     ''' <summary>
-    ''' Exceptions inside the write are swallowed. WriteError then keeps whatever value was last
-    ''' set.
+    ''' Exceptions inside the write are caught, and WriteError is then set to True.
     ''' </summary>
     Public Sub WriteByte(ByVal SID_Mask As Integer, ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister) Implements BadgerInterfaces.Interfaces.CommunicationProtocol.WriteByte
         If UseSPMII2CSyncLock Then
@@ -348,17 +353,11 @@ Public Class clsSPMIWrapper_FPGA_uC
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGAuC
                 WriteSPMI_Routine2(intUSID Or SID_Mask, intPeripheralID, intOffset, intNum_Bytes, intDataArray)
+                _Write_Error = objSPMI.WriteError > 0
             End SyncLock
         Else
             WriteSPMI_Routine2(intUSID Or SID_Mask, intPeripheralID, intOffset, intNum_Bytes, intDataArray)
-        End If
-
-        ' This status check is outside the lock, so with locking on, another thread's write can
-        ' change objSPMI.WriteError before it is read.
-        If objSPMI.WriteError > 0 Then
-            _Write_Error = True
-        Else
-            _Write_Error = False
+            _Write_Error = objSPMI.WriteError > 0
         End If
 
     End Sub
@@ -441,6 +440,7 @@ Public Class clsSPMIWrapper_FPGA_uC
             End If
 
         Catch ex As Exception
+            _Write_Error = True
         End Try
 
     End Sub
