@@ -184,6 +184,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
                     End If
 
                 Catch ex As Exception
+                    ReDim byData(-1)
                 End Try
             End SyncLock
         Else
@@ -208,6 +209,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
                 End If
 
             Catch ex As Exception
+                ReDim byData(-1)
             End Try
         End If
 
@@ -217,7 +219,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
 
     Public Sub WriteByte(ByVal SID_Mask As Integer, ByVal br As IBadgerRegister) Implements CommunicationProtocol.WriteByte
 
-        ' Errors are swallowed, so the caller gets no sign that the write failed.
+        ' Errors are shown in a message box, not rethrown.
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMITF
                 Try
@@ -238,6 +240,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.Message + ": " + ex.StackTrace)
                 End Try
             End SyncLock
         Else
@@ -259,6 +262,7 @@ Partial Public Class clsSPMIWrapper_TF_4P0
                 End If
 
             Catch ex As Exception
+                MsgBox(ex.Message + ": " + ex.StackTrace)
             End Try
         End If
 
@@ -311,8 +315,8 @@ Partial Public Class clsSPMIWrapper_TF_4P0
     End Sub
 
     ''' <summary>
-    ''' Writes br before br1. WriteByte swallows its own errors, so br1 is still written if br
-    ''' fails.
+    ''' Writes br before br1. WriteByte shows its own errors in a message box without rethrowing
+    ''' them, so br1 is still written if br fails.
     ''' </summary>
     Public Sub Write2Bytes(ByVal SID_Mask As Integer, ByVal br As IBadgerRegister, ByVal br1 As IBadgerRegister) Implements CommunicationProtocol.Write2Bytes
         Try
@@ -399,9 +403,10 @@ Partial Public Class clsSPMIWrapper_TF_4P0
         lngFullAddress = lngFullAddress And &H1FFFF ' 17 bit data is full address
         Dim slaveID As Integer = (lngFullAddress >> 16)
         Dim RegAddress As Integer = (lngFullAddress And &HFFFF)
-        ' Two elements: index 1 gets the low 16 bits (&H10D44 gives &H0D44). Index 0 is never set
-        ' and stays 0.
+        ' Two elements: index 0 gets the slave id and index 1 the low 16 bits (&H10D44 gives
+        ' {1, &H0D44}).
         Dim intAddress(1) As Integer
+        intAddress(0) = slaveID
         intAddress(1) = RegAddress
         Return intAddress
     End Function
