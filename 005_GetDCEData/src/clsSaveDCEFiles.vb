@@ -1117,12 +1117,11 @@ Public Class clsSaveDCEFiles
 
                 ' After sorting, columns must strictly increase. This catches any element
                 ' whose column is at or below the last column already written, such as a
-                ' second element mapped to the same column. It shows this message and ends the
-                ' loop, so that element and every later one are left out of the row. The row
-                ' built so far is still returned and appended to the catalog.
+                ' second element mapped to the same column. It shows this message and skips
+                ' that element, so every later element still lands in its own column.
                 If oDCECatalogDataItem.DCECatalogZeroBasedColumnIndex < iColumnCount Then
                     MsgBox("Error in processing DCE catalog row data: data of value " & oDCECatalogDataItem.Value & " specified to be at column index " & oDCECatalogDataItem.DCECatalogZeroBasedColumnIndex & " when row text already built is as follows: " & vbCrLf & strReturn)
-                    Exit For
+                    Continue For
                 ElseIf (oDCECatalogDataItem.DCECatalogZeroBasedColumnIndex = iColumnCount) Then 'no extra commas necessary
                     ' Every value is followed by a comma, so a finished row ends with a
                     ' trailing comma. With timestamp T, MCN value A at column 1 and SMB value
@@ -1145,9 +1144,8 @@ Public Class clsSaveDCEFiles
                 End If
             Next
 
-            ' RowText is set only when the loop finishes, which includes leaving through the
-            ' error branch's Exit For. It never carries the line break that the Finally block
-            ' adds to the returned string.
+            ' RowText is set only when the loop finishes. It never carries the line break that the
+            ' Finally block adds to the returned string.
             oRowDataParam.RowText = strReturn
 
         Catch oException As Exception
@@ -1222,12 +1220,16 @@ Public Class clsSaveDCEFiles
                 Dim strNewCatalogLine As String = BuildNewDCECatalogFileLine(oRowData, strTicksParam, 0)
 
                 'write out new row to the file
+                Dim strExistingCatalogText As String = System.IO.File.ReadAllText(strCatalogFilePath)
+                If strExistingCatalogText.Length > 0 AndAlso Not (strExistingCatalogText.EndsWith(vbLf) OrElse strExistingCatalogText.EndsWith(vbCr)) Then
+                    strNewCatalogLine = vbCrLf + strNewCatalogLine
+                End If
                 System.IO.File.AppendAllText(strCatalogFilePath, strNewCatalogLine)
                 oFullDCECatalogFile = System.IO.File.ReadAllLines(strCatalogFilePath)
                 ' This is the 1-based line number of the new row, header lines included. For
-                ' example, a file of 5 lines before the append gives 6. The count grows only
-                ' if the file ended with a line break. Otherwise the appended text joins the
-                ' last existing line and the count stays the same.
+                ' example, a file of 5 lines before the append gives 6. A line break is put
+                ' first when the file did not end with one, so the new row never joins the
+                ' last existing line.
                 iRowNumberParam = oFullDCECatalogFile.Count
 
                 eReturn = clsSaveDCEFiles.DCE_FILE_SAVE_OUTCOME.DCE_FILE_SAVE_SUCCESS
