@@ -8,7 +8,6 @@ Public Class clsPeripheralNames 'NOTE: THESE CLASSES ARE ENTIRELY B-SIDE MODULE 
     ''' "gpio01" gives &amp;H8800. A Nothing name throws at ToUpper.
     ''' </summary>
     Public Function GetPeripheralAddressFromName(strName As String) As Long
-        MsgBox("is this used?")
 
         ' Case labels are compared to the uppercased name, so a label with any lowercase letter
         ' could never match.

@@ -134,7 +134,7 @@ Public Class ModuleRegsTests
                     Assert.Equal(If(t.Item2 = clsDump.FileType.PTE, expectedPTE, expected), dmp.LoadFile(f(t.Item1), dmp.FindDumpFileType(f(t.Item1))))
                 Next
                 Assert.Equal(expected, dmp.LoadFile(f("ipcat.csv"), clsDump.FileType.IPCATCSV))
-                Assert.Equal(3, closer.Closed) ' clsPeripheralNames asks once per PTE row
+                Assert.Equal(0, closer.Closed) ' clsPeripheralNames asks nothing on a PTE row
             End Using
         Finally
             clsGlobals.gblnSambaMode = False
