@@ -353,7 +353,7 @@ Public Class BadgerTextBox
         If IsNothing(Me.Unit) Or Me.Unit = "" Then Me.Unit = " "
         ' Val reads the leading number and gives 0 when there is none, so non-numeric text is
         ' encoded as 0. Example with Unit "V": "3.300000V" becomes 3.3.
-        If Me.Unit.Length Then ActualValue = Val(strText.Replace(Me.Unit, ""))
+        If Me.Unit.Length Then ActualValue = Val(strText.Replace(Me.Unit, "").Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
 
         Select Case _EncodingType
             Case clsEncoding.EncodingType.THERMISTOR
@@ -403,8 +403,9 @@ Public Class BadgerTextBox
                 EncodedValue = IEncoding2.GetValue(RegValue)
         End Select
 
-        ' CDbl and Format use the current culture, while Val above always expects a point. The
-        ' text is updated before the register write.
+        ' CDbl and Format use the current culture, while Val above always expects a point, so the
+        ' culture's decimal separator is turned into a point there. The text is updated before
+        ' the register write.
         Me.Text = Format(CDbl(EncodedValue), _FormatString) & Unit
         UpdateRegValuesPerIndex(RegValue)
     End Sub
