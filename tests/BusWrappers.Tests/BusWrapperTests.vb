@@ -12,8 +12,10 @@ Public Class BusWrapperTests
         Return New BadgerRegister With {.FullAddress = lngAddress, .RegisterValue = intValue, .Sec_Lock_Access = intLock}
     End Function
 
-    ' A byte with WriteByte/ReadByte, then three bytes with WritePage/ReadPage.
+    ' A byte with WriteByte/ReadByte, then three bytes with WritePage/ReadPage; the address splits
+    ' into {SID, low 16 bits}.
     Private Shared Sub AssertRoundTrip(bus As CommunicationProtocol, lngAddress As Long)
+        Assert.Equal({1, CInt(lngAddress And &HFFFF)}, bus.GetSlaveAddressFromFullAddress(lngAddress))
         bus.WriteByte(Reg(lngAddress, &H5A))
         Assert.Equal(New Byte() {&H5A}, bus.ReadByte(Reg(lngAddress, 0)))
         bus.WritePage(lngAddress + 1, {&H11, &H22, &H33})

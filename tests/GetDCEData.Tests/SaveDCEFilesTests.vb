@@ -29,10 +29,11 @@ Public Class SaveDCEFilesTests
     Public Sub AddRowToDCECatalog_AppendsInColumnOrder_AndKeepsABackup()
         Using tmp As New TempFolder(), closer As New MsgBoxCloser()
             Dim catalog = IO.Path.Combine(tmp.Path, "catalog.csv")
-            IO.File.WriteAllText(catalog, "Timestamp,MCN,CSIR,SMB" & vbCrLf)
+            ' The last line has no line break.
+            IO.File.WriteAllText(catalog, "Timestamp,MCN,CSIR,SMB")
             IO.Directory.CreateDirectory(IO.Path.Combine(tmp.Path, "BACKUPS"))
             Dim row As New DCECatalogRowData(New List(Of IDCECatalogDataElement) From {
-                Element("B", "smb"), Element("A", "MCN"), Element("F", "Switching frequency"),
+                Element("B", "smb"), Element("A", "MCN"), Element("A", "MCN"), Element("F", "Switching frequency"),
                 Element("X", "unmatched"), Element("C", "Comm"), Element("R", "02629[3:2]")})
             Dim rowNumber As Integer
 
@@ -41,7 +42,7 @@ Public Class SaveDCEFilesTests
             Assert.Equal(DCE_FILE_SAVE_OUTCOME.DCE_FILE_SAVE_SUCCESS, outcome)
             Assert.Equal(2, rowNumber)
             Assert.Equal({"Timestamp,MCN,CSIR,SMB", "638000000000000000,A,,B,,,,C,F,R,"}, IO.File.ReadAllLines(catalog))
-            Assert.Equal("Timestamp,MCN,CSIR,SMB" & vbCrLf,
+            Assert.Equal("Timestamp,MCN,CSIR,SMB",
                          IO.File.ReadAllText(IO.Path.Combine(tmp.Path, "BACKUPS", "catalog.csv_pre_638000000000000000")))
 
             ' The same ticks again: the backup exists already, so nothing is appended.

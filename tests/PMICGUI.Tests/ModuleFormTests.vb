@@ -68,22 +68,31 @@ Public Class ModuleFormTests
 
     <Fact>
     Public Sub TextBoxEnter_WritesTheEncodedIndex()
-        Dim frm = Open("frmRGB")
+        Dim frm = Open("frmRGB"), culture = Threading.Thread.CurrentThread.CurrentCulture
         Try
             Dim reg2 = Reg(frm.txtValue.Register)
             reg2.RegisterValue = 0
             Assert.True(frm.txtValue.Focus())
             frm.txtValue.Text = "1.28"
             ' SendKeys reaches no window under Xvfb, so the key goes to the box's own handler.
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Dim pressEnter = Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
                 Invoke(frm.txtValue, {New KeyPressEventArgs(ChrW(13))})
+            pressEnter()
 
             ' 1.28 V at 0.01 V a step is index 128.
             Assert.Equal(128, reg2.RegisterValue)
             Assert.Equal("1.28V", frm.txtValue.Text)
             Assert.Equal("80", GridText(frm, reg2.FullAddress))
             Assert.Equal(Checksum(), frm.GUIChecksum)
+
+            ' Under a decimal comma the box shows "1,28V", and Enter on it keeps index 128.
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            frm.txtValue.Text = "1,28V"
+            pressEnter()
+            Assert.Equal(128, reg2.RegisterValue)
+            Assert.Equal("1,28V", frm.txtValue.Text)
         Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
             frm.Close()
         End Try
     End Sub

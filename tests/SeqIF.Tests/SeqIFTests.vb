@@ -15,11 +15,21 @@ Public Class SeqIFTests
         Assert.Equal(0, seq.GenerateCode_LoadFW(script, 0, 0))
 
         ' A 2-byte read puts 0x3C, 0x5A right-aligned before the count: fields 3 and 4.
-        Assert.Equal({"SPMI_WRITE,0x104A5,3C=241,80,74,16,0,60,0,0,0,1",
-                      "SPMI_WRITE,0x104A6,5A=241,96,74,16,0,90,0,0,0,1",
-                      "SPMI_READ,0x104A5=240,80,74,16,60,1",
-                      "SPMI_READ,0x104A5,2=240,81,74,60,90,2"}, seq.ResultCommands)
-        Assert.Equal(New Byte() {&H5A}, New SPMIDongle.clsSPMI().ReadExtendedLong(1, &H4, &HA6, 1))
+        Dim expected = {"SPMI_WRITE,0x104A5,3C=241,80,74,16,0,60,0,0,0,1",
+                        "SPMI_WRITE,0x104A6,5A=241,96,74,16,0,90,0,0,0,1",
+                        "SPMI_READ,0x104A5=240,80,74,16,60,1",
+                        "SPMI_READ,0x104A5,2=240,81,74,60,90,2"}
+        Assert.Equal(expected, seq.ResultCommands)
+        Dim spmi As New SPMIDongle.clsSPMI()
+        Assert.Equal(New Byte() {&H5A}, spmi.ReadExtendedLong(1, &H4, &HA6, 1))
+
+        ' The same list again on the same object: the script runs whole again, and the results
+        ' start anew.
+        spmi.WriteExtendedLong(1, &H4, &HA6, 1, {0})
+        Assert.Equal(0, seq.GenerateCode_LoadFW(script, 0, 0))
+        Assert.Equal(expected, seq.ResultCommands)
+        Assert.Single(seq.ReturnCode)
+        Assert.Equal(New Byte() {&H5A}, spmi.ReadExtendedLong(1, &H4, &HA6, 1))
     End Sub
 
     <Fact>
@@ -49,7 +59,8 @@ Public Class SeqIFTests
             Assert.Equal(-1, seq.GenerateSeqCode(New List(Of String) From {"SPMI_WRITE,0x104A5"}))
             Assert.Equal(-2, seq.GenerateSeqCode(New List(Of String) From {"SPMI_READ,0x1104A5"}))
             Assert.Equal(-2, seq.GenerateSeqCode(New List(Of String) From {"SPMI_READ,1,100,0,1"}))
-            Assert.Equal(3, closer.Closed)
+            Assert.Equal(-2, seq.GenerateSeqCode(New List(Of String) From {"SPMI_WRITE,0x1004A5,3C"}))
+            Assert.Equal(4, closer.Closed)
         End Using
     End Sub
 
