@@ -659,9 +659,9 @@ Public Class clsSeqIF
                             SPMI_ReadCodeArr = Get_SPMI_Read_Code(value1, value2, value3, value4)
                             Select Case strArr(0).ToUpper
                                 Case "SPMI_READ"
-                                    tempReadCodeList.Add(&HF0)
+                                    tempReadCodeList.Add(SEQ_COMMANDS.SPMI_READ_FPGA)
                                 Case "SPMI_READ2"
-                                    tempReadCodeList.Add(&HFC)
+                                    tempReadCodeList.Add(SEQ_COMMANDS.SPMI_READ_FPGA2)
                             End Select
 
                             tempReadCodeList.Add(SPMI_ReadCodeArr(0))
@@ -673,7 +673,7 @@ Public Class clsSeqIF
                         ' The bit-bang layout keeps the fields unpacked: F2, slave id, upper,
                         ' lower, &HFF, count. That is also six bytes.
                         Case SPMIDongle.clsGlobals.ProtocolType.NET_BB
-                            tempReadCodeList.Add(&HF2)      'Write code
+                            tempReadCodeList.Add(SEQ_COMMANDS.SPMI_READ_BB)
                             tempReadCodeList.Add(value1)
                             tempReadCodeList.Add(value2)
                             tempReadCodeList.Add(value3)
@@ -689,7 +689,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempReadCodeList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         ' A buffer is closed with &HFF before a command would bring it to
                         ' SEQ_ARRAY_SIZE. Because the test is strict, an open buffer holds at most
                         ' SEQ_ARRAY_SIZE - 1 bytes, and the closing &HFF brings it to at most
@@ -761,9 +761,9 @@ Public Class clsSeqIF
                             SPMI_ReadCodeArr = Get_SPMI_Read_Code(value1, value2, value3, value4)
                             Select Case strArr(0).ToUpper
                                 Case "SPMI_READ_5_TO_8BYTES"
-                                    tempReadCodeList.Add(&HE8)
+                                    tempReadCodeList.Add(SEQ_COMMANDS.SPMI_READ_FPGA2B)
                                 Case "SPMI_READ_5_TO_8BYTES2"
-                                    tempReadCodeList.Add(&HE9)
+                                    tempReadCodeList.Add(SEQ_COMMANDS.SPMI_READ_FPGA2B2)
                             End Select
 
                             tempReadCodeList.Add(SPMI_ReadCodeArr(0))
@@ -779,7 +779,7 @@ Public Class clsSeqIF
                             tempReadCodeList.Add(SPMI_ReadCodeArr(4))
 
                         Case SPMIDongle.clsGlobals.ProtocolType.NET_BB
-                            tempReadCodeList.Add(&HF2)      'Write code
+                            tempReadCodeList.Add(SEQ_COMMANDS.SPMI_READ_BB)
                             tempReadCodeList.Add(value1)
                             tempReadCodeList.Add(value2)
                             tempReadCodeList.Add(value3)
@@ -795,7 +795,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempReadCodeList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         Dim tempLst2 As New List(Of Integer)
                         For Each item In tempList
                             tempLst2.Add(item)
@@ -894,7 +894,7 @@ Public Class clsSeqIF
                     Dim tempWriteCodeList As New List(Of Integer)
                     Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
                         Case SPMIDongle.clsGlobals.ProtocolType.NET_BB
-                            tempWriteCodeList.Add(&HF3)      'Write code
+                            tempWriteCodeList.Add(SEQ_COMMANDS.SPMI_WRITE_BB)      'Write code
 
                             'most significant 4 bits first
                             tempWriteCodeList.Add(value1)
@@ -914,9 +914,9 @@ Public Class clsSeqIF
                             SPMI_writeCodeArr = Get_SPMI_Write_Code(value1, value2, value3, value4)
                             Select Case strArr(0).ToUpper
                                 Case "SPMI_WRITE"
-                                    tempWriteCodeList.Add(&HF1)
+                                    tempWriteCodeList.Add(SEQ_COMMANDS.SPMI_WRITE_FPGA)
                                 Case "SPMI_WRITE2"
-                                    tempWriteCodeList.Add(&HFD)
+                                    tempWriteCodeList.Add(SEQ_COMMANDS.SPMI_WRITE_FPGA2)
                             End Select
                             tempWriteCodeList.Add(SPMI_writeCodeArr(0))
                             tempWriteCodeList.Add(SPMI_writeCodeArr(1))
@@ -938,7 +938,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempWriteCodeList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         Dim tempLst2 As New List(Of Integer)
                         For Each item In tempList
                             tempLst2.Add(item)
@@ -1129,7 +1129,7 @@ Public Class clsSeqIF
                     Dim tempWriteCodeList As New List(Of Integer)
                     Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
                         Case SPMIDongle.clsGlobals.ProtocolType.NET_BB
-                            tempWriteCodeList.Add(&HF3)      'Write code
+                            tempWriteCodeList.Add(SEQ_COMMANDS.SPMI_WRITE_BB)      'Write code
 
                             'most significant 4 bits first
                             tempWriteCodeList.Add(value1)
@@ -1152,9 +1152,9 @@ Public Class clsSeqIF
                             SPMI_writeCodeArr = Get_SPMI_Write_Code(value1, value2, value3, value4)
                             Select Case strArr(0).ToUpper
                                 Case "SPMI_WRITE_5_TO_8BYTES"
-                                    tempWriteCodeList.Add(&HE6)
+                                    tempWriteCodeList.Add(SEQ_COMMANDS.SPMI_WRITE_FPGA2B)
                                 Case "SPMI_WRITE_5_TO_8BYTES2"
-                                    tempWriteCodeList.Add(&HE7)
+                                    tempWriteCodeList.Add(SEQ_COMMANDS.SPMI_WRITE_FPGA2B2)
                             End Select
                             tempWriteCodeList.Add(SPMI_writeCodeArr(0))
                             tempWriteCodeList.Add(SPMI_writeCodeArr(1))
@@ -1182,7 +1182,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempWriteCodeList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         Dim tempLst2 As New List(Of Integer)
                         For Each item In tempList
                             tempLst2.Add(item)
@@ -1209,13 +1209,13 @@ Public Class clsSeqIF
                     Dim tempDelayList As New List(Of Integer)
                     Select Case strArr(0).ToUpper
                         Case "DELAY_MS"
-                            tempDelayList.Add(&HE0)
+                            tempDelayList.Add(SEQ_COMMANDS.DELAY_MS)
                         Case "DELAY_8P4USX"
-                            tempDelayList.Add(&HE1)
+                            tempDelayList.Add(SEQ_COMMANDS.DELAY_8P4USX)
                         Case "DELAY_84USX"
-                            tempDelayList.Add(&HE2)
+                            tempDelayList.Add(SEQ_COMMANDS.DELAY_84USX)
                         Case "DELAY_0P84MSX"
-                            tempDelayList.Add(&HE3)
+                            tempDelayList.Add(SEQ_COMMANDS.DELAY_0P84MSX)
                     End Select
                     tempDelayList.Add(value1)
                     '++++++++++++++++++++++++++CODE SECTION +++++++++++++++++++++++++++++++++++++++++++++++++++++++++
@@ -1225,7 +1225,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempDelayList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         Dim tempLst2 As New List(Of Integer)
                         For Each item In tempList
                             tempLst2.Add(item)
@@ -1258,7 +1258,7 @@ Public Class clsSeqIF
                     '+++++++++++++++++++++++++CODE FORMATIONs+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
                     Dim tempPinCodeList As New List(Of Integer)
 
-                    tempPinCodeList.Add(&HE4)
+                    tempPinCodeList.Add(SEQ_COMMANDS.TOGGLE_PIN)
                     ' The state goes into bit 7 above the pin number: pin 5 on gives &H85 (133),
                     ' and pin 5 off gives 5.
                     tempPinCodeList.Add(CInt(pin Or (&H80 * status)))
@@ -1269,7 +1269,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempPinCodeList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         Dim tempLst2 As New List(Of Integer)
                         For Each item In tempList
                             tempLst2.Add(item)
@@ -1301,9 +1301,9 @@ Public Class clsSeqIF
                         '3. Number of bytes to read
                         Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_BB, SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2
-                                tempI2CReadList.Add(&HF8)
+                                tempI2CReadList.Add(SEQ_COMMANDS.I2C_READ_BB)
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_v3
-                                tempI2CReadList.Add(&HF4)
+                                tempI2CReadList.Add(SEQ_COMMANDS.I2C_READ_HW)
                         End Select
                         tempI2CReadList.Add(value1)
                         tempI2CReadList.Add(value2)
@@ -1320,9 +1320,9 @@ Public Class clsSeqIF
                         value3 = Convert.ToInt32(Trim(strArr(3)), 16)
                         Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_BB, SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2
-                                tempI2CReadList.Add(&HF9)
+                                tempI2CReadList.Add(SEQ_COMMANDS.I2C_READ_BB_16BIT)
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_v3
-                                tempI2CReadList.Add(&HF5)
+                                tempI2CReadList.Add(SEQ_COMMANDS.I2C_READ_HW_16BIT)
                         End Select
                         tempI2CReadList.Add(value1)
                         tempI2CReadList.Add(value2)
@@ -1342,7 +1342,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempI2CReadList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         Dim tempLst2 As New List(Of Integer)
                         For Each item In tempList
                             tempLst2.Add(item)
@@ -1381,9 +1381,9 @@ Public Class clsSeqIF
                         '4. 1 byte data 2
                         Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_BB, SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2
-                                tempI2CWriteList.Add(&HFA)      'Write code
+                                tempI2CWriteList.Add(SEQ_COMMANDS.I2C_WRITE_BB)      'Write code
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_v3
-                                tempI2CWriteList.Add(&HF6)      'Write code
+                                tempI2CWriteList.Add(SEQ_COMMANDS.I2C_WRITE_HW)      'Write code
                         End Select
                         tempI2CWriteList.Add(value1)
                         tempI2CWriteList.Add(value2)
@@ -1406,9 +1406,9 @@ Public Class clsSeqIF
                         '5. 1 byte data 2
                         Select Case SPMIDongle.clsGlobals.Dongle_ProtocolType
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_BB, SPMIDongle.clsGlobals.ProtocolType.NET_BB_FPGA2
-                                tempI2CWriteList.Add(&HFB)      'Write code
+                                tempI2CWriteList.Add(SEQ_COMMANDS.I2C_WRITE_BB_16BIT)      'Write code
                             Case SPMIDongle.clsGlobals.ProtocolType.NET_I2C_v3
-                                tempI2CWriteList.Add(&HF7)      'Write code
+                                tempI2CWriteList.Add(SEQ_COMMANDS.I2C_WRITE_HW_16BIT)      'Write code
                         End Select
                         tempI2CWriteList.Add(value1)
                         tempI2CWriteList.Add(value2)
@@ -1425,7 +1425,7 @@ Public Class clsSeqIF
                         tempList.AddRange(tempI2CWriteList)
                     Else
                         'CLOSE THE CURRENT PACKET AND GENERATE A NEW ONE
-                        tempList.Add(&HFF)
+                        tempList.Add(SEQ_COMMANDS.END_PACKET)
                         Dim tempLst2 As New List(Of Integer)
                         For Each item In tempList
                             tempLst2.Add(item)
@@ -1448,7 +1448,7 @@ Public Class clsSeqIF
         Dim tempLst3 As New List(Of Integer)
         ' The last buffer is always closed. So even an empty script yields one buffer holding only
         ' &HFF, and BufferCount is at least 1 after a successful call.
-        tempList.Add(&HFF)
+        tempList.Add(SEQ_COMMANDS.END_PACKET)
         For Each item In tempList
             tempLst3.Add(item)
         Next
