@@ -185,10 +185,7 @@ Public Class clsSeqIF
             Next
         Next
 
-        Dim temp() As Integer = tempResListChecksum.ToArray
-        Dim tempstr As String = SemiCRC(temp)
-
-        Return tempstr
+        Return SemiCRC(tempResListChecksum.ToArray)
 
     End Function
 
@@ -237,8 +234,7 @@ Public Class clsSeqIF
 
     Public Function Init_Seq(ByVal intDataPackets As Integer, intDataBytes As Integer, intDelayScale As Integer, intDelayValue As Integer) As Integer
         'Returns 0 if initialize is successful, -1 if error
-        Dim tmp As Integer = CInt(oSeqIO.Initialize_Sequencer(intDataPackets, intDataBytes, intDelayScale, intDelayValue))
-        Return tmp
+        Return CInt(oSeqIO.Initialize_Sequencer(intDataPackets, intDataBytes, intDelayScale, intDelayValue))
     End Function
 
     Public Function Execute_Seq() As Integer
@@ -246,8 +242,7 @@ Public Class clsSeqIF
         '-1: FAILURE AND EXITING
         '0: ALL OK
         'Positive value: byte number on which the state machine failed
-        Dim intReturn As Integer = oSeqIO.Execute_Seq()
-        Return intReturn
+        Return oSeqIO.Execute_Seq()
     End Function
 
     ''' <summary>
@@ -351,21 +346,21 @@ Public Class clsSeqIF
         '-------------STEP 2: LOAD DATA IN FIRMWARE---------------------
 
         Dim intByteCount As Integer = _lstInputCode(intBuffer).Count
-        Dim rem1 As Integer = intByteCount Mod _BytesPerPacket
-        If rem1 = 0 And intByteCount > 0 Then rem1 = _BytesPerPacket
-        Dim breaking As Integer = intByteCount - rem1
+        Dim intLastPacketSize As Integer = intByteCount Mod _BytesPerPacket
+        If intLastPacketSize = 0 And intByteCount > 0 Then intLastPacketSize = _BytesPerPacket
+        Dim intLastPacketStart As Integer = intByteCount - intLastPacketSize
         Dim py As Integer = 0
-        ' Example with 130 code bytes: rem1 = 10 and breaking = 120, so i runs 0, 60, 120. Packets
-        ' 1 and 2 go out with 60 bytes and type 255, then packet 3 with 10 bytes and type 170.
-        ' With exactly 120 bytes, rem1 is taken as 60 and breaking as 60, so packet 2 carries the
-        ' last 60 bytes and is marked 170.
-        For i = 0 To breaking Step _BytesPerPacket
+        ' Example with 130 code bytes: intLastPacketSize = 10 and intLastPacketStart = 120, so i
+        ' runs 0, 60, 120. Packets 1 and 2 go out with 60 bytes and type 255, then packet 3 with 10
+        ' bytes and type 170. With exactly 120 bytes, intLastPacketSize is taken as 60 and
+        ' intLastPacketStart as 60, so packet 2 carries the last 60 bytes and is marked 170.
+        For i = 0 To intLastPacketStart Step _BytesPerPacket
 
             Dim dataList As New List(Of Integer)
 
-            If i = breaking Then
+            If i = intLastPacketStart Then
                 'Last data packet
-                dataList.AddRange(_lstInputCode(intBuffer).GetRange(i, rem1))
+                dataList.AddRange(_lstInputCode(intBuffer).GetRange(i, intLastPacketSize))
             Else
                 'Others
                 dataList.AddRange(_lstInputCode(intBuffer).GetRange(i, _BytesPerPacket))
@@ -379,7 +374,7 @@ Public Class clsSeqIF
                 ' i is always a multiple of 60, so the floating division is exact. Ids start at 1,
                 ' matching the ids that GetNPacketsFromFW asks for.
                 dataList.Insert(1, CInt(i / _BytesPerPacket) + 1)
-                If i = breaking Then
+                If i = intLastPacketStart Then
                     dataList.Insert(2, 170)
                 Else
                     dataList.Insert(2, 255)
@@ -468,17 +463,17 @@ Public Class clsSeqIF
                     If _lstResultCode(intBufferIndex).Item(ByteCounter) <> _lstInputCode(intBufferIndex).Item(ByteCounter) Then
                         Return ByteCounter
                     Else
-                        Dim k As String = ""
+                        Dim strReturned As String = ""
                         ' The key is the SEQ_COMMANDS member name, not the script word. Enum.Parse
                         ' turns the opcode back into its name, so renaming an enum member without
                         ' renaming its key here throws KeyNotFoundException.
                         Dim length As Integer = _dictCommandSize(System.Enum.Parse(GetType(SEQ_COMMANDS), _lstInputCode(intBufferIndex).Item(ByteCounter)).ToString)
                         For i = 0 To length - 1
-                            k &= _lstResultCode(intBufferIndex).Item(ByteCounter + i)
+                            strReturned &= _lstResultCode(intBufferIndex).Item(ByteCounter + i)
                             If i = length - 1 Then
                                 Continue For
                             Else
-                                k += ","
+                                strReturned += ","
                             End If
                         Next
 
@@ -487,11 +482,11 @@ Public Class clsSeqIF
                         ' comment-only or unknown word) shifts every later label by one.
                         ' TOGGLE_PIN,5,1 encodes as 228,133, and if those come back the entry
                         ' reads "TOGGLE_PIN,5,1=228,133", with the numbers joined in decimal.
-                        _lstResult.Insert(intResultList_Count, _lstInput(intResultList_Count) & "=" & k)
+                        _lstResult.Insert(intResultList_Count, _lstInput(intResultList_Count) & "=" & strReturned)
                         intResultList_Count += 1
                         ByteCounter += length
                         index += 1
-                        Debug.Print(index & ": " & length & ": " & k)
+                        Debug.Print(index & ": " & length & ": " & strReturned)
                     End If
 
 
@@ -1261,7 +1256,7 @@ Public Class clsSeqIF
                     tempPinCodeList.Add(SEQ_COMMANDS.TOGGLE_PIN)
                     ' The state goes into bit 7 above the pin number: pin 5 on gives &H85 (133),
                     ' and pin 5 off gives 5.
-                    tempPinCodeList.Add(CInt(pin Or (&H80 * status)))
+                    tempPinCodeList.Add(pin Or (&H80 * status))
                     '++++++++++++++++++++++++++CODE SECTION +++++++++++++++++++++++++++++++++++++++++++++++++++++++++
                     'final code generated:
                     If (tempList.Count + tempPinCodeList.Count < clsSeqUSBIO.SEQ_ARRAY_SIZE) Then
@@ -1483,7 +1478,6 @@ Public Class clsSeqIF
     Public Function Get_SPMI_Write_Code(ByVal intSlaveId As Integer, ByVal intAddressUpper As Integer, ByVal intAddressLower As Integer, ByVal intByteCount As Integer) As Integer()
 
         _Write_Error = 0
-        Dim intC As Integer = IIf((intByteCount <= _SPMI_MaxByteCount), 1, 2)
 
         Dim _SPMI_OpcodeData2(4) As Integer
         _SPMI_OpcodeData2(4) = intByteCount
@@ -1672,14 +1666,14 @@ Public Class clsSeqIF
         If py = 0 Then
             ' Needs valid hex of at most four digits, which SemiCRC gives while every value fits
             ' in 16 bits.
-            Dim tmp As UInt16 = Convert.ToUInt16(strCS, 16)
+            Dim intChecksum As UInt16 = Convert.ToUInt16(strCS, 16)
             'Load data
             'load the data. The way the firmare in the uC is, you load the data and checksum BEFORE you execute it. 
             'the execute code just writes it. The execute code looks at the checksum, not the load checksum
-            If Load_Data_In_FW_SEQ_ARR_SD(Index, tmp) = 0 Then
+            If Load_Data_In_FW_SEQ_ARR_SD(Index, intChecksum) = 0 Then
                 'Use the execute code to write this data to the SD line 
 
-                Dim ret As Integer = Write_Data_To_SD(Index, tmp, intByteCount)
+                Dim ret As Integer = Write_Data_To_SD(Index, intChecksum, intByteCount)
 
                 Select Case ret
                     Case -100
@@ -1712,18 +1706,18 @@ Public Class clsSeqIF
         '-------------STEP 2: LOAD DATA IN FIRMWARE---------------------
 
         Dim intByteCount As Integer = _lstInputCode(intBuffer).Count
-        Dim rem1 As Integer = intByteCount Mod _BytesPerPacket
-        If rem1 = 0 And intByteCount > 0 Then rem1 = _BytesPerPacket
-        Dim breaking As Integer = intByteCount - rem1
+        Dim intLastPacketSize As Integer = intByteCount Mod _BytesPerPacket
+        If intLastPacketSize = 0 And intByteCount > 0 Then intLastPacketSize = _BytesPerPacket
+        Dim intLastPacketStart As Integer = intByteCount - intLastPacketSize
         Dim py As Integer = 0
         ' Same packetisation and headers as Load_Data_In_FW.
-        For i = 0 To breaking Step _BytesPerPacket
+        For i = 0 To intLastPacketStart Step _BytesPerPacket
 
             Dim dataList As New List(Of Integer)
 
-            If i = breaking Then
+            If i = intLastPacketStart Then
                 'Last data packet
-                dataList.AddRange(_lstInputCode(intBuffer).GetRange(i, rem1))
+                dataList.AddRange(_lstInputCode(intBuffer).GetRange(i, intLastPacketSize))
             Else
                 'Others
                 dataList.AddRange(_lstInputCode(intBuffer).GetRange(i, _BytesPerPacket))
@@ -1731,12 +1725,9 @@ Public Class clsSeqIF
 
             If dataList.Count > 0 Then
 
-                Dim tmp1 As Integer = intChecksum And &HFF
-                Dim tmp2 As Integer = (intChecksum >> 8) And &HFF
-
                 dataList.Insert(0, 0)
                 dataList.Insert(1, CInt(i / _BytesPerPacket) + 1)
-                If i = breaking Then
+                If i = intLastPacketStart Then
                     dataList.Insert(2, 170)
                 Else
                     dataList.Insert(2, 255)
@@ -1798,11 +1789,11 @@ Public Class clsSeqIF
         ' On a mismatch the sector is written once more. A 191 from that rewrite still ends in -1,
         ' so the caller counts it as a failed attempt and sends the buffer again.
         If intChecksumNew <> intChecksum Then
-            Dim stRetyrWrite As Integer = oSeqIO.Write_SD_Packet(_sdSectorId, intChecksum, intSectorByteCount)
+            Dim stRetryWrite As Integer = oSeqIO.Write_SD_Packet(_sdSectorId, intChecksum, intSectorByteCount)
 
-            If stRetyrWrite = 191 Then
+            If stRetryWrite = 191 Then
 
-            ElseIf stRetyrWrite = 2 Then
+            ElseIf stRetryWrite = 2 Then
                 Return -100
             Else
                 Return 100
@@ -1815,13 +1806,13 @@ Public Class clsSeqIF
     End Function
 
     Public Function ReadSector(ByVal intSector As UInt16) As Integer()
-        Dim sdsd As New SPMIDongle.clsSPISD
+        Dim oSD As New SPMIDongle.clsSPISD
         Dim retArr As List(Of Integer)
 
         Dim byteCount As Integer
         Dim checksumstr As String = ""
 
-        retArr = sdsd.ReadSD_Sector(intSector)
+        retArr = oSD.ReadSD_Sector(intSector)
 
         ' First two values 0 mean the sector read succeeded. Value 4 is taken as the stored byte
         ' count, and the data itself is fetched as five packets, 300 values at most.
@@ -1846,7 +1837,7 @@ Public Class clsSeqIF
     End Function
 
     Public Sub Execute_SD()
-        Dim first As Integer = oSeqIO.Execute_SD
+        oSeqIO.Execute_SD()
         MsgBox("AA")
     End Sub
 #End Region
