@@ -41,9 +41,6 @@ Public Class clsEncoding
         Dim word As Long
         Dim byte0l, byte1l As Long
         Dim dblADV As Double
-        Dim intCode As Integer = 0
-        intCode = (byte1 And 128) / 128 'intCode=0 is positive data and 1 is negative
-
         byte0l = byte0
         byte1l = byte1
 
@@ -109,9 +106,9 @@ Public Class clsEncoding
 
         ' 2 ^ n is a Double converted to Long. For n = 16 the mask is 0xFFFF, so 0xFFFE gives (Not
         ' 0xFFFE And 0xFFFF) + 1 = 2.
-        Dim lngBack As Long = 2 ^ byteBitCount - 1
+        Dim lngMask As Long = 2 ^ byteBitCount - 1
 
-        Return ((Not (lngInput)) And (lngBack)) + 1
+        Return ((Not (lngInput)) And (lngMask)) + 1
 
     End Function
     ''' <summary>
@@ -194,7 +191,7 @@ Public Class clsEncoding
         Private _MaxValue As Integer = 100
         Private _dt As EncodingType
         Dim dblTempCo As Double = 3.4
-        Dim intTrimTarget As Double = 903.6
+        Dim dblTrimTarget As Double = 903.6
         Dim intRoomTemp As Integer = 25
 
         Public Function GetValue(ByVal bytes() As Byte) As Double Implements FGInterfaces.IEncodingDataType.GetValue
@@ -207,7 +204,7 @@ Public Class clsEncoding
             ' Vtemp = word*1875/28900, and the temperature is (Vtemp - 903.6)/3.4. Word 15238
             ' gives about 988.62, which is 25.006 °C. The word is read as unsigned.
             Dim Vtemp As Double = (word / 28900) * 1875
-            Dim Temp As Double = (Vtemp - intTrimTarget) / dblTempCo
+            Dim Temp As Double = (Vtemp - dblTrimTarget) / dblTempCo
             Return Temp
         End Function
 
@@ -237,7 +234,7 @@ Public Class clsEncoding
         End Function
 
         Public Function GetIndexValue(ByVal dblValue As Double) As Long Implements FGInterfaces.IEncodingDataType.GetIndexValue
-            Dim Tvtemp As Double = intTrimTarget + (dblTempCo * dblValue)
+            Dim Tvtemp As Double = dblTrimTarget + (dblTempCo * dblValue)
             ' 25 °C gives 903.6 + 85 = 988.6, which scales to 15237.6 and rounds to 15238.
             Dim Result As Long = (Tvtemp / 1875) * 28900
             Return Result
@@ -519,20 +516,20 @@ Public Class clsEncoding
 
         Public Function GetIndex(ByVal dblValue As Double) As Int64 Implements FGInterfaces.IEncodingDataType2.GetIndex
 
-            Dim dblIndex As Int64
+            Dim lngIndex As Int64
 
             If dblValue < 0 Then
-                dblIndex = ((System.Math.Abs(dblValue) - _offset) / _multiplier)
+                lngIndex = ((System.Math.Abs(dblValue) - _offset) / _multiplier)
                 Dim intbitpos As Int64 = (2 ^ _bitCount)
-                dblIndex = intbitpos - dblIndex
+                lngIndex = intbitpos - lngIndex
             Else
-                dblIndex = ((dblValue - _offset) / _multiplier)
+                lngIndex = ((dblValue - _offset) / _multiplier)
                 ' Only the low _bitCount bits are kept, so a positive value past MaxValue wraps to
                 ' a small index.
-                dblIndex = dblIndex And ((2 ^ _bitCount) - 1)
+                lngIndex = lngIndex And ((2 ^ _bitCount) - 1)
             End If
 
-            Return dblIndex
+            Return lngIndex
         End Function
 
         ''' <summary>
@@ -741,18 +738,18 @@ Public Class clsEncoding
 
         Public Function GetIndex(ByVal dblValue As Double) As Int64 Implements FGInterfaces.IEncodingDataType2.GetIndex
 
-            Dim dblIndex As Int64
+            Dim lngIndex As Int64
 
             If dblValue < 0 Then
-                dblIndex = ((System.Math.Abs(dblValue) - _offset) / _multiplier)
+                lngIndex = ((System.Math.Abs(dblValue) - _offset) / _multiplier)
                 Dim intbitpos As Int64 = (2 ^ _bitCount)
-                dblIndex = intbitpos - dblIndex
+                lngIndex = intbitpos - lngIndex
             Else
-                dblIndex = ((dblValue - _offset) / _multiplier)
-                dblIndex = dblIndex And ((2 ^ _bitCount) - 1)
+                lngIndex = ((dblValue - _offset) / _multiplier)
+                lngIndex = lngIndex And ((2 ^ _bitCount) - 1)
             End If
 
-            Return dblIndex
+            Return lngIndex
         End Function
 
         Public Function GetValue(ByVal Index As Int64) As String Implements FGInterfaces.IEncodingDataType2.GetValue
@@ -1077,7 +1074,7 @@ Public Class clsEncoding
 
         Private Function ThermCalculation(ByVal lngR1 As Int64, ByVal lngR2 As Int64, ByVal lngRT As Int64, ByVal lngBeta As Int64, ByVal dblGamma As Double) As Double
 
-            Dim DblBeta As Double
+            Dim dblResult As Double
             Dim ThermConst As Double = 273.15
 
             ' Both checks return -1, and a real reading of -1 °C looks the same.
@@ -1086,20 +1083,20 @@ Public Class clsEncoding
             ' dblGamma is the divider ratio RT/(R1+RT), and solving it for RT gives R1*g/(1-g). R2
             ' is always passed as 0, so the second term drops out. Gamma 0.5 with R1 = RT0 gives a
             ' ratio of 1, so the log is 0.
-            DblBeta = ((lngR1 / lngRT) * (dblGamma / (1 - dblGamma))) - (lngR2 / lngRT)
+            dblResult = ((lngR1 / lngRT) * (dblGamma / (1 - dblGamma))) - (lngR2 / lngRT)
 
-            DblBeta = Math.Log(DblBeta)
-            DblBeta = DblBeta / lngBeta
+            dblResult = Math.Log(dblResult)
+            dblResult = dblResult / lngBeta
             ' 0.00335401643468053 is 1/298.15, so a divider ratio that gives RT equal to RT0 reads
             ' as 25 °C. CalculateGamma uses the same constant, which keeps the two directions
             ' inverse.
-            DblBeta = DblBeta + 0.00335401643468053D
-            DblBeta = 1 / DblBeta
-            DblBeta = DblBeta - ThermConst
+            dblResult = dblResult + 0.00335401643468053D
+            dblResult = 1 / dblResult
+            dblResult = dblResult - ThermConst
             ' With a positive Beta, gamma 0 gives Log(0) = -Infinity, which ends as -273.15 rather
             ' than NaN. Only a NaN result is replaced by 0.
-            If Double.IsNaN(DblBeta) Then DblBeta = 0
-            Return DblBeta
+            If Double.IsNaN(dblResult) Then dblResult = 0
+            Return dblResult
 
         End Function
 
