@@ -55,8 +55,7 @@ Partial Public Class clsSPMIWrapper
     ''' example, &amp;H21234 gives 2.
     ''' </summary>
     Public Shared Function ExtractSIDFromCompleteAddress(ByVal lngFullAddress As Long) As Integer
-        Dim intSID As Integer = CInt(lngFullAddress >> 16)
-        Return intSID
+        Return CInt(lngFullAddress >> 16)
     End Function
 
     ''' <summary>
@@ -107,10 +106,10 @@ Partial Public Class clsSPMIWrapper
                     ' Address layout is bits 16 and up for the SID, bits 8-15 for the upper
                     ' address byte and bits 0-7 for the register. For example, &H14A3C gives SID
                     ' 1, upper byte &H4A and register &H3C.
-                    Dim intSlaveAddress As Integer = CInt(br.FullAddress >> 8 And &HFF)
+                    Dim intPID As Integer = CInt(br.FullAddress >> 8 And &HFF)
                     Dim intRegisterAddress As Integer = CInt(br.FullAddress And &HFF)
                     ' Any exception is swallowed here, and the caller gets an empty array instead.
-                    intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 1)
+                    intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, 1)
                 Catch ex As Exception
                 End Try
             End SyncLock
@@ -119,9 +118,9 @@ Partial Public Class clsSPMIWrapper
                 Dim lngFullAddress As Long = br.FullAddress
                 lngFullAddress = lngFullAddress And &H1FFFF ' 17 Bit - {1 bit Extended register address}, {8 bit extended address higher byte}, {8 bit extended address lower byte}
                 Dim intSID As Integer = CInt(br.FullAddress >> 16)
-                Dim intSlaveAddress As Integer = CInt(br.FullAddress >> 8 And &HFF)
+                Dim intPID As Integer = CInt(br.FullAddress >> 8 And &HFF)
                 Dim intRegisterAddress As Integer = CInt(br.FullAddress And &HFF)
-                intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 1)
+                intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, 1)
             Catch ex As Exception
             End Try
         End If
@@ -149,9 +148,9 @@ Partial Public Class clsSPMIWrapper
                     ' bytes, or an empty array on failure.
                     If intCount > 8 Then intCount = 8
                     Dim intSID As Integer = CInt(lngFullAddress >> 16)
-                    Dim intSlaveAddress As Integer = CInt(lngFullAddress >> 8 And &HFF)
+                    Dim intPID As Integer = CInt(lngFullAddress >> 8 And &HFF)
                     Dim intRegisterAddress As Integer = CInt(lngFullAddress And &HFF)
-                    intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, intCount)
+                    intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, intCount)
                 Catch ex As Exception
                 End Try
             End SyncLock
@@ -159,9 +158,9 @@ Partial Public Class clsSPMIWrapper
             Try
                 If intCount > 8 Then intCount = 8
                 Dim intSID As Integer = CInt(lngFullAddress >> 16)
-                Dim intSlaveAddress As Integer = CInt(lngFullAddress >> 8 And &HFF)
+                Dim intPID As Integer = CInt(lngFullAddress >> 8 And &HFF)
                 Dim intRegisterAddress As Integer = CInt(lngFullAddress And &HFF)
-                intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, intCount)
+                intresult = objSPMI.ReadExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, intCount)
             Catch ex As Exception
             End Try
         End If
@@ -180,17 +179,17 @@ Partial Public Class clsSPMIWrapper
                     Dim lngFullAddress As Long = br.FullAddress
                     lngFullAddress = lngFullAddress And &H1FFFF ' 17 Bit - {1 bit Extended register address}, {8 bit extended address higher byte}, {8 bit extended address lower byte}
                     Dim intSID As Integer = CInt(br.FullAddress >> 16)
-                    Dim intSlaveAddress As Integer = CInt(br.FullAddress >> 8 And &HFF)
+                    Dim intPID As Integer = CInt(br.FullAddress >> 8 And &HFF)
                     Dim intRegisterAddress As Integer = CInt(br.FullAddress And &HFF)
                     ' The secure-access unlock writes 0xA5 to register 0xD0 on the same SID and
                     ' upper address byte. It must come just before the protected write, and it
                     ' stays inside the same lock so no other access can slip in between.
-                    If br.Sec_Lock_Access = 1 Then
+                    If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                         dataArray(0) = &HA5
-                        objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, &HD0, 1, dataArray)
+                        objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, &HD0, 1, dataArray)
                     End If
                     dataArray(0) = br.RegisterValue
-                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 1, dataArray)
+                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, 1, dataArray)
                 Catch ex As Exception
                     Throw
                 End Try
@@ -202,14 +201,14 @@ Partial Public Class clsSPMIWrapper
                 Dim lngFullAddress As Long = br.FullAddress
                 lngFullAddress = lngFullAddress And &H1FFFF ' 17 Bit - {1 bit Extended register address}, {8 bit extended address higher byte}, {8 bit extended address lower byte}
                 Dim intSID As Integer = CInt(br.FullAddress >> 16)
-                Dim intSlaveAddress As Integer = CInt(br.FullAddress >> 8 And &HFF)
+                Dim intPID As Integer = CInt(br.FullAddress >> 8 And &HFF)
                 Dim intRegisterAddress As Integer = CInt(br.FullAddress And &HFF)
-                If br.Sec_Lock_Access = 1 Then
+                If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                     dataArray(0) = &HA5
-                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, &HD0, 1, dataArray)
+                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, &HD0, 1, dataArray)
                 End If
                 dataArray(0) = br.RegisterValue
-                objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 1, dataArray)
+                objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, 1, dataArray)
             Catch ex As Exception
                 Throw
             End Try
@@ -233,16 +232,16 @@ Partial Public Class clsSPMIWrapper
         ' truncates instead.
         If intCount > 8 Then Exit Sub
         Dim intSID As Integer = CInt(lngFullAddress >> 16)
-        Dim intSlaveAddress As Integer = CInt(lngFullAddress >> 8 And &HFF)
+        Dim intPID As Integer = CInt(lngFullAddress >> 8 And &HFF)
         Dim intRegisterAddress As Integer = CInt(lngFullAddress And &HFF)
 
         ' lock will allow only one register access at a time across whole system
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMI
-                objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, intCount, intDataArray)
+                objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, intCount, intDataArray)
             End SyncLock
         Else
-            objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, intCount, intDataArray)
+            objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, intCount, intDataArray)
         End If
 
     End Sub
@@ -263,16 +262,16 @@ Partial Public Class clsSPMIWrapper
                     Dim lngFullAddress As Long = br.FullAddress
                     lngFullAddress = lngFullAddress And &H1FFFF ' 17 Bit - {1 bit Extended register address}, {8 bit extended address higher byte}, {8 bit extended address lower byte}
                     Dim intSID As Integer = CInt(br.FullAddress >> 16)
-                    Dim intSlaveAddress As Integer = CInt(br.FullAddress >> 8 And &HFF)
+                    Dim intPID As Integer = CInt(br.FullAddress >> 8 And &HFF)
                     Dim intRegisterAddress As Integer = CInt(br.FullAddress And &HFF)
-                    If br.Sec_Lock_Access = 1 Then
+                    If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                         dataArray(0) = &HA5
-                        objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, &HD0, 1, dataArray)
+                        objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, &HD0, 1, dataArray)
                     End If
                     datapageArray(0) = br.RegisterValue
                     datapageArray(1) = br1.RegisterValue
 
-                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 2, datapageArray)
+                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, 2, datapageArray)
                 Catch ex As Exception
                     Throw
                 End Try
@@ -285,16 +284,16 @@ Partial Public Class clsSPMIWrapper
                 Dim lngFullAddress As Long = br.FullAddress
                 lngFullAddress = lngFullAddress And &H1FFFF ' 17 Bit - {1 bit Extended register address}, {8 bit extended address higher byte}, {8 bit extended address lower byte}
                 Dim intSID As Integer = CInt(br.FullAddress >> 16)
-                Dim intSlaveAddress As Integer = CInt(br.FullAddress >> 8 And &HFF)
+                Dim intPID As Integer = CInt(br.FullAddress >> 8 And &HFF)
                 Dim intRegisterAddress As Integer = CInt(br.FullAddress And &HFF)
-                If br.Sec_Lock_Access = 1 Then
+                If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                     dataArray(0) = &HA5
-                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, &HD0, 1, dataArray)
+                    objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, &HD0, 1, dataArray)
                 End If
                 datapageArray(0) = br.RegisterValue
                 datapageArray(1) = br1.RegisterValue
 
-                objSPMI.WriteExtendedLong(intSID Or SID_Mask, intSlaveAddress, intRegisterAddress, 2, datapageArray)
+                objSPMI.WriteExtendedLong(intSID Or SID_Mask, intPID, intRegisterAddress, 2, datapageArray)
             Catch ex As Exception
                 Throw
             End Try
@@ -403,8 +402,6 @@ Partial Public Class clsSPMIWrapper
         ' return code. Otherwise the error number is shown in a blocking message box and an empty
         ' list is returned.
         If intDeviceNo = 0 And objSequencerIF.InputCode.Count = objSequencerIF.ReturnCode.Count Then
-            Dim lstCodeArray As List(Of List(Of Integer)) = objSequencerIF.ReturnCode
-            Dim lstCommands As List(Of String) = objSequencerIF.InputCommands
             For x As Integer = 0 To objSequencerIF.ResultCommands.Count - 1
                 Dim intSplit As Integer = objSequencerIF.ResultCommands(x).LastIndexOf("=")
                 Dim strCommand() As String = {objSequencerIF.ResultCommands(x).Remove(intSplit), objSequencerIF.ResultCommands(x).Substring(intSplit + 1)}
@@ -412,12 +409,12 @@ Partial Public Class clsSPMIWrapper
                 ' fields follow the last "=". It is used only when the text before that "=" matches
                 ' the input line at the same index. Callers must not assume the returned list has one
                 ' entry per input.
-                If lstInput(x).ToString.Trim = strCommand(0).ToString.Trim Then
+                If lstInput(x).ToString.Trim = strCommand(0).Trim Then
                     Dim lstCommandData() As String = strCommand(1).Split(CChar(","))
-                    ' Only command codes 240 and 242 carry read-back data. Every other command
-                    ' adds nothing to the list.
+                    ' Only SPMI_READ_FPGA (240) and SPMI_READ_BB (242) carry read-back data. Every
+                    ' other command adds nothing to the list.
                     Select Case Convert.ToInt16(lstCommandData(0), 10)
-                        Case 240, 242
+                        Case SeqIF.clsSeqIF.SEQ_COMMANDS.SPMI_READ_FPGA, SeqIF.clsSeqIF.SEQ_COMMANDS.SPMI_READ_BB
                             ' Field 5 is the byte count, and the data bytes sit just before it and
                             ' end at field 4. For example, a count of 2 with fields 3 and 4 of
                             ' "18" and "52" gives "12" & "34", so 0x1234 = 4660 is added.

@@ -59,14 +59,14 @@ Partial Public Class clsSPMIWrapper_FPGA
 
     Function GetSlaveAddressFromFullAddress(lngFullAddress As Long) As Integer() Implements CommunicationProtocol.GetSlaveAddressFromFullAddress
         lngFullAddress = &H1FFFF And lngFullAddress
-        Dim intperipheral As Integer
-        intperipheral = lngFullAddress >> 16
+        Dim intSID As Integer
+        intSID = lngFullAddress >> 16
         Dim intoffset As Integer
         intoffset = lngFullAddress And 65535
-        ' Element 0 holds the peripheral. Element 1 holds the low 16 bits, for
+        ' Element 0 holds the SID. Element 1 holds the low 16 bits, for
         ' example &H14A2C gives {1, &H4A2C}.
         Dim addr(1) As Integer
-        addr(0) = intperipheral
+        addr(0) = intSID
         addr(1) = intoffset
         Return addr
     End Function
@@ -79,17 +79,17 @@ Partial Public Class clsSPMIWrapper_FPGA
                 Try
                     Dim lngOffset As Long = br.FullAddress
                     lngOffset = &H1FFFF And lngOffset
-                    Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-                    ' Bits 16 and up select the peripheral and are ORed with SID_Mask. The next
-                    ' two bytes are the register address. For example, &H14A2C gives peripheral 1,
+                    Dim intSID, intAddresshigh, intAddresslow As Integer
+                    ' Bits 16 and up select the SID and are ORed with SID_Mask. The next
+                    ' two bytes are the register address. For example, &H14A2C gives SID 1,
                     ' high &H4A and low &H2C.
-                    intPeripheral = br.FullAddress >> 16
+                    intSID = br.FullAddress >> 16
                     intAddresshigh = (br.FullAddress >> 8) And 255
                     intAddresslow = br.FullAddress And 255
 
                     ' Any exception leaves byteDataArray empty or partly filled. Callers should
                     ' check Length instead of expecting an error.
-                    intDataArray = objSPMI.SpmiSendReadCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, 1, False, 0)
+                    intDataArray = objSPMI.SpmiSendReadCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, 1, False, 0)
                     ReDim byteDataArray(0 To intDataArray.Length - 1)
                     For Iterator As Integer = 0 To intDataArray.Length - 1
                         byteDataArray(Iterator) = intDataArray(Iterator And &HFF)
@@ -103,12 +103,12 @@ Partial Public Class clsSPMIWrapper_FPGA
             Try
                 Dim lngOffset As Long = br.FullAddress
                 lngOffset = &H1FFFF And lngOffset
-                Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-                intPeripheral = br.FullAddress >> 16
+                Dim intSID, intAddresshigh, intAddresslow As Integer
+                intSID = br.FullAddress >> 16
                 intAddresshigh = (br.FullAddress >> 8) And 255
                 intAddresslow = br.FullAddress And 255
 
-                intDataArray = objSPMI.SpmiSendReadCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, 1, False, 0)
+                intDataArray = objSPMI.SpmiSendReadCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, 1, False, 0)
                 ReDim byteDataArray(0 To intDataArray.Length - 1)
                 For Iterator As Integer = 0 To intDataArray.Length - 1
                     byteDataArray(Iterator) = intDataArray(Iterator And &HFF)
@@ -137,12 +137,12 @@ Partial Public Class clsSPMIWrapper_FPGA
                     ' A read burst is clamped to 8 bytes. Asking for more returns at most 8
                     ' without any error.
                     If intCount > &H8 Then intCount = &H8
-                    Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-                    intPeripheral = lngFullAddress >> 16
+                    Dim intSID, intAddresshigh, intAddresslow As Integer
+                    intSID = lngFullAddress >> 16
                     intAddresshigh = (lngFullAddress >> 8) And 255
                     intAddresslow = lngFullAddress And 255
 
-                    intDataArray = objSPMI.SpmiSendReadCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intCount, False, 0)
+                    intDataArray = objSPMI.SpmiSendReadCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, intCount, False, 0)
                     ReDim byteDataArray(0 To intDataArray.Length - 1)
                     For Iterator As Integer = 0 To intDataArray.Length - 1
                         byteDataArray(Iterator) = intDataArray(Iterator And &HFF)
@@ -155,12 +155,12 @@ Partial Public Class clsSPMIWrapper_FPGA
         Else
             Try
                 If intCount > &H8 Then intCount = &H8
-                Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-                intPeripheral = lngFullAddress >> 16
+                Dim intSID, intAddresshigh, intAddresslow As Integer
+                intSID = lngFullAddress >> 16
                 intAddresshigh = (lngFullAddress >> 8) And 255
                 intAddresslow = lngFullAddress And 255
 
-                intDataArray = objSPMI.SpmiSendReadCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intCount, False, 0)
+                intDataArray = objSPMI.SpmiSendReadCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, intCount, False, 0)
                 ReDim byteDataArray(0 To intDataArray.Length - 1)
                 For Iterator As Integer = 0 To intDataArray.Length - 1
                     byteDataArray(Iterator) = intDataArray(Iterator And &HFF)
@@ -180,8 +180,8 @@ Partial Public Class clsSPMIWrapper_FPGA
                     Dim intDataArray(0) As Integer
                     Dim lngOffset As Long = br.FullAddress
                     lngOffset = &H1FFFF And lngOffset
-                    Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-                    intPeripheral = br.FullAddress >> 16
+                    Dim intSID, intAddresshigh, intAddresslow As Integer
+                    intSID = br.FullAddress >> 16
                     intAddresshigh = (br.FullAddress >> 8) And &HFF
                     intAddresslow = br.FullAddress And &HFF
 
@@ -189,13 +189,13 @@ Partial Public Class clsSPMIWrapper_FPGA
                     ' from SEC_ACCESS_UNLOCK. It has to go out before the target write. With
                     ' locking on, both writes happen under one lock hold, so no other transfer can
                     ' come between them.
-                    If br.Sec_Lock_Access = 1 Then
+                    If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                         intDataArray(0) = &HA5
-                        objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
+                        objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
                     End If
 
                     intDataArray(0) = br.RegisterValue
-                    objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, 1, intDataArray, False, 0)
+                    objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, 1, intDataArray, False, 0)
 
 
                 Catch ex As Exception
@@ -207,18 +207,18 @@ Partial Public Class clsSPMIWrapper_FPGA
                 Dim intDataArray(0) As Integer
                 Dim lngOffset As Long = br.FullAddress
                 lngOffset = &H1FFFF And lngOffset
-                Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-                intPeripheral = br.FullAddress >> 16
+                Dim intSID, intAddresshigh, intAddresslow As Integer
+                intSID = br.FullAddress >> 16
                 intAddresshigh = (br.FullAddress >> 8) And &HFF
                 intAddresslow = br.FullAddress And &HFF
 
-                If br.Sec_Lock_Access = 1 Then
+                If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                     intDataArray(0) = &HA5
-                    objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
+                    objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
                 End If
 
                 intDataArray(0) = br.RegisterValue
-                objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, 1, intDataArray, False, 0)
+                objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, 1, intDataArray, False, 0)
 
 
             Catch ex As Exception
@@ -239,18 +239,17 @@ Partial Public Class clsSPMIWrapper_FPGA
         ' An array longer than 8 bytes is dropped without writing anything and without any error.
         If intNumBytes > &H8 Then Exit Sub
 
-        Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-        intPeripheral = lngFullAddress >> 16
+        Dim intSID, intAddresshigh, intAddresslow As Integer
+        intSID = lngFullAddress >> 16
         intAddresshigh = (lngFullAddress >> 8) And &HFF
         intAddresslow = lngFullAddress And &HFF
-        Dim strTemp As String = ""
 
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGA
-                objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 0)
+                objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 0)
             End SyncLock
         Else
-            objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 0)
+            objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 0)
         End If
 
     End Sub
@@ -265,32 +264,32 @@ Partial Public Class clsSPMIWrapper_FPGA
             Dim intWriteData(1) As Integer
             Dim lngOffset As Long = br.FullAddress
             lngOffset = &H1FFFF And lngOffset
-            Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-            intPeripheral = br.FullAddress >> 16
+            Dim intSID, intAddresshigh, intAddresslow As Integer
+            intSID = br.FullAddress >> 16
             intAddresshigh = (br.FullAddress >> 8) And 255
             intAddresslow = br.FullAddress And 255
             If Me.UseSPMII2CSyncLock Then
                 SyncLock oRWRegistersLockSPMIFPGA
-                    If br.Sec_Lock_Access = 1 Then
+                    If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                         intDataArray(0) = &HA5
-                        objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
+                        objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
                     End If
 
                     intWriteData(0) = br.RegisterValue
                     intWriteData(1) = br1.RegisterValue
 
-                    objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, 2, intWriteData, False, 0)
+                    objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, 2, intWriteData, False, 0)
                 End SyncLock
             Else
-                If br.Sec_Lock_Access = 1 Then
+                If br.Sec_Lock_Access = BadgerInterfaces.Properties.eSecureRegisterClass.SecureRegister Then
                     intDataArray(0) = &HA5
-                    objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
+                    objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, &HD0, 1, intDataArray, False, 0)
                 End If
 
                 intWriteData(0) = br.RegisterValue
                 intWriteData(1) = br1.RegisterValue
 
-                objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, 2, intWriteData, False, 0)
+                objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, 2, intWriteData, False, 0)
             End If
 
         Catch ex As Exception
@@ -340,12 +339,12 @@ Partial Public Class clsSPMIWrapper_FPGA
         Dim intDataArray() As Integer = {}
         Try
             If intCount > &H8 Then intCount = &H8
-            Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-            intPeripheral = lngFullAddress >> 16
+            Dim intSID, intAddresshigh, intAddresslow As Integer
+            intSID = lngFullAddress >> 16
             intAddresshigh = (lngFullAddress >> 8) And 255
             intAddresslow = lngFullAddress And 255
 
-            intDataArray = objSPMI.SpmiSendReadCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intCount, False, 1)
+            intDataArray = objSPMI.SpmiSendReadCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, intCount, False, 1)
             ReDim byteDataArray(0 To intDataArray.Length - 1)
             For Iterator As Integer = 0 To intDataArray.Length - 1
                 byteDataArray(Iterator) = intDataArray(Iterator) And &HFF
@@ -368,17 +367,17 @@ Partial Public Class clsSPMIWrapper_FPGA
         Dim intNumBytes As Integer = intDataArray.Length
         If intNumBytes > &H8 Then Exit Sub
 
-        Dim intPeripheral, intAddresshigh, intAddresslow As Integer
-        intPeripheral = lngFullAddress >> 16
+        Dim intSID, intAddresshigh, intAddresslow As Integer
+        intSID = lngFullAddress >> 16
         intAddresshigh = (lngFullAddress >> 8) And &HFF
         intAddresslow = lngFullAddress And &HFF
 
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGA
-                objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 1)
+                objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 1)
             End SyncLock
         Else
-            objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 1)
+            objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intAddresshigh, intAddresslow, intNumBytes, intDataArray, False, 1)
         End If
     End Sub
 
@@ -392,12 +391,12 @@ Partial Public Class clsSPMIWrapper_FPGA
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGA
                 Try
-                    Dim intPeripheral As Integer = intPeripheralId >> 16
+                    Dim intSID As Integer = intPeripheralId >> 16
                     Dim intDataArray(0) As Integer
                     intDataArray(0) = &HA5
                     ' intPeripheralId is sent as the high address as given, and its bits from 16
                     ' up are also ORed into the slave id.
-                    objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intPeripheralId, &HD0, 1, intDataArray, False, 0)
+                    objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intPeripheralId, &HD0, 1, intDataArray, False, 0)
 
                 Catch ex As Exception
 
@@ -405,10 +404,10 @@ Partial Public Class clsSPMIWrapper_FPGA
             End SyncLock
         Else
             Try
-                Dim intPeripheral As Integer = intPeripheralId >> 16
+                Dim intSID As Integer = intPeripheralId >> 16
                 Dim intDataArray(0) As Integer
                 intDataArray(0) = &HA5
-                objSPMI.SpmiSendWriteCmdExtLong(intPeripheral Or SID_Mask, intPeripheralId, &HD0, 1, intDataArray, False, 0)
+                objSPMI.SpmiSendWriteCmdExtLong(intSID Or SID_Mask, intPeripheralId, &HD0, 1, intDataArray, False, 0)
 
             Catch ex As Exception
 
@@ -436,9 +435,6 @@ Partial Public Class clsSPMIWrapper_FPGA
         ' One result command per encoded command; each is paired with the input line at the same
         ' index.
         If intErrStatus = 0 And SeqIFObj.InputCode.Count = SeqIFObj.ReturnCode.Count Then
-            Dim lstReturnCode As List(Of List(Of Integer)) = SeqIFObj.ReturnCode
-            Dim lstcmd As List(Of String) = SeqIFObj.InputCommands
-
             For iter = 0 To SeqIFObj.ResultCommands.Count - 1
 
                 Dim intSplit As Integer = SeqIFObj.ResultCommands(iter).LastIndexOf("=")
@@ -446,28 +442,28 @@ Partial Public Class clsSPMIWrapper_FPGA
 
                 ' A result is converted only when its key before the last "=" matches the trimmed
                 ' input line. Unmatched lines add nothing, so lstArch can be shorter than lstInput.
-                If lstInput(iter).ToString().Trim() = strArchitectureWriteCmd(0).ToString().Trim() Then
+                If lstInput(iter).ToString().Trim() = strArchitectureWriteCmd(0).Trim() Then
                     Dim strCmd() As String = strArchitectureWriteCmd(1).Split(",")
 
-                    ' Only &HF0 and &HF2 commands yield a write value; every other command code is
-                    ' skipped.
+                    ' Only SPMI_READ_FPGA (&HF0) and SPMI_READ_BB (&HF2) commands yield a write
+                    ' value; every other command code is skipped.
                     Select Case Convert.ToInt16(strCmd(0), 10)
-                        Case &HF0, &HF2
+                        Case SeqIF.clsSeqIF.SEQ_COMMANDS.SPMI_READ_FPGA, SeqIF.clsSeqIF.SEQ_COMMANDS.SPMI_READ_BB
                             Dim intNumBytes As Integer = Convert.ToInt16(strCmd(5), 10)
-                            Dim intArchitectureWriteString As String = ""
+                            Dim strArchitectureWriteString As String = ""
 
                             ' Each data field is a decimal byte. The last intNumBytes fields
                             ' before strCmd(5) become two hex digits each, first field highest.
                             ' For example, count 2 with fields 18 and 52 gives "12" & "34", which
                             ' is &H1234 (4660).
                             For iter2 As Integer = (5 - intNumBytes) To 4
-                                intArchitectureWriteString = intArchitectureWriteString +
+                                strArchitectureWriteString = strArchitectureWriteString +
                                                              Hex(Convert.ToInt16(strCmd(iter2), 10)).PadLeft(2, "0")
                             Next
 
                             ' The joined hex must fit Int32, so at most four bytes can be combined
                             ' into one value.
-                            lstArch.Add(Convert.ToInt32(intArchitectureWriteString, 16))
+                            lstArch.Add(Convert.ToInt32(strArchitectureWriteString, 16))
 
                     End Select
                 End If

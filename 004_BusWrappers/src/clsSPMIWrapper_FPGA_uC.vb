@@ -349,7 +349,6 @@ Public Class clsSPMIWrapper_FPGA_uC
         Dim intPeripheralID As Integer = lngFullAddress >> 8 And &HFF
         Dim intOffset As Integer = lngFullAddress And &HFF
 
-        Dim PMICObj As String = ""
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGAuC
                 WriteSPMI_Routine2(intUSID Or SID_Mask, intPeripheralID, intOffset, intNum_Bytes, intDataArray)
@@ -383,7 +382,6 @@ Public Class clsSPMIWrapper_FPGA_uC
         Dim intPeripheralID As Integer = lngFullAddress >> 8 And &HFF
         Dim intOffset As Integer = lngFullAddress And &HFF
 
-        Dim PMICObj As String = ""
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMIFPGAuC
                 WriteSPMI_Routine3(intUSID Or SID_Mask, intPeripheralID, intOffset, intNum_Bytes, intDataArray)
@@ -458,33 +456,33 @@ Public Class clsSPMIWrapper_FPGA_uC
     Public Function ReadByte(ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister) As Byte() Implements BadgerInterfaces.Interfaces.CommunicationProtocol.ReadByte
         ' These overloads take the slave ID from the full address through clsSPMIWrapper and then
         ' follow the same locking path as the SID_Mask overloads.
-        Dim identifier As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(br.FullAddress)
-        Return ReadByte(identifier, br)
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(br.FullAddress)
+        Return ReadByte(SID_Mask, br)
     End Function
 
     Public Function ReadPage(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements BadgerInterfaces.Interfaces.CommunicationProtocol.ReadPage
-        Dim identifier As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
-        Return ReadPage(identifier, lngFullAddress, intCount)
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        Return ReadPage(SID_Mask, lngFullAddress, intCount)
     End Function
 
     Public Function ReadPage2(ByVal lngFullAddress As Long, ByVal intCount As Integer) As Byte() Implements BadgerInterfaces.Interfaces.CommunicationProtocol.ReadPage2
-        Dim identifier As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
-        Return ReadPage2(identifier, lngFullAddress, intCount)
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        Return ReadPage2(SID_Mask, lngFullAddress, intCount)
     End Function
 
     Public Sub WriteByte(ByVal br As BadgerInterfaces.Interfaces.IBadgerRegister) Implements BadgerInterfaces.Interfaces.CommunicationProtocol.WriteByte
-        Dim identifier As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(br.FullAddress)
-        WriteByte(identifier, br)
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(br.FullAddress)
+        WriteByte(SID_Mask, br)
     End Sub
 
     Public Sub WritePage(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements BadgerInterfaces.Interfaces.CommunicationProtocol.WritePage
-        Dim identifier As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
-        WritePage(identifier, lngFullAddress, intDataArray)
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        WritePage(SID_Mask, lngFullAddress, intDataArray)
     End Sub
 
     Public Sub WritePage2(ByVal lngFullAddress As Long, ByVal intDataArray() As Integer) Implements BadgerInterfaces.Interfaces.CommunicationProtocol.WritePage2
-        Dim identifier As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
-        WritePage2(identifier, lngFullAddress, intDataArray)
+        Dim SID_Mask As Integer = clsSPMIWrapper.ExtractSIDFromCompleteAddress(lngFullAddress)
+        WritePage2(SID_Mask, lngFullAddress, intDataArray)
     End Sub
 
     Private Sub SEC_ACCESS_UNLOCKRoutine(ByVal SID_Mask As Integer, ByVal intPeripheralId As Integer)
@@ -547,17 +545,15 @@ Public Class clsSPMIWrapper_FPGA_uC
         ' If code generation fails or the counts differ, a message box is shown and an empty list
         ' is returned.
         If errValue = 0 And seq.InputCode.Count = seq.ReturnCode.Count Then
-            Dim lstSPMIData = seq.ReturnCode
-            Dim lstCommands = seq.InputCommands
             For index As Integer = 0 To seq.ResultCommands.Count - 1
                 ' Each result line has the form "name=f0,f1,...", where the name may hold "=" and
                 ' the fields, decimal text, follow the last "=".
                 Dim intSplit As Integer = seq.ResultCommands(index).LastIndexOf("=")
                 Dim strCommands() As String = {seq.ResultCommands(index).Remove(intSplit), seq.ResultCommands(index).Substring(intSplit + 1)}
-                If lstInput(index).ToString.Trim = strCommands(0).ToString.Trim Then
+                If lstInput(index).ToString.Trim = strCommands(0).Trim Then
                     Dim strData() As String = strCommands(1).Split(",")
                     Select Case Convert.ToInt16(strData(0), 10)
-                        Case &HF0, &HF2
+                        Case clsSeqIF.SEQ_COMMANDS.SPMI_READ_FPGA, clsSeqIF.SEQ_COMMANDS.SPMI_READ_BB
                             ' Field 5 holds the byte count. The data bytes are the Count fields
                             ' just before it, ending at field 4, with the most significant byte
                             ' first. A count above 5 makes the start index negative and throws.

@@ -96,7 +96,6 @@ Partial Public Class clsSPMIWrapper_TF_4P0
 
         Dim byData() As Byte = Nothing
         ReDim byData(-1)
-        Dim intCount As Integer = 0
 
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMITF
@@ -223,8 +222,6 @@ Partial Public Class clsSPMIWrapper_TF_4P0
         If UseSPMII2CSyncLock Then
             SyncLock oRWRegistersLockSPMITF
                 Try
-                    Dim arrTempBuffer(1 - 1) As Integer
-
                     Dim lngAddress As Int64 = br.FullAddress
                     lngAddress = lngAddress And &H1FFFF
 
@@ -245,8 +242,6 @@ Partial Public Class clsSPMIWrapper_TF_4P0
             End SyncLock
         Else
             Try
-                Dim arrTempBuffer(1 - 1) As Integer
-
                 Dim lngAddress As Int64 = br.FullAddress
                 lngAddress = lngAddress And &H1FFFF
 
@@ -279,9 +274,6 @@ Partial Public Class clsSPMIWrapper_TF_4P0
     Public Overloads Sub WritePage(ByVal SID_Mask As Integer, ByVal lngFullAddress As Int64, ByVal intDataArray() As Integer) Implements CommunicationProtocol.WritePage
         Dim intByteCount As Integer = intDataArray.Length
         If intByteCount > 8 Then Exit Sub
-
-        Dim intValue As Int32 = 0
-        Dim intByteIndex As Integer = 0
 
         Dim intSID As Integer = (lngFullAddress >> 16)
         Dim intPID As Integer = ((lngFullAddress >> 8) And &HFF)
