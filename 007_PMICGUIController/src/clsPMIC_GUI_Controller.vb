@@ -443,11 +443,11 @@ Public Class clsPMIC_GUI_Controller
 
         End Select
 
-        Dim intDummyControlID As Integer
+        Dim intRowIndex As Integer
 
         If frm.DictGrid.ContainsKey(lngRegister) Then
-            intDummyControlID = CInt(frm.DictGrid.Item(lngRegister))
-        Else : intDummyControlID = 0
+            intRowIndex = frm.DictGrid.Item(lngRegister)
+        Else : intRowIndex = 0
         End If
 
         With frm
@@ -473,19 +473,19 @@ Public Class clsPMIC_GUI_Controller
     Private Sub ScrollConfigGridByRegister(f As IPMICGUI_Form, grd As DataGridView, lngReg As Long)
         Try
 
-            Dim intDummyControlID As Integer
+            Dim intRowIndex As Integer
             ' A register with no DictGrid entry falls back to row 0, so the first row is
             ' selected instead.
             If f.DictGrid.ContainsKey(lngReg) Then
-                intDummyControlID = CInt(f.DictGrid.Item(lngReg))
-            Else : intDummyControlID = 0
+                intRowIndex = f.DictGrid.Item(lngReg)
+            Else : intRowIndex = 0
             End If
 
             ' A row index past the grid's row count ends the method with the selection
             ' unchanged.
-            If intDummyControlID > grd.Rows.Count Then Exit Sub
+            If intRowIndex > grd.Rows.Count Then Exit Sub
 
-            Dim grdrw As DataGridViewRow = grd.Rows(intDummyControlID)
+            Dim grdrw As DataGridViewRow = grd.Rows(intRowIndex)
 
             ' Setting CurrentCell also moves keyboard focus within the grid to that row's
             ' first cell.
