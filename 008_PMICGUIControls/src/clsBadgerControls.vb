@@ -38,9 +38,9 @@ Public Class clsBadgerControls
         End Select
         ' A width of 0 is not treated as a single bit; it takes the range form.
         If bytNumOfBits = 1 Then
-            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft("5", "0") & "[" & bytStartingBit & "]"
+            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft(5, "0"c) & "[" & bytStartingBit & "]"
         Else
-            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft("5", "0") & "[" & bytStartingBit & ":" & (1 + bytStartingBit - bytNumOfBits) & "]"
+            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft(5, "0"c) & "[" & bytStartingBit & ":" & (1 + bytStartingBit - bytNumOfBits) & "]"
         End If
         Return desc
     End Function
@@ -49,9 +49,9 @@ Public Class clsBadgerControls
         Dim desc As String
         desc = ""
         If bytNumOfBits = 1 Then
-            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft("5", "0") & "[" & bytStartingBit & "]"
+            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft(5, "0"c) & "[" & bytStartingBit & "]"
         Else
-            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft("5", "0") & "[" & bytStartingBit & ":" & (1 + bytStartingBit - bytNumOfBits) & "]"
+            desc = desc & Convert.ToString(lngRegister, 16).ToUpper.PadLeft(5, "0"c) & "[" & bytStartingBit & ":" & (1 + bytStartingBit - bytNumOfBits) & "]"
         End If
         Return desc
     End Function
@@ -74,24 +74,24 @@ Public Class clsBadgerControls
     ''' case-sensitive and swaps every "cbo", "txt" or "dud" in the name, not only the prefix.
     ''' </summary>
     Public Function GetLabelControl(ByVal mySC As Control, ByVal mySCParent As Control) As Label
-        Dim s As String
+        Dim strLabelName As String
 
-        s = ""
-        Dim t As String
-        t = mySC.GetType.Name.ToUpper
-        If t = "BadgerComboBox".ToUpper Then
-            s = Replace(mySC.Name, "cbo", "lbl")
-        ElseIf t = "BadgerTextBox".ToUpper Then
-            s = Replace(mySC.Name, "txt", "lbl")
-        ElseIf t = "BadgerDomainUpDown".ToUpper OrElse t = "BadgerDomainUpDownFG2".ToUpper Then
-            s = Replace(mySC.Name, "dud", "lbl")
+        strLabelName = ""
+        Dim strTypeName As String
+        strTypeName = mySC.GetType.Name.ToUpper
+        If strTypeName = "BadgerComboBox".ToUpper Then
+            strLabelName = Replace(mySC.Name, "cbo", "lbl")
+        ElseIf strTypeName = "BadgerTextBox".ToUpper Then
+            strLabelName = Replace(mySC.Name, "txt", "lbl")
+        ElseIf strTypeName = "BadgerDomainUpDown".ToUpper OrElse strTypeName = "BadgerDomainUpDownFG2".ToUpper Then
+            strLabelName = Replace(mySC.Name, "dud", "lbl")
         End If
 
-        ' Only direct children are searched. For any other control type s stays empty, so only a
-        ' child with an empty Name can match. A match that is not a Label fails the conversion to
-        ' the return type.
+        ' Only direct children are searched. For any other control type strLabelName stays empty,
+        ' so only a child with an empty Name can match. A match that is not a Label fails the
+        ' conversion to the return type.
         For Each con As Control In mySCParent.Controls
-            If con.Name.ToUpper = s.ToUpper Then
+            If con.Name.ToUpper = strLabelName.ToUpper Then
                 Return con
             End If
         Next

@@ -80,9 +80,9 @@ Public Class clsBadgerMain
         ' An entry is kept when another entry has the same register, starting bit and width. The
         ' count includes the entry itself, so more than 1 means a duplicate. The cost grows with
         ' the square of the entry count.
-        Dim blnB As IEnumerable(Of clsBadgerIF.IBadgerControlProps) = lstA.Where(Function(p As clsBadgerIF.IBadgerControlProps) lstA.ToArray.Count(Function(q As clsBadgerIF.IBadgerControlProps) p.Register = q.Register And p.StartingBit = q.StartingBit And p.NumOfBits = q.NumOfBits) > 1)
+        Dim lstDuplicates As IEnumerable(Of clsBadgerIF.IBadgerControlProps) = lstA.Where(Function(p As clsBadgerIF.IBadgerControlProps) lstA.ToArray.Count(Function(q As clsBadgerIF.IBadgerControlProps) p.Register = q.Register And p.StartingBit = q.StartingBit And p.NumOfBits = q.NumOfBits) > 1)
 
-        Dim blnC As IEnumerable(Of KeyValuePair(Of String, clsBadgerIF.IBadgerControlProps)) = dict.Where(Function(p As KeyValuePair(Of String, clsBadgerIF.IBadgerControlProps)) dict.ToArray.Count(Function(q As KeyValuePair(Of String, clsBadgerIF.IBadgerControlProps)) p.Key.StartsWith("opt") And p.Value.Index = q.Value.Index) > 1)
+        Dim lstOptIndexDuplicates As IEnumerable(Of KeyValuePair(Of String, clsBadgerIF.IBadgerControlProps)) = dict.Where(Function(p As KeyValuePair(Of String, clsBadgerIF.IBadgerControlProps)) dict.ToArray.Count(Function(q As KeyValuePair(Of String, clsBadgerIF.IBadgerControlProps)) p.Key.StartsWith("opt") And p.Value.Index = q.Value.Index) > 1)
 
         Dim strA As New List(Of String)
         For Each x In dict
@@ -94,16 +94,14 @@ Public Class clsBadgerMain
         Dim strB As New List(Of String)
         strB = strA.Distinct.ToList
 
-        Return blnB
+        Return lstDuplicates
     End Function
 
     ''' <summary>
     ''' Returns the form's own dictionary, keyed by control name.
     ''' </summary>
     Public Function GetBadgerControlPropertiesDict(f As clsBadgerIF.IPMICGUI_Form_Dict) As Dictionary(Of String, clsBadgerIF.IBadgerControlProps)
-        Dim dict As New Dictionary(Of String, clsBadgerIF.IBadgerControlProps)
-        dict = f.GetBadgerControlProperties_Dict
-        Return dict
+        Return f.GetBadgerControlProperties_Dict
     End Function
 
     ''' <summary>
@@ -851,30 +849,28 @@ Public Class clsBadgerMain
     ''' 2) gives "30". Full coverage such as (start 7, width 8) gives an empty result.
     ''' </summary>
     Public Function FindMissingBits(lst As List(Of BadgerSettings)) As String
-        Dim c As String = ""
-        Dim lastBit As Integer = 0
-        Dim a As Integer = 7
+        Dim strMissing As String = ""
+        Dim intBit As Integer = 7
         For Each x In lst
-            Dim b As Integer = x.StartingBit
-            lastBit = b
-            Do While a >= 0
-                If a <> b Then
-                    c = c & a
-                    a -= 1
+            Dim intStartBit As Integer = x.StartingBit
+            Do While intBit >= 0
+                If intBit <> intStartBit Then
+                    strMissing = strMissing & intBit
+                    intBit -= 1
                 Else
                     ' Jumps past the field that was just matched. For a start of 7 and a width of
                     ' 4, bits 7 to 4 are covered and scanning resumes at bit 3.
-                    a = b - x.NumOfBits
+                    intBit = intStartBit - x.NumOfBits
                     Exit Do
                 End If
             Loop
         Next
-        Do While a >= 0
-            c = c & a
-            a -= 1
+        Do While intBit >= 0
+            strMissing = strMissing & intBit
+            intBit -= 1
         Loop
 
-        Return c
+        Return strMissing
     End Function
 
     ''' <summary>
@@ -1020,7 +1016,7 @@ Public Class clsBadgerMain
     ''' </summary>
     Private Function GetBadgerSettingsFromControls(_frm As Form) As List(Of BadgerSettings)
         Dim lst As New List(Of BadgerSettings)
-        Dim lstLabels As New List(Of String)
+        Dim lstDeepControls As New List(Of String)
         For Each ctrl As Control In _frm.Controls
             Select Case ctrl.GetType.Name.ToUpper
                 Case "TabControl".ToUpper
@@ -1095,7 +1091,7 @@ Public Class clsBadgerMain
                                                                                     ' message box.
                                                                                     Case "LABEL", "BUTTON", "NumericUpDown".ToUpper, "UPDOWNBUTTONS".ToUpper, "UPDOWNEDIT".ToUpper
                                                                                     Case Else
-                                                                                        lstLabels.Add(ct6.Name)
+                                                                                        lstDeepControls.Add(ct6.Name)
                                                                                 End Select
 
                                                                             End If
@@ -1126,13 +1122,13 @@ Public Class clsBadgerMain
         Next
 
         ' Count is converted to Boolean, so any nonzero count shows the message.
-        If lstLabels.Count Then
-            Dim strC As String = ""
-            For Each x In lstLabels
-                strC = strC & vbCrLf & x
+        If lstDeepControls.Count Then
+            Dim strNames As String = ""
+            For Each x In lstDeepControls
+                strNames = strNames & vbCrLf & x
             Next
 
-            MsgBox("Very deep controls not included: " & vbCrLf & strC)
+            MsgBox("Very deep controls not included: " & vbCrLf & strNames)
         End If
 
 

@@ -422,17 +422,17 @@ Public Class BadgerTextBox
         If NumOfBits > 8 Then
             Dim lngLowerRegister As Long = _lngRegister
             Dim lngHigherRegister As Long = _lngRegister + 1
-            Dim bytIndexLow As Integer
-            Dim bytIndexHigh As Integer
-            bytIndexLow = (IndexValue And 255)
+            Dim intIndexLow As Integer
+            Dim intIndexHigh As Integer
+            intIndexLow = (IndexValue And 255)
             ' The mask keeps NumOfBits - 8 bits. Above 16 bits the high part can exceed 255, and
             ' CByte then throws OverflowException.
-            bytIndexHigh = ((IndexValue >> 8) And (2 ^ (NumOfBits - 8) - 1))
+            intIndexHigh = ((IndexValue >> 8) And (2 ^ (NumOfBits - 8) - 1))
             'Since index is 16 bits and one register cannot hold them
             'Update with the lower byte
-            objPMICController.UIControlChange(Me.FindForm, lngHigherRegister, 7, 8, CByte(bytIndexLow))
+            objPMICController.UIControlChange(Me.FindForm, lngHigherRegister, 7, 8, CByte(intIndexLow))
             'Update with the higher byte
-            objPMICController.UIControlChange(Me.FindForm, lngLowerRegister, 7, 8, CByte(bytIndexHigh))
+            objPMICController.UIControlChange(Me.FindForm, lngLowerRegister, 7, 8, CByte(intIndexHigh))
             Exit Sub
         End If
         ' CByte throws OverflowException unless the index is 0 to 255.
@@ -445,7 +445,6 @@ Public Class BadgerTextBox
     ''' </summary>
     Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
         MyBase.OnMouseMove(e)
-        Dim RegBit As New clsBadgerControls
         Dim mf As IPMICGUI_Form = Me.FindForm
         mf.RegBitMouseMoveLabel.Text = RegisterBitDesc()
     End Sub

@@ -34,9 +34,7 @@ namespace PmicViLibBase.ViLib
         /// </summary>
         public List<UInt32> hi_ReadDataBuf(ViFpga.eAhbSize dataSize = ViFpga.eAhbSize.wordWidth)
         {
-            List<UInt32> hi_ReadDataBufRet = new List<UInt32>();
-
-            return hi_ReadDataBufRet;
+            return new List<UInt32>();
         }
 
         public void hi_AppendI2CReadByte(UInt32 uiSlaveAddr, UInt32 uiRegAddr, ViFpga.eI2CExtBus eBusSel, string sReadReg, bool bPushToDataBuf, bool bIs16BitRegAddr = false)
