@@ -73,14 +73,14 @@ Public Class clsLDORegisters_V8F
         ' names repeat once per block, so a lookup by Name alone matches three entries;
         ' ParentPeripheralName or FullAddress is needed to pick one.
         Dim _lstRegs As New List(Of IBadgerRegister)
-        Dim _obj As New BadgerRegister
+        Dim objRegister As New BadgerRegister
         ''Peripheral LDO01
-        _obj = New BadgerRegister()
+        objRegister = New BadgerRegister()
         ' Each entry starts with a fresh New before its With block and ends with an Add. Reusing
-        ' _obj without the New would overwrite the object already in the list and add it a second
-        ' time. Every field is set explicitly rather than left to BadgerRegister's own initial
-        ' values.
-        With _obj
+        ' objRegister without the New would overwrite the object already in the list and add it a
+        ' second time. Every field is set explicitly rather than left to BadgerRegister's own
+        ' initial values.
+        With objRegister
             ' IPCAT_Id follows the block, not the register: 51 for every LDO01 entry, 52 for LDO02
             ' and 53 for LDO03.
             .IPCAT_Id = 51
@@ -109,9 +109,9 @@ Public Class clsLDORegisters_V8F
             ' 81–219, Test_Registers 224–239, Trim_Registers 240–246.
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -128,9 +128,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -146,9 +146,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -164,9 +164,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -187,9 +187,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -205,9 +205,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -227,9 +227,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -246,9 +246,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -268,9 +268,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -287,9 +287,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             ' No_Doc varies from register to register but is the same for a given register in all
@@ -309,9 +309,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -331,9 +331,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -351,9 +351,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -369,9 +369,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -389,9 +389,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -411,9 +411,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -431,9 +431,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -452,9 +452,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -471,9 +471,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -491,9 +491,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -510,9 +510,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -534,9 +534,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -553,9 +553,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -573,9 +573,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -596,9 +596,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -614,9 +614,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -634,9 +634,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -653,9 +653,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -673,9 +673,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -691,9 +691,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -710,9 +710,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -729,9 +729,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -749,9 +749,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -770,9 +770,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -788,9 +788,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -808,9 +808,9 @@ Public Class clsLDORegisters_V8F
             ' no entry.
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -826,9 +826,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -847,9 +847,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -866,9 +866,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -885,9 +885,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -904,9 +904,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -923,9 +923,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -943,9 +943,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -963,9 +963,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -982,9 +982,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1001,9 +1001,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -1021,9 +1021,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1045,9 +1045,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1065,9 +1065,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1084,9 +1084,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1104,9 +1104,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1123,9 +1123,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1141,9 +1141,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1162,9 +1162,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1181,9 +1181,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1199,9 +1199,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1217,9 +1217,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1238,9 +1238,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1256,9 +1256,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1275,9 +1275,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1295,9 +1295,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1314,9 +1314,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1335,9 +1335,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1353,9 +1353,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1371,9 +1371,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1389,9 +1389,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1409,9 +1409,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1428,9 +1428,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1448,14 +1448,14 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
+        _lstRegs.Add(objRegister)
         ''Peripheral LDO02
-        _obj = New BadgerRegister()
+        objRegister = New BadgerRegister()
         ' The LDO02 block has the same 69 registers, masks, defaults, attributes and No_Doc flags
         ' as LDO01. Only IPCAT_Id, ParentPeripheralName and FullAddress differ, and every address
         ' is exactly 256 higher. An edit to one register in one block is not carried into the
         ' others.
-        With _obj
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1472,9 +1472,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1490,9 +1490,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1508,9 +1508,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1526,9 +1526,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1544,9 +1544,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1562,9 +1562,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1580,9 +1580,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1598,9 +1598,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1617,9 +1617,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1635,9 +1635,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -1653,9 +1653,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1671,9 +1671,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1689,9 +1689,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1707,9 +1707,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1725,9 +1725,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1744,9 +1744,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1762,9 +1762,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1782,9 +1782,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1800,9 +1800,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1818,9 +1818,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1836,9 +1836,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1855,9 +1855,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1873,9 +1873,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1891,9 +1891,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1911,9 +1911,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1929,9 +1929,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1947,9 +1947,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1965,9 +1965,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1983,9 +1983,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2001,9 +2001,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2019,9 +2019,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2037,9 +2037,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2055,9 +2055,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2074,9 +2074,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2092,9 +2092,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2110,9 +2110,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2128,9 +2128,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2146,9 +2146,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2164,9 +2164,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2182,9 +2182,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2200,9 +2200,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2218,9 +2218,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2236,9 +2236,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2254,9 +2254,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2272,9 +2272,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2290,9 +2290,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2308,9 +2308,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2328,9 +2328,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2346,9 +2346,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2364,9 +2364,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2382,9 +2382,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2400,9 +2400,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2418,9 +2418,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2436,9 +2436,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2454,9 +2454,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2472,9 +2472,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2490,9 +2490,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2508,9 +2508,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2526,9 +2526,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2544,9 +2544,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2562,9 +2562,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2582,9 +2582,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2600,9 +2600,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2618,9 +2618,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2636,9 +2636,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2654,9 +2654,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2672,9 +2672,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2690,9 +2690,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2709,12 +2709,12 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
+        _lstRegs.Add(objRegister)
         ''Peripheral LDO03
-        _obj = New BadgerRegister()
+        objRegister = New BadgerRegister()
         ' The LDO03 block repeats LDO01 again, with IPCAT_Id 53 and every address 512 above LDO01
         ' and 256 above LDO02.
-        With _obj
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2731,9 +2731,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2749,9 +2749,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2767,9 +2767,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2785,9 +2785,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2803,9 +2803,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2821,9 +2821,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2839,9 +2839,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2857,9 +2857,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2876,9 +2876,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2894,9 +2894,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -2912,9 +2912,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Common_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2930,9 +2930,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2948,9 +2948,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2966,9 +2966,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -2984,9 +2984,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3002,9 +3002,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3020,9 +3020,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3039,9 +3039,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3057,9 +3057,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3075,9 +3075,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3093,9 +3093,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.INT_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3112,9 +3112,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3130,9 +3130,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3148,9 +3148,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VS_LDOSMPS_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3167,9 +3167,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3185,9 +3185,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3203,9 +3203,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3221,9 +3221,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3239,9 +3239,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3257,9 +3257,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3275,9 +3275,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3293,9 +3293,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3311,9 +3311,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3330,9 +3330,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3348,9 +3348,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.VSET_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3366,9 +3366,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3384,9 +3384,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3402,9 +3402,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3420,9 +3420,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3438,9 +3438,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3456,9 +3456,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3474,9 +3474,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3492,9 +3492,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3510,9 +3510,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3528,9 +3528,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3546,9 +3546,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3564,9 +3564,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3584,9 +3584,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3602,9 +3602,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3620,9 +3620,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3638,9 +3638,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3656,9 +3656,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3674,9 +3674,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.BYPASS_Reg_Category
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3692,9 +3692,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3710,9 +3710,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3728,9 +3728,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3746,9 +3746,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3764,9 +3764,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3782,9 +3782,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3800,9 +3800,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3818,9 +3818,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3838,9 +3838,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.C
             .RegisterType = BadgerRegisterTypes.Test_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3856,9 +3856,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.R
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3874,9 +3874,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3892,9 +3892,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3910,9 +3910,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3928,9 +3928,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3946,9 +3946,9 @@ Public Class clsLDORegisters_V8F
             .ReadWriteAttribute = AccessType.W
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
-        _lstRegs.Add(_obj)
-        _obj = New BadgerRegister()
-        With _obj
+        _lstRegs.Add(objRegister)
+        objRegister = New BadgerRegister()
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3966,7 +3966,7 @@ Public Class clsLDORegisters_V8F
             .RegisterType = BadgerRegisterTypes.Trim_Registers
         End With
         ' After this Add the list holds 207 entries, 69 per block, all in ascending address order.
-        _lstRegs.Add(_obj)
+        _lstRegs.Add(objRegister)
         Return _lstRegs
     End Function
 

@@ -64,11 +64,11 @@ Public Class clsLDORegisters_V8G
     Private Function GetRegisters() As List(Of Interfaces.IBadgerRegister)
         Dim lstRegs As New List(Of Interfaces.IBadgerRegister)
 
-        Dim clsR As New BadgerRegister
+        Dim objRegister As New BadgerRegister
         'Peripheral LDO01
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' LDO01 block: IPCAT_Id 51, base address 0xC100, 69 entries from offset 0x00 to 0xF6.
-        With clsR
+        With objRegister
             ' IPCAT_Id moves with ParentPeripheralName: 51 for LDO01, 52 for LDO02, 53 for LDO03.
             ' Change both together when copying an entry to another block.
             .IPCAT_Id = 51
@@ -99,11 +99,11 @@ Public Class clsLDORegisters_V8G
         End With
         ' Add order is list order. An entry inserted out of place breaks the ascending address
         ' order, and any caller that works by position sees every later entry shift.
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -119,11 +119,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -141,11 +141,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -161,11 +161,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -183,11 +183,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -203,11 +203,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -226,11 +226,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -247,11 +247,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -269,11 +269,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -290,11 +290,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             ' TRIM_CAL_STATUS is the first entry in the list with No_Doc True. From MISC1 onward,
@@ -313,13 +313,13 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' The INTERRUPT entries run from offset 0x10 to 0x1D. All of them use only bit 1 (0x2),
         ' except INT_MID_SEL (0x3), INT_PRIORITY (0x1) and INT_SELF_CLEARING (0x1).
-        With clsR
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -335,11 +335,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -357,11 +357,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -377,11 +377,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -399,11 +399,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -422,11 +422,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.WRITE_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -444,11 +444,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -467,11 +467,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -488,11 +488,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -510,11 +510,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -531,11 +531,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -554,11 +554,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -576,11 +576,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -597,11 +597,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -623,11 +623,11 @@ Public Class clsLDORegisters_V8G
             ' The ARRAY entries run from offset 0x40 to 0x4C, with no entries at 0x48 or 0x4A.
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -643,11 +643,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -665,11 +665,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -685,11 +685,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -707,11 +707,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -727,11 +727,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -748,11 +748,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -768,11 +768,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -789,11 +789,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -813,11 +813,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -835,11 +835,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -857,11 +857,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -877,11 +877,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -899,11 +899,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -921,11 +921,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -942,11 +942,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -963,11 +963,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -984,11 +984,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -1006,11 +1006,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1027,11 +1027,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1048,11 +1048,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1069,11 +1069,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = False
@@ -1090,11 +1090,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1115,11 +1115,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1137,11 +1137,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1159,11 +1159,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1180,11 +1180,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1201,11 +1201,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1221,11 +1221,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1244,11 +1244,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1265,11 +1265,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1285,11 +1285,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1305,11 +1305,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1328,11 +1328,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1348,11 +1348,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1369,11 +1369,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1390,11 +1390,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1411,11 +1411,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.WRITE_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1433,11 +1433,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1455,11 +1455,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1477,11 +1477,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1497,11 +1497,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1519,11 +1519,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1540,11 +1540,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO01
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 51
             .ParentPeripheralName = "LDO01"
             .No_Doc = True
@@ -1561,13 +1561,13 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' LDO02 block: IPCAT_Id 52, base 0xC200. It holds the same 69 entries as LDO01, each at
         ' its LDO01 address plus 0x100.
-        With clsR
+        With objRegister
             ' This value must stay 52 for every entry whose ParentPeripheralName is "LDO02".
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
@@ -1584,11 +1584,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1604,11 +1604,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1624,11 +1624,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1644,11 +1644,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1664,11 +1664,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1684,11 +1684,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1704,11 +1704,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1724,11 +1724,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1746,11 +1746,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1766,11 +1766,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -1786,13 +1786,13 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' The LDO02 INTERRUPT entries start here, at 0xC210, and run to 0xC21D with the same gaps
         ' as LDO01.
-        With clsR
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1808,11 +1808,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1828,11 +1828,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1848,11 +1848,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1868,11 +1868,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1888,11 +1888,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.WRITE_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1908,11 +1908,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1930,11 +1930,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1950,11 +1950,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1970,11 +1970,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -1990,11 +1990,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2012,11 +2012,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2032,11 +2032,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2052,11 +2052,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2073,11 +2073,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2093,11 +2093,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2113,11 +2113,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2133,11 +2133,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2153,11 +2153,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2173,11 +2173,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2193,11 +2193,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2213,11 +2213,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2233,11 +2233,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2254,11 +2254,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2274,11 +2274,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2294,11 +2294,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2314,11 +2314,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2334,11 +2334,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2354,11 +2354,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2374,11 +2374,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2394,11 +2394,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2414,11 +2414,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2434,11 +2434,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2454,11 +2454,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2474,11 +2474,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2494,11 +2494,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = False
@@ -2514,13 +2514,13 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' LDO02's LOCKBIT_D1 is at 0xC2D1. The 11 LDO02 entries that name it use the same
         ' attribute text as LDO01.
-        With clsR
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2536,11 +2536,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2556,11 +2556,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2576,11 +2576,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2596,11 +2596,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2616,11 +2616,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2636,11 +2636,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2656,11 +2656,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2676,11 +2676,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2696,11 +2696,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2716,11 +2716,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2736,11 +2736,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2756,11 +2756,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2776,11 +2776,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2796,11 +2796,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2817,12 +2817,12 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.WRITE_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' The LDO02 TRIM_CODE entries run from 0xC2F0 to 0xC2F6.
-        With clsR
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2838,11 +2838,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2858,11 +2858,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2878,11 +2878,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2898,11 +2898,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2918,11 +2918,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2938,11 +2938,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO02
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 52
             .ParentPeripheralName = "LDO02"
             .No_Doc = True
@@ -2958,13 +2958,13 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' LDO03 block: IPCAT_Id 53, base 0xC300. Each entry is at its LDO01 address plus 0x200,
         ' with every other field copied from LDO01.
-        With clsR
+        With objRegister
             ' This value must stay 53 for every entry whose ParentPeripheralName is "LDO03".
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
@@ -2981,11 +2981,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3001,11 +3001,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3021,11 +3021,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3041,11 +3041,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3061,11 +3061,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3081,11 +3081,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3101,11 +3101,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3121,11 +3121,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3143,11 +3143,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3163,11 +3163,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3183,12 +3183,12 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.NORMAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' The LDO03 INTERRUPT entries start here, at 0xC310.
-        With clsR
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3204,11 +3204,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3224,11 +3224,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3244,11 +3244,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3264,11 +3264,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3284,11 +3284,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.WRITE_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3304,11 +3304,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3326,11 +3326,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3346,11 +3346,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3366,11 +3366,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3386,11 +3386,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INTERRUPT
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3407,11 +3407,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3427,11 +3427,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3447,11 +3447,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.CONFIG
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3468,11 +3468,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3488,11 +3488,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3508,11 +3508,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3528,11 +3528,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3548,11 +3548,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3568,11 +3568,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3588,11 +3588,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3608,11 +3608,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3628,11 +3628,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3648,11 +3648,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3668,11 +3668,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.ARRAY
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3688,11 +3688,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3708,11 +3708,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3728,11 +3728,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3748,11 +3748,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3768,11 +3768,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3788,11 +3788,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3808,11 +3808,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3828,11 +3828,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3848,11 +3848,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3868,11 +3868,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3888,11 +3888,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = False
@@ -3908,11 +3908,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3929,11 +3929,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3949,11 +3949,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3969,11 +3969,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -3989,11 +3989,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4009,11 +4009,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4029,11 +4029,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.FUNCTIONAL
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4049,11 +4049,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4069,11 +4069,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4089,11 +4089,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4109,11 +4109,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4129,11 +4129,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4149,11 +4149,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4169,11 +4169,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4189,11 +4189,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4209,13 +4209,13 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.WRITE_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.INT_TEST
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
+        objRegister = New BadgerRegister
         ' The LDO03 TRIM_CODE entries run from 0xC3F0 to 0xC3F6, the last addresses in the
         ' catalogue.
-        With clsR
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4231,11 +4231,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_ONLY
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4251,11 +4251,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4271,11 +4271,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4291,11 +4291,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4311,11 +4311,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4331,11 +4331,11 @@ Public Class clsLDORegisters_V8G
             .ReadWriteAttribute = Interfaces.AccessType.READ_WRITE
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
 
         'Peripheral LDO03
-        clsR = New BadgerRegister
-        With clsR
+        objRegister = New BadgerRegister
+        With objRegister
             .IPCAT_Id = 53
             .ParentPeripheralName = "LDO03"
             .No_Doc = True
@@ -4352,7 +4352,7 @@ Public Class clsLDORegisters_V8G
             .RegisterType = Interfaces.BadgerRegisterTypes.TRIM_CODE
         End With
         ' This is the last of the 207 entries, 69 per block. Nothing is added after it.
-        lstRegs.Add(clsR)
+        lstRegs.Add(objRegister)
         ' Returns the new list. The constructor stores it, so this method runs once per instance.
         Return lstRegs
     End Function

@@ -37,7 +37,7 @@ Public Class clsQGRegisters
 
 #Region "Functions"
     Private Function GetRegisters() As List(Of IBadgerRegister)
-        Dim lstStuff As New List(Of IBadgerRegister)
+        Dim lstRegisters As New List(Of IBadgerRegister)
         Dim NewRegister As IBadgerRegister
 
         NewRegister = New BadgerRegister
@@ -57,7 +57,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -77,7 +77,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -97,7 +97,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -117,7 +117,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -137,7 +137,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -157,7 +157,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -177,7 +177,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -197,7 +197,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -217,7 +217,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H2, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -237,7 +237,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -257,7 +257,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -277,7 +277,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -297,7 +297,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -317,7 +317,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -337,7 +337,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -357,7 +357,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -377,7 +377,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -397,7 +397,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -417,7 +417,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -437,7 +437,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -457,7 +457,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -477,7 +477,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -497,7 +497,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -517,7 +517,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -537,7 +537,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H0, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -557,7 +557,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -577,7 +577,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -597,7 +597,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -617,7 +617,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -637,7 +637,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H2, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -657,7 +657,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -677,7 +677,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -697,7 +697,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -717,7 +717,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -737,7 +737,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -757,7 +757,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H1, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -777,7 +777,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H2, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -797,7 +797,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -817,7 +817,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -837,7 +837,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -857,7 +857,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -877,7 +877,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -897,7 +897,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -917,7 +917,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H3, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -937,7 +937,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -957,7 +957,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
         NewRegister = New BadgerRegister
         With NewRegister
@@ -976,7 +976,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
         NewRegister = New BadgerRegister
         With NewRegister
@@ -995,7 +995,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1015,7 +1015,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1035,7 +1035,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1055,7 +1055,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1075,7 +1075,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1095,7 +1095,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1115,7 +1115,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1135,7 +1135,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1155,7 +1155,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1175,7 +1175,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1195,7 +1195,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1215,7 +1215,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1235,7 +1235,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1255,7 +1255,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1275,7 +1275,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1295,7 +1295,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1315,7 +1315,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1335,7 +1335,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1355,7 +1355,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1375,7 +1375,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1395,7 +1395,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1415,7 +1415,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1435,7 +1435,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1455,7 +1455,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1475,7 +1475,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1495,7 +1495,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1515,7 +1515,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1535,7 +1535,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1555,7 +1555,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1575,7 +1575,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1595,7 +1595,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1615,7 +1615,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1635,7 +1635,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1655,7 +1655,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1675,7 +1675,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
         NewRegister = New BadgerRegister
         With NewRegister
@@ -1694,7 +1694,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1714,7 +1714,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1734,7 +1734,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1754,7 +1754,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
         NewRegister = New BadgerRegister
         With NewRegister
@@ -1773,7 +1773,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1793,7 +1793,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1813,7 +1813,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1833,7 +1833,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1853,7 +1853,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1873,7 +1873,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1893,7 +1893,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1913,7 +1913,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1933,7 +1933,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1953,7 +1953,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1973,7 +1973,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -1993,7 +1993,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2013,7 +2013,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2033,7 +2033,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2053,7 +2053,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2073,7 +2073,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2093,7 +2093,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2113,7 +2113,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2133,7 +2133,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2153,7 +2153,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2173,7 +2173,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2193,7 +2193,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2213,7 +2213,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2233,7 +2233,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2253,7 +2253,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2273,7 +2273,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
         NewRegister = New BadgerRegister
         With NewRegister
@@ -2292,7 +2292,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2312,7 +2312,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
         NewRegister = New BadgerRegister
         With NewRegister
@@ -2331,7 +2331,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2351,7 +2351,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2371,7 +2371,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H0, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2391,7 +2391,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2411,7 +2411,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2431,7 +2431,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2451,7 +2451,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2471,7 +2471,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H4, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2491,7 +2491,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2511,7 +2511,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2531,7 +2531,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2551,7 +2551,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2571,7 +2571,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2591,7 +2591,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2611,7 +2611,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
         NewRegister = New BadgerRegister
         With NewRegister
@@ -2630,7 +2630,7 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
 
         NewRegister = New BadgerRegister
@@ -2650,9 +2650,9 @@ Public Class clsQGRegisters
             .ReadWriteAttribute = CType(&H1, BadgerInterfaces.Interfaces.AccessType)
             .RegisterType = CType(&H5, BadgerInterfaces.Interfaces.BadgerRegisterTypes)
         End With
-        lstStuff.Add(NewRegister)
+        lstRegisters.Add(NewRegister)
 
-        Return lstStuff
+        Return lstRegisters
 
     End Function
 
