@@ -84,27 +84,27 @@ Public Class BadgerRegister
         Get
             ' Any nonzero FTrim counts as True and selects the mapped ranges below.
             If _FTrim Then
-                Dim strclsPeripheralMapping As New clsPeripheralMapping
+                Dim objPeripheralMapping As New clsPeripheralMapping
 
                 ' Only the low byte of the address picks the colour. The first matching Case wins,
                 ' so overlapping ranges depend on this order. If no range matches, the property
                 ' returns Color.Empty.
                 Select Case (_FullAddress And &HFF)
-                    Case strclsPeripheralMapping.StatusStart To strclsPeripheralMapping.StatusEnd
+                    Case objPeripheralMapping.StatusStart To objPeripheralMapping.StatusEnd
                         Return Color.LightCyan
-                    Case strclsPeripheralMapping.InterruptStart To strclsPeripheralMapping.InterruptEnd
+                    Case objPeripheralMapping.InterruptStart To objPeripheralMapping.InterruptEnd
                         Return Color.LightGreen
-                    Case strclsPeripheralMapping.ReservedStart To strclsPeripheralMapping.ReservedEnd
+                    Case objPeripheralMapping.ReservedStart To objPeripheralMapping.ReservedEnd
                         Return Color.White
-                    Case strclsPeripheralMapping.CommandFTRIMStart To strclsPeripheralMapping.CommandFTRIMEnd
+                    Case objPeripheralMapping.CommandFTRIMStart To objPeripheralMapping.CommandFTRIMEnd
                         Return Color.LightSkyBlue
-                    Case strclsPeripheralMapping.ConfigStart To strclsPeripheralMapping.ConfigEnd
+                    Case objPeripheralMapping.ConfigStart To objPeripheralMapping.ConfigEnd
                         Return Color.LightGoldenrodYellow
-                    Case strclsPeripheralMapping.ControlFTRIMStart To strclsPeripheralMapping.ControlFTRIMEnd
+                    Case objPeripheralMapping.ControlFTRIMStart To objPeripheralMapping.ControlFTRIMEnd
                         Return Color.LightBlue
-                    Case strclsPeripheralMapping.TestStart To strclsPeripheralMapping.TestEnd
+                    Case objPeripheralMapping.TestStart To objPeripheralMapping.TestEnd
                         Return Color.LightGray
-                    Case strclsPeripheralMapping.TrimStart To strclsPeripheralMapping.TrimEnd
+                    Case objPeripheralMapping.TrimStart To objPeripheralMapping.TrimEnd
                         Return Color.LightPink
                 End Select
             Else

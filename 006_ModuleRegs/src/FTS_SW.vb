@@ -33,8 +33,7 @@ Public Class clsFTSRegisters_V6F
     End Property
 
     Private Function GetRegisters() As List(Of Interfaces.IBadgerRegister)
-        Dim com As New clsFTSRegisters()
-        Return com.GetRegisters()
+        Return New clsFTSRegisters().GetRegisters()
     End Function
 End Class
 
@@ -63,8 +62,7 @@ Public Class clsFTSRegisters_V6J
     End Property
 
     Private Function GetRegisters() As List(Of Interfaces.IBadgerRegister)
-        Dim com As New clsFTSRegisters()
-        Return com.GetRegisters()
+        Return New clsFTSRegisters().GetRegisters()
 
     End Function
 End Class

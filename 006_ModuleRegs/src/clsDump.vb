@@ -59,7 +59,6 @@ Public Class clsDump
         strData = "Address, Data"
         strSB.AppendLine(strData)
 
-        Dim i As Integer = 0
         ' Every item is cast to BadgerRegister, so any other IBadgerRegister implementation throws
         ' InvalidCastException. A register is skipped when its no-doc flag equals
         ' gblnEnableNoDocProtect and Samba mode is off. With Samba mode on, every register is
@@ -70,7 +69,6 @@ Public Class clsDump
 
             strData = Hex(reg.FullAddress) & "," & Hex(reg.RegisterValue).PadLeft(2, "0"c)
             strSB.AppendLine(strData)
-            i += 1
         Next reg
 
         ' False overwrites an existing file rather than appending to it.
@@ -95,7 +93,6 @@ Public Class clsDump
         strData = "(0x),(0x),(string),(string)"
         strSB.AppendLine(strData)
 
-        Dim i As Integer = 0
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
             If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
@@ -109,7 +106,6 @@ Public Class clsDump
                         & "," & reg.ParentPeripheralName _
                         & "," & reg.Name
             strSB.AppendLine(strData)
-            i += 1
         Next reg
 
         Dim sw As New StreamWriter(strFileName, False)
@@ -125,8 +121,6 @@ Public Class clsDump
         Dim strSB As New StringBuilder
         Dim strData As String = ""
 
-        Dim dmpMain As New clsDump()
-
         ' FindDumpFileType recognises the file by this root element.
         strSB.AppendLine("<pmicDump version='1'>")
         strSB.AppendLine("  <timestamp>" & Now() & "</timestamp>")
@@ -139,7 +133,6 @@ Public Class clsDump
         Dim sSlaveId1 As String = Hex(intSlaveId + 1)
         strSB.AppendLine("      <bus type='" & strProtocol & "' slaveid0='0x" & sSlaveId0 & "' slaveid1='0x" & sSlaveId1 & "' />")
 
-        Dim i As Integer = 0
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
             If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
@@ -147,7 +140,6 @@ Public Class clsDump
             ' LoadXML reads these attributes by position, so address must stay before value.
             strData = "      <register address='0x" & Hex(reg.FullAddress) & "' value='0x" & Hex(reg.RegisterValue) & "' />"
             strSB.AppendLine(strData)
-            i += 1
         Next reg
 
         strSB.AppendLine("    </pmic>")
@@ -171,7 +163,6 @@ Public Class clsDump
         strData = "Command,Address_Offset,Data,Peripheral_Name,Mask"
         strSB.AppendLine(strData)
 
-        Dim i As Integer = 0
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
             If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
@@ -183,7 +174,6 @@ Public Class clsDump
                                              & ",0x" & Hex(reg.ReadMask)
 
             strSB.AppendLine(strData)
-            i += 1
         Next reg
 
         Dim sw As New StreamWriter(strFileName, False)
@@ -216,12 +206,9 @@ Public Class clsDump
         strSB.AppendLine(strData)
 
 
-        Dim i As Integer = 0
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
             If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
-
-            Dim strStuff As String = ""
 
             '#SWName;Address;R/W;DefaultValue;Value
             strData = reg.Name _
@@ -232,8 +219,6 @@ Public Class clsDump
             ' Only the address (column 1) and the read value (column 4) are read back. The reset
             ' value is not.
             strSB.AppendLine(strData)
-
-            i += 1
         Next reg
 
         Dim sw As New StreamWriter(strFileName, False)
@@ -319,13 +304,13 @@ Public Class clsDump
                     For Each prntNode As XmlNode In lstNodes
                         ' Attributes are taken by position, not by name. Only a lowercase "0x"
                         ' prefix is removed.
-                        Dim lngAddress As String = prntNode.Attributes(0).InnerText.Replace("0x", "") 'Hex
-                        Dim intData As String = prntNode.Attributes(1).InnerText.Replace("0x", "") 'Hex
+                        Dim strAddressHex As String = prntNode.Attributes(0).InnerText.Replace("0x", "") 'Hex
+                        Dim strDataHex As String = prntNode.Attributes(1).InnerText.Replace("0x", "") 'Hex
 
-                        Dim lngAddressDec As Long = Convert.ToInt32(lngAddress.Trim, 16)
+                        Dim lngAddressDec As Long = Convert.ToInt32(strAddressHex.Trim, 16)
                         ' Values 8000 to FFFF read back negative, and five or more hex digits
                         ' overflow into the catch.
-                        Dim intDataDec As Integer = Convert.ToInt16(intData.Trim, 16)
+                        Dim intDataDec As Integer = Convert.ToInt16(strDataHex.Trim, 16)
                         ' A repeated address makes Add throw, so the whole load ends as {0: -1}.
                         lstRegAddVal.Add(lngAddressDec, intDataDec)
                     Next
@@ -418,12 +403,12 @@ Public Class clsDump
                 'Get the base address from the name
                 Dim lngBaseAddress As Long = prnNames.GetPeripheralAddressFromName(arrData(3).Trim)
 
-                Dim lngAddressOffset As Integer = Convert.ToInt16(arrData(1), 16)
+                Dim intAddressOffset As Integer = Convert.ToInt16(arrData(1), 16)
                 Dim intData As Integer = Convert.ToInt16(arrData(2), 16)
 
                 ' OR matches addition only when the base has no bits in the offset's range. A base
                 ' of &H1000 with offset "40" gives &H1040.
-                Dim lngTotalAddress As Long = lngBaseAddress Or lngAddressOffset
+                Dim lngTotalAddress As Long = lngBaseAddress Or intAddressOffset
                 lstAddDat.Add(lngTotalAddress, intData)
             Next intLine
 
@@ -570,10 +555,10 @@ Public Class clsDump
 
                 For Each arrData As Object In lstEachRowString
                     'Configure the strAddress
-                    Dim intDummy8bitAddress = CInt(Val("&h" & arrData(0)) And CInt(&HFFFF))
+                    Dim intRowStartAddress = CInt(Val("&h" & arrData(0)) And &HFFFF)
                     Dim str16BitAddress As String
                     For i1 = 1 To 16
-                        str16BitAddress = "&h" & Hex(intDummy8bitAddress + i1 - 1).ToString.PadLeft(2, "0"c)
+                        str16BitAddress = "&h" & Hex(intRowStartAddress + i1 - 1).ToString.PadLeft(2, "0"c)
                         Dim str8Data As String = "&h" & arrData(i1)
                         Dim arrData2(1) As String : arrData2(0) = str16BitAddress.Trim : arrData2(1) = str8Data.Trim
                         lstRegAddVal.Add(arrData2)

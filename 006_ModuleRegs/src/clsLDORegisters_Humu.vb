@@ -27,9 +27,7 @@ Partial Public Class clsLDORegisters_Humu
     End Property
 
     Private Function GetRegisters() As List(Of Interfaces.IBadgerRegister)
-        Dim x As New clsLDORegisters
-
-        Return x.GetLDORegisters
+        Return New clsLDORegisters().GetLDORegisters()
     End Function
 
 End Class

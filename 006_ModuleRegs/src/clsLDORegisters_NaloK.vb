@@ -38,9 +38,7 @@ Partial Public Class clsLDORegisters_NaloK
     End Property
 
     Private Function GetRegisters() As List(Of IBadgerRegister)
-        Dim x As New clsLDORegisters
-
-        Return x.GetLDORegisters
+        Return New clsLDORegisters().GetLDORegisters()
     End Function
 
 End Class

@@ -25,9 +25,7 @@ Partial Public Class clsLDORegisters_NaloL
     End Property
 
     Private Function GetRegisters() As List(Of IBadgerRegister)
-        Dim x As New clsLDORegisters
-
-        Return x.GetLDORegisters
+        Return New clsLDORegisters().GetLDORegisters()
     End Function
 
 End Class

@@ -34,8 +34,6 @@ Public Class clsLDORegisters_V6F
     End Property
 
     Private Function GetRegisters() As List(Of Interfaces.IBadgerRegister)
-        Dim x As New clsLDORegisters
-
-        Return x.GetLDORegisters
+        Return New clsLDORegisters().GetLDORegisters()
     End Function
 End Class

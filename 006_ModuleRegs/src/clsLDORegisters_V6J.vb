@@ -31,8 +31,6 @@ Public Class clsLDORegisters_V6J
     End Property
 
     Private Function GetRegisters() As List(Of Interfaces.IBadgerRegister)
-        Dim x As New clsLDORegisters
-
-        Return x.GetLDORegisters
+        Return New clsLDORegisters().GetLDORegisters()
     End Function
 End Class

@@ -64,8 +64,7 @@ Public Class clsRegisterUpdates
     Public Function GetBadgerRegisterFromAddress(ByVal lngAddress As Long) As IBadgerRegister
         ' Returns Nothing when no register matches, so callers must check before they dereference.
         ' With repeated addresses, only the first is returned.
-        Dim breg As IBadgerRegister = _lstModuleRegisters.Find(Function(breg1) breg1.FullAddress = lngAddress)
-        Return breg
+        Return _lstModuleRegisters.Find(Function(breg1) breg1.FullAddress = lngAddress)
     End Function
 
     ''' <summary>
@@ -121,10 +120,9 @@ Public Class clsRegisterUpdates
     ''' argument only decides whether the first six offsets of each page are zeroed.
     ''' </summary>
     Public Function FindChecksum(ByVal brt As BadgerRegisterTypes) As String
-        Dim slctreg As New List(Of IBadgerRegister)
+        Dim slctreg As List(Of IBadgerRegister)
         Dim lngVal As Long
         Dim intValues() As Integer
-        Dim strTempResult As String
         ' Only read-write registers that are not Summit trim registers take part. A register that
         ' changes either property changes the checksum input.
         slctreg = _lstModuleRegisters.FindAll(Function(br) br.ReadWriteAttribute = AccessType.Read_Write And Not br.IsSummitTrimRegister)
@@ -156,9 +154,7 @@ Public Class clsRegisterUpdates
         Dim clsCom As New clsCommonFunctions
         ' The padding makes the result at least four characters long, so "7F" becomes "007F". A
         ' result of four or more characters is left as it is.
-        strTempResult = clsCom.SemiCRC(intValues).PadLeft(4, "0")
-        clsCom = Nothing
-        Return strTempResult
+        Return clsCom.SemiCRC(intValues).PadLeft(4, "0")
     End Function
 
     ''' <summary>
@@ -167,10 +163,9 @@ Public Class clsRegisterUpdates
     ''' or "2".
     ''' </summary>
     Public Function FindChecksum() As String
-        Dim slctreg As New List(Of IBadgerRegister)
+        Dim slctreg As List(Of IBadgerRegister)
         Dim lngVal As Long
         Dim intValues() As Integer
-        Dim strTempResult As String
         ' This uses the module list itself, not a filtered copy, so every register takes part. The
         ' address and attribute rules below decide which values count.
         slctreg = _lstModuleRegisters
@@ -208,9 +203,7 @@ Public Class clsRegisterUpdates
         Next
 
         Dim clsCom As New clsCommonFunctions
-        strTempResult = clsCom.SemiCRC(intValues).PadLeft(4, "0")
-        clsCom = Nothing
-        Return strTempResult
+        Return clsCom.SemiCRC(intValues).PadLeft(4, "0")
     End Function
 
     ''' <summary>
