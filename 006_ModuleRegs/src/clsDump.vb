@@ -60,12 +60,12 @@ Public Class clsDump
         strSB.AppendLine(strData)
 
         ' Every item is cast to BadgerRegister, so any other IBadgerRegister implementation throws
-        ' InvalidCastException. A register is skipped when its no-doc flag equals
-        ' gblnEnableNoDocProtect and Samba mode is off. With Samba mode on, every register is
-        ' written. The other savers use the same filter.
+        ' InvalidCastException. A no-doc register is skipped when gblnEnableNoDocProtect is on
+        ' and Samba mode is off. With Samba mode on, every register is written. The other savers
+        ' use the same filter.
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
-            If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
+            If reg.IsNoDocRegister And gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
 
             strData = Hex(reg.FullAddress) & "," & Hex(reg.RegisterValue).PadLeft(2, "0"c)
             strSB.AppendLine(strData)
@@ -95,7 +95,7 @@ Public Class clsDump
 
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
-            If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
+            If reg.IsNoDocRegister And gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
 
             'Note the ToString.PadLeft() is because the two entries in the CSV are compared as strings and in ASCII 
             'strings a lower digit compares before letter digits so
@@ -135,7 +135,7 @@ Public Class clsDump
 
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
-            If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
+            If reg.IsNoDocRegister And gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
 
             ' LoadXML reads these attributes by position, so address must stay before value.
             strData = "      <register address='0x" & Hex(reg.FullAddress) & "' value='0x" & Hex(reg.RegisterValue) & "' />"
@@ -165,7 +165,7 @@ Public Class clsDump
 
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
-            If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
+            If reg.IsNoDocRegister And gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
 
             '#PTE Command: 0(<Normal>) / 1(<Page_Select>) / 2(<CDC_Select>) / 3(<INCR_Addr>) /5(<DECR_Addr>) /6(<DELAY>) /7(<FLUSH>)
             strData = "PTE_Command,0x" & Hex(reg.FullAddress And &HFF).PadLeft(2, "0"c) _
@@ -208,7 +208,7 @@ Public Class clsDump
 
         For Each reg As BadgerRegister In lstRegisters
             'check if noDoc is on
-            If reg.IsNoDocRegister = gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
+            If reg.IsNoDocRegister And gblnEnableNoDocProtect And Not clsGlobals.gblnSambaMode Then Continue For
 
             '#SWName;Address;R/W;DefaultValue;Value
             strData = reg.Name _

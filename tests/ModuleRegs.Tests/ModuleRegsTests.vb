@@ -135,9 +135,16 @@ Public Class ModuleRegsTests
                 Next
                 Assert.Equal(expected, dmp.LoadFile(f("ipcat.csv"), clsDump.FileType.IPCATCSV))
                 Assert.Equal(0, closer.Closed) ' clsPeripheralNames asks nothing on a PTE row
+
+                ' Protection off outside Samba mode: documented and no-doc registers alike.
+                clsGlobals.gblnSambaMode = False
+                gblnEnableNoDocProtect = False
+                dmp.SaveVI(f("vi.csv"), regs)
+                Assert.Equal(expected, dmp.LoadFile(f("vi.csv"), clsDump.FileType.VI))
             End Using
         Finally
             clsGlobals.gblnSambaMode = False
+            gblnEnableNoDocProtect = True
         End Try
     End Sub
 
